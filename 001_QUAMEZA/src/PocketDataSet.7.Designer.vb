@@ -1,0 +1,521 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class PocketDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class TBLSABITLERDataTable
+        Inherits Global.System.Data.TypedTableBase(Of TBLSABITLERRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BelgeNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBelgeNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property YaziciPortuColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnYaziciPortu
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FaturaKdvColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFaturaKdv
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SiparisKdvColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSiparisKdv
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PetrolSistemiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPetrolSistemi
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AdminSifreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAdminSifre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PocketIslemNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPocketIslemNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RutKoduColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutKodu
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RutAdiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutAdi
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property TevkifatOraniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTevkifatOrani
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RutBaslangicKmColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutBaslangicKm
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property RutBitisKmColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutBitisKm
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AracAdiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAracAdi
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AracPlakaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAracPlaka
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FaturaKalemSayisiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFaturaKalemSayisi
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PesinIskontoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPesinIskonto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OnlineColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOnline
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SunucuColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSunucu
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FirmaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirma
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CariSonUpdateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCariSonUpdate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property StokSonUpdateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStokSonUpdate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property GrupSonNoidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGrupSonNoid
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DepartmanKoduColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDepartmanKodu
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DepartmanAdiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDepartmanAdi
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DepartmanDuzeyiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDepartmanDuzeyi
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As TBLSABITLERRow
+            Get
+                Return CType(Me.Rows(index),TBLSABITLERRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event TBLSABITLERRowChanging As TBLSABITLERRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event TBLSABITLERRowChanged As TBLSABITLERRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event TBLSABITLERRowDeleting As TBLSABITLERRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event TBLSABITLERRowDeleted As TBLSABITLERRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddTBLSABITLERRow(ByVal row As TBLSABITLERRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddTBLSABITLERRow( _
+                    ByVal VDepoKodu As String,  _
+                    ByVal VDepoAdi As String,  _
+                    ByVal VSaticiKodu As String,  _
+                    ByVal VSaticiAdi As String,  _
+                    ByVal VDovizKodu As String,  _
+                    ByVal VDovizAdi As String,  _
+                    ByVal VKasaKodu As String,  _
+                    ByVal VKasaAdi As String,  _
+                    ByVal VVisaKodu As String,  _
+                    ByVal VVisaAdi As String,  _
+                    ByVal SSeri As String,  _
+                    ByVal SNo As Integer,  _
+                    ByVal ISeri As String,  _
+                    ByVal INo As Integer,  _
+                    ByVal FSeri As String,  _
+                    ByVal FNo As Integer,  _
+                    ByVal BordroNo As Integer,  _
+                    ByVal PortfoyNo As Integer,  _
+                    ByVal BelgeNo As Integer,  _
+                    ByVal YaziciPortu As String,  _
+                    ByVal FaturaKdv As String,  _
+                    ByVal SiparisKdv As String,  _
+                    ByVal PetrolSistemi As String,  _
+                    ByVal AdminSifre As String,  _
+                    ByVal PocketIslemNo As Integer,  _
+                    ByVal RutKodu As String,  _
+                    ByVal RutAdi As String,  _
+                    ByVal TevkifatOrani As Double,  _
+                    ByVal RutBaslangicKm As Double,  _
+                    ByVal RutBitisKm As Double,  _
+                    ByVal AracAdi As String,  _
+                    ByVal AracPlaka As String,  _
+                    ByVal FaturaKalemSayisi As Integer,  _
+                    ByVal PesinIskonto As Double,  _
+                    ByVal Online As Boolean,  _
+                    ByVal Sunucu As String,  _
+                    ByVal Firma As String,  _
+                    ByVal CariSonUpdate As Date,  _
+                    ByVal StokSonUpdate As Date,  _
+                    ByVal GrupSonNoid As Integer,  _
+                    ByVal DepartmanKodu As String,  _
+                    ByVal DepartmanAdi As String,  _
+                    ByVal DepartmanDuzeyi As String) As TBLSABITLERRow
+            Dim rowTBLSABITLERRow As TBLSABITLERRow = CType(Me.NewRow,TBLSABITLERRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, VDepoKodu, VDepoAdi, VSaticiKodu, VSaticiAdi, VDovizKodu, VDovizAdi, VKasaKodu, VKasaAdi, VVisaKodu, VVisaAdi, SSeri, SNo, ISeri, INo, FSeri, FNo, BordroNo, PortfoyNo, BelgeNo, YaziciPortu, FaturaKdv, SiparisKdv, PetrolSistemi, AdminSifre, PocketIslemNo, RutKodu, RutAdi, TevkifatOrani, RutBaslangicKm, RutBitisKm, AracAdi, AracPlaka, FaturaKalemSayisi, PesinIskonto, Online, Sunucu, Firma, CariSonUpdate, StokSonUpdate, GrupSonNoid, DepartmanKodu, DepartmanAdi, DepartmanDuzeyi}
+            rowTBLSABITLERRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowTBLSABITLERRow)
+            Return rowTBLSABITLERRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByNoid(ByVal Noid As Integer) As TBLSABITLERRow
+            Return CType(Me.Rows.Find(New Object() {Noid}),TBLSABITLERRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As TBLSABITLERDataTable = CType(MyBase.Clone,TBLSABITLERDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New TBLSABITLERDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnNoid = MyBase.Columns("Noid")
+            Me.columnVDepoKodu = MyBase.Columns("VDepoKodu")
+            Me.columnVDepoAdi = MyBase.Columns("VDepoAdi")
+            Me.columnVSaticiKodu = MyBase.Columns("VSaticiKodu")
+            Me.columnVSaticiAdi = MyBase.Columns("VSaticiAdi")
+            Me.columnVDovizKodu = MyBase.Columns("VDovizKodu")
+            Me.columnVDovizAdi = MyBase.Columns("VDovizAdi")
+            Me.columnVKasaKodu = MyBase.Columns("VKasaKodu")
+            Me.columnVKasaAdi = MyBase.Columns("VKasaAdi")
+            Me.columnVVisaKodu = MyBase.Columns("VVisaKodu")
+            Me.columnVVisaAdi = MyBase.Columns("VVisaAdi")
+            Me.columnSSeri = MyBase.Columns("SSeri")
+            Me.columnSNo = MyBase.Columns("SNo")
+            Me.columnISeri = MyBase.Columns("ISeri")
+            Me.columnINo = MyBase.Columns("INo")
+            Me.columnFSeri = MyBase.Columns("FSeri")
+            Me.columnFNo = MyBase.Columns("FNo")
+            Me.columnBordroNo = MyBase.Columns("BordroNo")
+            Me.columnPortfoyNo = MyBase.Columns("PortfoyNo")
+            Me.columnBelgeNo = MyBase.Columns("BelgeNo")
+            Me.columnYaziciPortu = MyBase.Columns("YaziciPortu")
+            Me.columnFaturaKdv = MyBase.Columns("FaturaKdv")
+            Me.columnSiparisKdv = MyBase.Columns("SiparisKdv")
+            Me.columnPetrolSistemi = MyBase.Columns("PetrolSistemi")
+            Me.columnAdminSifre = MyBase.Columns("AdminSifre")
+            Me.columnPocketIslemNo = MyBase.Columns("PocketIslemNo")
+            Me.columnRutKodu = MyBase.Columns("RutKodu")
+            Me.columnRutAdi = MyBase.Columns("RutAdi")
+            Me.columnTevkifatOrani = MyBase.Columns("TevkifatOrani")
+            Me.columnRutBaslangicKm = MyBase.Columns("RutBaslangicKm")
+            Me.columnRutBitisKm = MyBase.Columns("RutBitisKm")
+            Me.columnAracAdi = MyBase.Columns("AracAdi")
+            Me.columnAracPlaka = MyBase.Columns("AracPlaka")
+            Me.columnFaturaKalemSayisi = MyBase.Columns("FaturaKalemSayisi")
+            Me.columnPesinIskonto = MyBase.Columns("PesinIskonto")
+            Me.columnOnline = MyBase.Columns("Online")
+            Me.columnSunucu = MyBase.Columns("Sunucu")
+            Me.columnFirma = MyBase.Columns("Firma")
+            Me.columnCariSonUpdate = MyBase.Columns("CariSonUpdate")
+            Me.columnStokSonUpdate = MyBase.Columns("StokSonUpdate")
+            Me.columnGrupSonNoid = MyBase.Columns("GrupSonNoid")
+            Me.columnDepartmanKodu = MyBase.Columns("DepartmanKodu")
+            Me.columnDepartmanAdi = MyBase.Columns("DepartmanAdi")
+            Me.columnDepartmanDuzeyi = MyBase.Columns("DepartmanDuzeyi")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnNoid = New Global.System.Data.DataColumn("Noid", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNoid)
+            Me.columnVDepoKodu = New Global.System.Data.DataColumn("VDepoKodu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVDepoKodu)
+            Me.columnVDepoAdi = New Global.System.Data.DataColumn("VDepoAdi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVDepoAdi)
+            Me.columnVSaticiKodu = New Global.System.Data.DataColumn("VSaticiKodu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVSaticiKodu)
+            Me.columnVSaticiAdi = New Global.System.Data.DataColumn("VSaticiAdi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVSaticiAdi)
+            Me.columnVDovizKodu = New Global.System.Data.DataColumn("VDovizKodu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVDovizKodu)
+            Me.columnVDovizAdi = New Global.System.Data.DataColumn("VDovizAdi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVDovizAdi)
+            Me.columnVKasaKodu = New Global.System.Data.DataColumn("VKasaKodu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVKasaKodu)
+            Me.columnVKasaAdi = New Global.System.Data.DataColumn("VKasaAdi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVKasaAdi)
+            Me.columnVVisaKodu = New Global.System.Data.DataColumn("VVisaKodu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVVisaKodu)
+            Me.columnVVisaAdi = New Global.System.Data.DataColumn("VVisaAdi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVVisaAdi)
+            Me.columnSSeri = New Global.System.Data.DataColumn("SSeri", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSSeri)
+            Me.columnSNo = New Global.System.Data.DataColumn("SNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSNo)
+            Me.columnISeri = New Global.System.Data.DataColumn("ISeri", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnISeri)
+            Me.columnINo = New Global.System.Data.DataColumn("INo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnINo)
+            Me.columnFSeri = New Global.System.Data.DataColumn("FSeri", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFSeri)
+            Me.columnFNo = New Global.System.Data.DataColumn("FNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFNo)
+            Me.columnBordroNo = New Global.System.Data.DataColumn("BordroNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBordroNo)
+            Me.columnPortfoyNo = New Global.System.Data.DataColumn("PortfoyNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPortfoyNo)
+            Me.columnBelgeNo = New Global.System.Data.DataColumn("BelgeNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBelgeNo)
+            Me.columnYaziciPortu = New Global.System.Data.DataColumn("YaziciPortu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnYaziciPortu)
+            Me.columnFaturaKdv = New Global.System.Data.DataColumn("FaturaKdv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFaturaKdv)
+            Me.columnSiparisKdv = New Global.System.Data.DataColumn("SiparisKdv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiparisKdv)
+            Me.columnPetrolSistemi = New Global.System.Data.DataColumn("PetrolSistemi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPetrolSistemi)
+            Me.columnAdminSifre = New Global.System.Data.DataColumn("AdminSifre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAdminSifre)
+            Me.columnPocketIslemNo = New Global.System.Data.DataColumn("PocketIslemNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPocketIslemNo)
+            Me.columnRutKodu = New Global.System.Data.DataColumn("RutKodu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutKodu)
+            Me.columnRutAdi = New Global.System.Data.DataColumn("RutAdi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutAdi)
+            Me.columnTevkifatOrani = New Global.System.Data.DataColumn("TevkifatOrani", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTevkifatOrani)
+            Me.columnRutBaslangicKm = New Global.System.Data.DataColumn("RutBaslangicKm", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutBaslangicKm)
+            Me.columnRutBitisKm = New Global.System.Data.DataColumn("RutBitisKm", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutBitisKm)
+            Me.columnAracAdi = New Global.System.Data.DataColumn("AracAdi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAracAdi)
+            Me.columnAracPlaka = New Global.System.Data.DataColumn("AracPlaka", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAracPlaka)
+            Me.columnFaturaKalemSayisi = New Global.System.Data.DataColumn("FaturaKalemSayisi", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFaturaKalemSayisi)
+            Me.columnPesinIskonto = New Global.System.Data.DataColumn("PesinIskonto", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPesinIskonto)
+            Me.columnOnline = New Global.System.Data.DataColumn("Online", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOnline)
+            Me.columnSunucu = New Global.System.Data.DataColumn("Sunucu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSunucu)
+            Me.columnFirma = New Global.System.Data.DataColumn("Firma", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFirma)
+            Me.columnCariSonUpdate = New Global.System.Data.DataColumn("CariSonUpdate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCariSonUpdate)
+            Me.columnStokSonUpdate = New Global.System.Data.DataColumn("StokSonUpdate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStokSonUpdate)
+            Me.columnGrupSonNoid = New Global.System.Data.DataColumn("GrupSonNoid", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGrupSonNoid)
+            Me.columnDepartmanKodu = New Global.System.Data.DataColumn("DepartmanKodu", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDepartmanKodu)
+            Me.columnDepartmanAdi = New Global.System.Data.DataColumn("DepartmanAdi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDepartmanAdi)
+            Me.columnDepartmanDuzeyi = New Global.System.Data.DataColumn("DepartmanDuzeyi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDepartmanDuzeyi)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNoid}, true))
+            Me.columnNoid.AutoIncrement = true
+            Me.columnNoid.AutoIncrementSeed = -1
+            Me.columnNoid.AutoIncrementStep = -1
+            Me.columnNoid.AllowDBNull = false
+            Me.columnNoid.ReadOnly = true
+            Me.columnNoid.Unique = true
+            Me.columnVDepoKodu.MaxLength = 30
+            Me.columnVDepoAdi.MaxLength = 30
+            Me.columnVSaticiKodu.MaxLength = 10
+            Me.columnVSaticiAdi.MaxLength = 25
+            Me.columnVDovizKodu.MaxLength = 2
+            Me.columnVDovizAdi.MaxLength = 20
+            Me.columnVKasaKodu.MaxLength = 6
+            Me.columnVKasaAdi.MaxLength = 10
+            Me.columnVVisaKodu.MaxLength = 6
+            Me.columnVVisaAdi.MaxLength = 10
+            Me.columnSSeri.MaxLength = 3
+            Me.columnISeri.MaxLength = 3
+            Me.columnFSeri.MaxLength = 3
+            Me.columnYaziciPortu.MaxLength = 5
+            Me.columnFaturaKdv.MaxLength = 1
+            Me.columnSiparisKdv.MaxLength = 1
+            Me.columnPetrolSistemi.MaxLength = 1
+            Me.columnAdminSifre.MaxLength = 20
+            Me.columnRutKodu.MaxLength = 100
+            Me.columnRutAdi.MaxLength = 100
+            Me.columnAracAdi.MaxLength = 40
+            Me.columnAracPlaka.MaxLength = 15
+            Me.columnSunucu.MaxLength = 30
+            Me.columnFirma.MaxLength = 30
+            Me.columnDepartmanKodu.MaxLength = 20
+            Me.columnDepartmanAdi.MaxLength = 20
+            Me.columnDepartmanDuzeyi.MaxLength = 20
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewTBLSABITLERRow() As TBLSABITLERRow
+            Return CType(Me.NewRow,TBLSABITLERRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New TBLSABITLERRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(TBLSABITLERRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent TBLSABITLERRowChanged(Me, New TBLSABITLERRowChangeEvent(CType(e.Row,TBLSABITLERRow), e.Action))
+        End Sub
+        
+    End Class
+    
+End Class
