@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TBLCARIBARKODLARITableAdapter.Fill(Me.PocketDataDataSet.TBLCARIBARKODLARI)
         Me.TBLCARIBARKODLARITableAdapter.Fill(Me.PocketDataDataSet.TBLCARIBARKODLARI)
         Me.TBLCARIBARKODLARITableAdapter.Fill(Me.PocketDataDataSet.TBLCARIBARKODLARI)
@@ -74,7 +74,7 @@ Partial Public Class Form1
             TBLSTOKHARBindingSource.Filter = "PocketIslemNo=" & ID
         End If
     End Sub
-    Private Sub TBLSTOKHARDETBAGBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBLSTOKHARDETBAGBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBLSTOKHARDETBAGBindingSource.PositionChanged
         Dim ID3, ID As Integer
         ID3 = TBLSTOKHARDETBAGBindingSource.Count
         If ID3 > 0 Then
@@ -87,7 +87,7 @@ Partial Public Class Form1
             TBLSTOKHARBindingSource.Filter = "PocketIslemNo=-1"
         End If
     End Sub
-    Private Sub TBLSTOKHARDETBAGBindingSource1_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TBLSTOKHARDETBAGBindingSource1_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBLSTOKHARDETBAGBindingSource1.PositionChanged
         Dim ID3, ID As Integer
         ID3 = TBLSTOKHARDETBAGBindingSource1.Count
         If ID3 > 0 Then
@@ -128,7 +128,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim Msj As MsgBoxResult
         Msj = MsgBox("Çıkmak İstediğinize Emin Misiniz?", MsgBoxStyle.YesNo)
         If Msj = MsgBoxResult.Yes Then
@@ -229,7 +229,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim result As MsgBoxResult
         result = MsgBox("El Terminali Üzerinde Programın KAPALI Olduğundan Emin Olunuz. Program Açık ise HAYIR tıklayarak aktarımı iptal ediniz. El Terminalinden Programı Kapatarak Tekrar Bilgi Aktarımı Yapabilirsiniz.!!!! Devam Etmek İstiyor Musunuz", MsgBoxStyle.YesNo)
         If result = MsgBoxResult.Yes Then

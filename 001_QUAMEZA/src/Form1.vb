@@ -21,10 +21,10 @@ Partial Public Class Form1
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
     ''' <summary>
-    ''' PocketDataSet and the PocketDataDataSet field further down are two separate typed dataset
-    ''' classes. Adapters from PocketDataSetTableAdapters fill only PocketDataSet tables.
+    ''' PocketDataSet and the PocketDataDataSet field further down are two instances of the one typed
+    ''' dataset class ALVAVEX.PocketDataSet. An adapter fills the table it is given, in either instance.
     ''' </summary>
-    Friend WithEvents PocketDataSet As QUAMEZA.PocketDataSet
+    Friend WithEvents PocketDataSet As ALVAVEX.PocketDataSet
     Friend WithEvents TBLSTOKHARDETBAGBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TBLSTOKHARDETBAGTableAdapter As QUAMEZA.PocketDataSetTableAdapters.TBLSTOKHARDETBAGTableAdapter
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
@@ -37,7 +37,7 @@ Partial Public Class Form1
     Friend WithEvents TBLCARIKARTLARTableAdapter As QUAMEZA.PocketDataSetTableAdapters.TBLCARIKARTLARTableAdapter
     Friend WithEvents DataGridView4 As System.Windows.Forms.DataGridView
     Friend WithEvents TBLCARIISLEMLERBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TBLCARIISLEMLERTableAdapter As QUAMEZA.PocketDataSetTableAdapters.TBLCARIISLEMLERTableAdapter
+    Friend WithEvents TBLCARIISLEMLERTableAdapter As ALVAVEX.PocketDataSetTableAdapters.TBLCARIISLEMLERTableAdapter
     Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
     Friend WithEvents DataGridView5 As System.Windows.Forms.DataGridView
     ''' <summary>
@@ -57,7 +57,7 @@ Partial Public Class Form1
     Friend WithEvents DataGridView7 As System.Windows.Forms.DataGridView
     Friend WithEvents DataGridView8 As System.Windows.Forms.DataGridView
     Friend WithEvents TBLBORDROBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TBLBORDROTableAdapter As QUAMEZA.PocketDataSetTableAdapters.TBLBORDROTableAdapter
+    Friend WithEvents TBLBORDROTableAdapter As ALVAVEX.PocketDataSetTableAdapters.TBLBORDROTableAdapter
     ''' <summary>
     ''' Field names must be unique within the class, so repeated column names carry numeric
     ''' suffixes. The number alone does not tell which grid a column belongs to.
@@ -112,7 +112,7 @@ Partial Public Class Form1
     Friend WithEvents TBLKASABindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TBLKASATableAdapter As QUAMEZA.PocketDataSetTableAdapters.TBLKASATableAdapter
     Friend WithEvents TBLKASAHAREKETLERIBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TBLKASAHAREKETLERITableAdapter As QUAMEZA.PocketDataSetTableAdapters.TBLKASAHAREKETLERITableAdapter
+    Friend WithEvents TBLKASAHAREKETLERITableAdapter As ALVAVEX.PocketDataSetTableAdapters.TBLKASAHAREKETLERITableAdapter
     Friend WithEvents Label1 As System.Windows.Forms.Label
     ''' <summary>
     ''' ProgressBar.Value must stay between Minimum and Maximum, or setting it throws
@@ -122,10 +122,10 @@ Partial Public Class Form1
     Friend WithEvents pbaktif As System.Windows.Forms.ProgressBar
     Friend WithEvents pbgenel As System.Windows.Forms.ProgressBar
     Friend WithEvents TBLYETKILERBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TBLYETKILERTableAdapter As QUAMEZA.PocketDataSetTableAdapters.TBLYETKILERTableAdapter
+    Friend WithEvents TBLYETKILERTableAdapter As ALVAVEX.PocketDataSetTableAdapters.TBLYETKILERTableAdapter
     Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
     Friend WithEvents TBLSTOKKARTLARIBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TBLSTOKKARTLARITableAdapter As QUAMEZA.PocketDataSetTableAdapters.TBLSTOKKARTLARITableAdapter
+    Friend WithEvents TBLSTOKKARTLARITableAdapter As ALVAVEX.PocketDataSetTableAdapters.TBLSTOKKARTLARITableAdapter
     Friend WithEvents tabdepovirman As System.Windows.Forms.TabPage
     Friend WithEvents DataGridView11 As System.Windows.Forms.DataGridView
     Friend WithEvents TBLDEPOHARDETBAGBindingSource As System.Windows.Forms.BindingSource
@@ -153,19 +153,19 @@ Partial Public Class Form1
     Friend WithEvents TBLCARICLUBKARTTableAdapter As QUAMEZA.PocketDataSetTableAdapters.TBLCARICLUBKARTTableAdapter
     Friend WithEvents chksil As System.Windows.Forms.CheckBox
     ''' <summary>
-    ''' This adapter is in PocketDataSetTableAdapters, so it fills and updates PocketDataSet tables,
-    ''' not PocketDataDataSet tables.
+    ''' This adapter is in QUAMEZA.PocketDataSetTableAdapters; it fills and updates the TBLSTOKHAR table
+    ''' of the PocketDataSet instance that the form passes to it.
     ''' </summary>
     Friend WithEvents TBLSTOKHARTableAdapter As QUAMEZA.PocketDataSetTableAdapters.TBLSTOKHARTableAdapter
-    Friend WithEvents PocketDataDataSet As QUAMEZA.PocketDataDataSet
+    Friend WithEvents PocketDataDataSet As ALVAVEX.PocketDataSet
     Friend WithEvents TBLCARIBARKODLARIBindingSource As System.Windows.Forms.BindingSource
     ''' <summary>
-    ''' This adapter comes from PocketDataDataSetTableAdapters and works with PocketDataDataSet
-    ''' tables. A DataRow belongs to exactly one table, so adding a row from one dataset to a table
-    ''' of the other with Rows.Add throws ArgumentException. Copying a row across needs ImportRow or
-    ''' new values.
+    ''' This adapter comes from ALVAVEX.PocketDataSetTableAdapters and fills the TBLCARIBARKODLARI
+    ''' table of the PocketDataDataSet instance. A DataRow belongs to exactly one table, so adding a
+    ''' row from one dataset instance to a table of the other with Rows.Add throws ArgumentException.
+    ''' Copying a row across needs ImportRow or new values.
     ''' </summary>
-    Friend WithEvents TBLCARIBARKODLARITableAdapter As QUAMEZA.PocketDataDataSetTableAdapters.TBLCARIBARKODLARITableAdapter
+    Friend WithEvents TBLCARIBARKODLARITableAdapter As ALVAVEX.PocketDataSetTableAdapters.TBLCARIBARKODLARITableAdapter
 
     'Değişken Tanımlamaları
     Private sunucu, sirket As String

@@ -96,7 +96,7 @@ Public Class Form1
             OankiKayit("CariKodu") = ""
             OankiKayit("CariAdi") = ""
             OankiKayit("DepoAdi") = Depoadi
-            Me.TBLFISLERBindingSource.EndEdit()
+            OankiKayit.EndEdit()
         Next i
     End Sub
     Private Sub DepoSayimDetay()
@@ -146,7 +146,7 @@ Public Class Form1
             OankiKayit("Birim") = Depo
             OankiKayit("Turu") = "Sayim"
             OankiKayit("Depo") = Turu
-            Me.TBLHAREKETLERBindingSource.EndEdit()
+            OankiKayit.EndEdit()
         Next i
     End Sub
     Private Sub MalKabulBaslik()
@@ -187,7 +187,7 @@ Public Class Form1
             OankiKayit("CariKodu") = CariKodu
             OankiKayit("CariAdi") = CariAdi
             OankiKayit("DepoAdi") = Depoadi
-            Me.TBLFISLERBindingSource.EndEdit()
+            OankiKayit.EndEdit()
         Next i
     End Sub
     Private Sub MalKabulDetay()
@@ -236,7 +236,7 @@ Public Class Form1
             OankiKayit("Birim") = Depo
             OankiKayit("Turu") = "MalKabul"
             OankiKayit("Depo") = Turu
-            Me.TBLHAREKETLERBindingSource.EndEdit()
+            OankiKayit.EndEdit()
         Next i
     End Sub
 

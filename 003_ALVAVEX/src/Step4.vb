@@ -171,6 +171,53 @@ Public Class Step4
 
     Public Sub KullaniciSeriGetir()
 
+        'SqlDataAdapter ile DataSet'e kayıt alma
+        Dim cnn As New SqlConnection
+
+        cnn.ConnectionString = "Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;" & _
+                               "uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
+
+        ' Without bulk series each user keeps his own series and numbers, in the same columns as
+        ' ADIGSABITLER, on his own Kullanicilar row.
+        Dim adp As New SqlDataAdapter("SELECT * FROM Kullanicilar WHERE No=@No", cnn)
+        adp.SelectCommand.Parameters.AddWithValue("@No", txtkulno.Text)
+        Dim ds As New DataSet()
+
+        adp.Fill(ds, "Kullanicilar")
+
+        Dim bsMain As New BindingSource(ds, "Kullanicilar")
+
+        txtsiparisseri.Text = "A1"
+        txtsiparisno.Text = "1"
+        txtbelgeno.Text = "1"
+
+        txtfaturaseri.DataBindings.Add(New Binding("Text", bsMain, "FatSerNo", True))
+        txtfaturano.DataBindings.Add(New Binding("Text", bsMain, "FATURANO", True))
+        txtirsaliyeseri.DataBindings.Add(New Binding("Text", bsMain, "IrsSerNo", True))
+        txtirsaliyeno.DataBindings.Add(New Binding("Text", bsMain, "IrsaliyeNo", True))
+        txtbordrono.DataBindings.Add(New Binding("Text", bsMain, "BORDRONO", True))
+        txtportfoyno.DataBindings.Add(New Binding("Text", bsMain, "PORTFOYNO", True))
+
+        txtfaturano.DataBindings.Clear()
+        txtfaturaseri.DataBindings.Clear()
+        txtirsaliyeno.DataBindings.Clear()
+        txtirsaliyeseri.DataBindings.Clear()
+        txtbordrono.DataBindings.Clear()
+        txtportfoyno.DataBindings.Clear()
+
+        If txtsiparisno.Text = "1" Then
+            txtsiparisno.Text = ""
+        End If
+        If txtirsaliyeno.Text = "1" Then
+            txtirsaliyeno.Text = ""
+        End If
+        If txtfaturano.Text = "1" Then
+            txtfaturano.Text = ""
+        End If
+        If txtbelgeno.Text = "1" Then
+            txtbelgeno.Text = ""
+        End If
+
     End Sub
 
     Private Sub cmbkullanici_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbkullanici.SelectedIndexChanged

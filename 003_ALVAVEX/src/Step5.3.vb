@@ -166,7 +166,7 @@ Partial Public Class Step5
         End If
         If Step1.chkcaritipi.Checked = True Then
             sorgu = sorgu & " AND Tipi=@Tipi"
-            parametreler("@Tipi") = Step1.cmbil.Text
+            parametreler("@Tipi") = Step1.cmbcaritipi.Text
         End If
         If Step1.chkil.Checked = True Then
             sorgu = sorgu & " AND MUSIL=@MUSIL"
@@ -200,7 +200,8 @@ Partial Public Class Step5
             sorgu = sorgu & " AND OZELKOD4=@OZELKOD4"
             parametreler("@OZELKOD4") = Step1.cmbok4.Text
         End If
-        If DepartmanDuzeyi <> "01000000" Then
+        ' No department setting (Nothing) means no department limit, like the top level "01000000".
+        If DepartmanDuzeyi <> "" AndAlso DepartmanDuzeyi <> "01000000" Then
             sorgu = sorgu & " AND Departman=@Departman"
             parametreler("@Departman") = DepartmanDuzeyi
         End If

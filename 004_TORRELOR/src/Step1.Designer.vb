@@ -38,7 +38,7 @@ Partial Class Step1
         Me.PictureBox3 = New System.Windows.Forms.PictureBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
-        Me.EntDepoDataSet = New TORRELOR.EntDepoDataSet
+        Me.EntDepoDataSet = New PRIRERO.EntDepoDataSet
         Me.TBLDEPOHARBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TBLDEPOHARTableAdapter = New TORRELOR.EntDepoDataSetTableAdapters.TBLDEPOHARTableAdapter
         Me.TBLDEPOHARDETBAGBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -46,13 +46,13 @@ Partial Class Step1
         Me.TBLSTOKKARTLARIBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TBLSTOKKARTLARITableAdapter = New TORRELOR.EntDepoDataSetTableAdapters.TBLSTOKKARTLARITableAdapter
         Me.TBLCARIKARTLARBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TBLCARIKARTLARTableAdapter = New TORRELOR.EntDepoDataSetTableAdapters.TBLCARIKARTLARTableAdapter
+        Me.TBLCARIKARTLARTableAdapter = New PRIRERO.EntDepoDataSetTableAdapters.TBLCARIKARTLARTableAdapter
         Me.TBLDEPOLARBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TBLDEPOLARTableAdapter = New TORRELOR.EntDepoDataSetTableAdapters.TBLDEPOLARTableAdapter
+        Me.TBLDEPOLARTableAdapter = New PRIRERO.EntDepoDataSetTableAdapters.TBLDEPOLARTableAdapter
         Me.TBLHAREKETLERBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TBLHAREKETLERTableAdapter = New TORRELOR.EntDepoDataSetTableAdapters.TBLHAREKETLERTableAdapter
         Me.TBLFISLERBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TBLFISLERTableAdapter = New TORRELOR.EntDepoDataSetTableAdapters.TBLFISLERTableAdapter
+        Me.TBLFISLERTableAdapter = New PRIRERO.EntDepoDataSetTableAdapters.TBLFISLERTableAdapter
         Me.Panel1.SuspendLayout()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -345,7 +345,7 @@ Partial Class Step1
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents EntDepoDataSet As TORRELOR.EntDepoDataSet
+    Friend WithEvents EntDepoDataSet As PRIRERO.EntDepoDataSet
     Friend WithEvents TBLDEPOHARBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TBLDEPOHARTableAdapter As TORRELOR.EntDepoDataSetTableAdapters.TBLDEPOHARTableAdapter
     Friend WithEvents TBLDEPOHARDETBAGBindingSource As System.Windows.Forms.BindingSource
@@ -353,11 +353,11 @@ Partial Class Step1
     Friend WithEvents TBLSTOKKARTLARIBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TBLSTOKKARTLARITableAdapter As TORRELOR.EntDepoDataSetTableAdapters.TBLSTOKKARTLARITableAdapter
     Friend WithEvents TBLCARIKARTLARBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TBLCARIKARTLARTableAdapter As TORRELOR.EntDepoDataSetTableAdapters.TBLCARIKARTLARTableAdapter
+    Friend WithEvents TBLCARIKARTLARTableAdapter As PRIRERO.EntDepoDataSetTableAdapters.TBLCARIKARTLARTableAdapter
     Friend WithEvents TBLDEPOLARBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TBLDEPOLARTableAdapter As TORRELOR.EntDepoDataSetTableAdapters.TBLDEPOLARTableAdapter
+    Friend WithEvents TBLDEPOLARTableAdapter As PRIRERO.EntDepoDataSetTableAdapters.TBLDEPOLARTableAdapter
     Friend WithEvents TBLHAREKETLERBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TBLHAREKETLERTableAdapter As TORRELOR.EntDepoDataSetTableAdapters.TBLHAREKETLERTableAdapter
     Friend WithEvents TBLFISLERBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TBLFISLERTableAdapter As TORRELOR.EntDepoDataSetTableAdapters.TBLFISLERTableAdapter
+    Friend WithEvents TBLFISLERTableAdapter As PRIRERO.EntDepoDataSetTableAdapters.TBLFISLERTableAdapter
 End Class

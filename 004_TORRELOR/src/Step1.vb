@@ -136,7 +136,7 @@ Public Class Step1
                 drv.Item("Tarih") = DateTime.Now.Date
                 drv.Item("YuklenecekDepo") = tr.Item("Depo")
                 drv.Item("Durumu") = "Beklemede"
-                Me.TBLDEPOHARDETBAGBindingSource.EndEdit()
+                drv.EndEdit()
             Next i
         End If
     End Sub
@@ -210,7 +210,7 @@ Public Class Step1
                 ' The local copy is stored as 'C' whatever the server value was.
                 ' AktarilanlariIsaretle then sets the same value on the server.
                 drv.Item("Durumu") = "C"
-                Me.TBLDEPOHARBindingSource.EndEdit()
+                drv.EndEdit()
             Next i
         End If
     End Sub
@@ -369,7 +369,7 @@ Public Class Step1
                 drv.Item("AltinciBirimBarkodu") = tr.Item("AltinciBirimBarkodu").ToString
                 drv.Item("AltinciBirimMiktari") = tr.Item("AltinciBirimMiktari")
                 drv.Item("YuklenenMiktar") = 0
-                Me.TBLSTOKKARTLARIBindingSource.EndEdit()
+                drv.EndEdit()
 
                 ' The comparison reads as (Barkodu = "") = False. So only cards that have a
                 ' barcode are written, and only when the AktarimText.txt file exists.
@@ -422,7 +422,7 @@ Public Class Step1
                 drv.Item("CariNo") = tr.Item("MUSNO")
                 drv.Item("CariKodu") = tr.Item("MUSKOD").ToString
                 drv.Item("CariAdi") = tr.Item("MUSADI").ToString
-                Me.TBLCARIKARTLARBindingSource.EndEdit()
+                drv.EndEdit()
 
                 ' The customer export is written only when AktarimText.txt exists. Each line is
                 ' MUSKOD,MUSADI and ends with a comma.
@@ -475,7 +475,7 @@ Public Class Step1
                 drv = Me.TBLDEPOLARBindingSource.AddNew()
                 drv.Item("GrupNoid") = tr.Item("NoId")
                 drv.Item("GrupAdi") = tr.Item("GrupAdi").ToString
-                Me.TBLDEPOLARBindingSource.EndEdit()
+                drv.EndEdit()
                 If Exists("C:\EntegreSQL\Belmevo\AktarimText.txt") = True Then
                     depo_file = File.AppendText("C:\EntegreSQL\Belmevo\DepoFisleri.txt")
                     ' The first field is the zero-based row index, not NoId. For the third
@@ -536,7 +536,7 @@ Public Class Step1
                 drv.Item("CariKodu") = ""
                 drv.Item("CariAdi") = ""
                 drv.Item("DepoAdi") = tr.Item("GrupAdi").ToString
-                Me.TBLFISLERBindingSource.EndEdit()
+                drv.EndEdit()
             Next i
         End If
     End Sub

@@ -113,6 +113,9 @@ Partial Public Class PocketDataSet
             Me.columnGenelTutar = MyBase.Columns("GenelTutar")
             Me.columnIslemNo = MyBase.Columns("IslemNo")
             Me.columnPocketIslemNo = MyBase.Columns("PocketIslemNo")
+            Me.columnTevkifat = MyBase.Columns("Tevkifat")
+            Me.columnTevkifatTutar = MyBase.Columns("TevkifatTutar")
+            Me.columnAdresNo = MyBase.Columns("AdresNo")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -180,6 +183,12 @@ Partial Public Class PocketDataSet
             MyBase.Columns.Add(Me.columnIslemNo)
             Me.columnPocketIslemNo = New Global.System.Data.DataColumn("PocketIslemNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPocketIslemNo)
+            Me.columnTevkifat = New Global.System.Data.DataColumn("Tevkifat", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTevkifat)
+            Me.columnTevkifatTutar = New Global.System.Data.DataColumn("TevkifatTutar", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTevkifatTutar)
+            Me.columnAdresNo = New Global.System.Data.DataColumn("AdresNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAdresNo)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNoid}, true))
             Me.columnNoid.AutoIncrement = true
             Me.columnNoid.AutoIncrementSeed = -1

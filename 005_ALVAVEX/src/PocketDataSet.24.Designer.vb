@@ -186,6 +186,7 @@ Partial Public Class PocketDataSet
             Me.columnDusukBellek = MyBase.Columns("DusukBellek")
             Me.columnKampanyaCariAlani = MyBase.Columns("KampanyaCariAlani")
             Me.columnKampanyaStkGoster = MyBase.Columns("KampanyaStkGoster")
+            Me.columnSiparisKdv = MyBase.Columns("SiparisKdv")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -287,6 +288,8 @@ Partial Public Class PocketDataSet
             MyBase.Columns.Add(Me.columnKampanyaCariAlani)
             Me.columnKampanyaStkGoster = New Global.System.Data.DataColumn("KampanyaStkGoster", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKampanyaStkGoster)
+            Me.columnSiparisKdv = New Global.System.Data.DataColumn("SiparisKdv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSiparisKdv)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNoid}, true))
             Me.columnNoid.AutoIncrement = true
             Me.columnNoid.AutoIncrementSeed = -1
@@ -323,6 +326,7 @@ Partial Public Class PocketDataSet
             Me.columnYaziciPortu2.MaxLength = 5
             Me.columnTicaretSicilNo.MaxLength = 50
             Me.columnKampanyaCariAlani.MaxLength = 50
+            Me.columnSiparisKdv.MaxLength = 1
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

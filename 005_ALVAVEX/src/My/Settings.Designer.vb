@@ -30,7 +30,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|\PocketData.sdf")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=C:\EntegreSQL\Data\PocketData.sdf")>  _
         Public ReadOnly Property PocketDataConnectionString1() As String
             Get
                 Return CType(Me("PocketDataConnectionString1"),String)
