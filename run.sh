@@ -31,31 +31,32 @@ work="$root/run/$prog"
 mkdir -p "$work"
 cd "$work"
 ini() { printf '[AKTARIM]\r\nSunucu=127.0.0.1,%s\r\nSirket=%s\r\nKullaniciNo=1\r\nKullaniciAdi=DEMO\r\n' "$port" "$company" > "$1"; }
-stub() { mkdir -p "$(dirname "$2")"; cp "$root/stubs/terminal/$1" "$2"; chmod +x "$2"; }
+# Mono's Shell checks the batch file under its literal name, then runs it by the slash path: both are laid out.
+stub() { local p=${2//\\//}; mkdir -p "$(dirname "$p")"; cp "$root/stubs/terminal/$1" "$p"; cp "$p" "$2"; chmod +x "$p" "$2"; }
 case "$prog" in
   quameza)
     exe="$root/001_QUAMEZA/src/bin/Debug/QUAMEZA.exe"
     ini 'C:\SBSNET\Aktarim.ini'
     [ -f 'C:\SBSNET\PocketData.sdf' ] || sql 'C:\SBSNET\PocketData.sdf' "$root/005_ALVAVEX/src/PocketData.sql" "$root/examples/handheld.sql"
     mkdir -p C:/SBSNET/EVAS/Yedek
-    stub Yedekle.bat C:/SBSNET/EVAS/Yedekle.bat; stub Gonder.bat C:/SBSNET/EVAS/Gonder.bat ;;
+    stub Yedekle.bat 'C:\SBSNET\EVAS\Yedekle.bat'; stub Gonder.bat 'C:\SBSNET\EVAS\Gonder.bat' ;;
   prirero)
     exe="$root/002_PRIRERO/src/bin/Debug/PRIRERO.exe"
     ini 'C:\EntegreSQL\Aktarim.ini'
-    [ -f 'C:\EntegreSQL\EntDepo.sdf' ] || sql 'C:\EntegreSQL\EntDepo.sdf' "$root/002_PRIRERO/src/EntDepo.sql"
+    [ -f 'C:\EntegreSQL\Data\EntDepo.sdf' ] || sql 'C:\EntegreSQL\Data\EntDepo.sdf' "$root/002_PRIRERO/src/EntDepo.sql"
     for f in "$root"/examples/BELMEVO/*.txt; do cp "$f" "C:\\EntegreSQL\\BELMEVO\\$(basename "$f")"; done ;;
   torrelor)
     exe="$root/004_TORRELOR/src/bin/Debug/TORRELOR.exe"
     ini 'C:\EntegreSQL\Aktarim.ini'
-    [ -f 'C:\EntegreSQL\EntDepo.sdf' ] || sql 'C:\EntegreSQL\EntDepo.sdf' "$root/002_PRIRERO/src/EntDepo.sql"
+    [ -f 'C:\EntegreSQL\Data\EntDepo.sdf' ] || sql 'C:\EntegreSQL\Data\EntDepo.sdf' "$root/002_PRIRERO/src/EntDepo.sql"
     : > 'C:\EntegreSQL\Belmevo\AktarimText.txt'
-    stub DepoAktar.bat C:/EntegreSQL/Belmevo/DepoAktar.bat ;;
+    stub DepoAktar.bat 'C:\EntegreSQL\Belmevo\DepoAktar.bat' ;;
   alvavex)
     exe="$root/003_ALVAVEX/src/bin/Debug/ALVAVEX.exe"
     ini 'C:\EntegreSQL\Aktarim.ini'
     [ -f 'C:\EntegreSQL\Evas\PocketData.sdf' ] || sql 'C:\EntegreSQL\Evas\PocketData.sdf' "$root/005_ALVAVEX/src/PocketData.sql"
     mkdir -p C:/EntegreSQL/Evas/Yedek
-    stub Yedekle.bat C:/EntegreSQL/Evas/Yedekle.bat; stub Gonder.bat C:/EntegreSQL/Evas/Gonder.bat ;;
+    stub Yedekle.bat 'C:\EntegreSQL\Evas\Yedekle.bat'; stub Gonder.bat 'C:\EntegreSQL\Evas\Gonder.bat' ;;
   *) echo "unknown program: $prog" >&2; exit 2 ;;
 esac
 if [ -n "${DISPLAY:-}" ]; then exec mono "$exe"; else exec xvfb-run -a mono "$exe"; fi

@@ -31,14 +31,28 @@ Public Class AdapterTests
     End Sub
 
     Private Shared Function Manager() As TableAdapterManager
-        ' As Step5 sets it up: the adapters of the tables it writes, the others Nothing.
+        ' As Step5 sets it up: the adapters of the 19 tables it writes, the others Nothing.
         Return New TableAdapterManager With {
             .BackupDataSetBeforeUpdate = False,
+            .TBLCARICLUBKARTTableAdapter = New TBLCARICLUBKARTTableAdapter(),
+            .TBLCARIISLEMLERTableAdapter = New TBLCARIISLEMLERTableAdapter(),
             .TBLCARIKARTLARTableAdapter = New TBLCARIKARTLARTableAdapter(),
+            .TBLCEKSENETTableAdapter = New TBLCEKSENETTableAdapter(),
+            .TBLFIYATGRUPTableAdapter = New TBLFIYATGRUPTableAdapter(),
+            .TBLGELIRGIDERTANIMTableAdapter = New TBLGELIRGIDERTANIMTableAdapter(),
             .TBLGRUPTableAdapter = New TBLGRUPTableAdapter(),
-            .TBLSTOKKARTLARITableAdapter = New TBLSTOKKARTLARITableAdapter(),
-            .TBLYETKILERTableAdapter = New TBLYETKILERTableAdapter(),
+            .TBLISTASYONLARTableAdapter = New TBLISTASYONLARTableAdapter(),
+            .TBLKAMPANYATableAdapter = New TBLKAMPANYATableAdapter(),
+            .TBLKASATableAdapter = New TBLKASATableAdapter(),
             .TBLKULLANICILARTableAdapter = New TBLKULLANICILARTableAdapter(),
+            .TBLSABITLERTableAdapter = New TBLSABITLERTableAdapter(),
+            .TBLSONSATISFIYATTableAdapter = New TBLSONSATISFIYATTableAdapter(),
+            .TBLSTOKHARTableAdapter = New TBLSTOKHARTableAdapter(),
+            .TBLSTOKKARTLARITableAdapter = New TBLSTOKKARTLARITableAdapter(),
+            .TBLYAZICIALTTASARIMTableAdapter = New TBLYAZICIALTTASARIMTableAdapter(),
+            .TBLYAZICIDETAYTASARIMTableAdapter = New TBLYAZICIDETAYTASARIMTableAdapter(),
+            .TBLYAZICIUSTTASARIMTableAdapter = New TBLYAZICIUSTTASARIMTableAdapter(),
+            .TBLYETKILERTableAdapter = New TBLYETKILERTableAdapter(),
             .UpdateOrder = TableAdapterManager.UpdateOrderOption.InsertUpdateDelete}
     End Function
 
@@ -65,15 +79,22 @@ Public Class AdapterTests
         Return CLng(SdfQuery(Sdf, "SELECT COUNT(*) FROM " & table).Rows(0)(0))
     End Function
 
-    ' Step5's save: the added rows of all tables go to the file in one transaction, and the dataset is then unchanged;
-    ' with nothing changed UpdateAll does nothing.
+    ' Step5's save: the added rows of the 19 tables it writes reach the file (values checked in four; one empty row in
+    ' each other table, so every adapter's insert meets the schema); the dataset is then unchanged and a second
+    ' UpdateAll does nothing.
     <Fact>
     Public Sub UpdateAll_WritesTheAddedRowsOfAllTables()
         NewSdf()
         Dim ds As PocketDataSet = FilledDataSet()
+        Dim others As String() = {"TBLCARICLUBKART", "TBLCARIISLEMLER", "TBLCEKSENET", "TBLFIYATGRUP", "TBLGELIRGIDERTANIM",
+            "TBLISTASYONLAR", "TBLKAMPANYA", "TBLKASA", "TBLKULLANICILAR", "TBLSABITLER", "TBLSONSATISFIYAT", "TBLSTOKHAR",
+            "TBLYAZICIALTTASARIM", "TBLYAZICIDETAYTASARIM", "TBLYAZICIUSTTASARIM"}
+        For Each name As String In others
+            ds.Tables(name).Rows.Add(ds.Tables(name).NewRow())
+        Next
         Dim mgr As TableAdapterManager = Manager()
 
-        Assert.Equal(5, mgr.UpdateAll(ds))
+        Assert.Equal(5 + others.Length, mgr.UpdateAll(ds))
 
         Assert.False(ds.HasChanges())
         Dim cari As DataRow = SdfQuery(Sdf, "SELECT CariNo, CariKodu, CariAdi, Bakiye, RutIci FROM TBLCARIKARTLAR").Rows(0)
@@ -82,6 +103,7 @@ Public Class AdapterTests
         Dim stok As DataRow = SdfQuery(Sdf, "SELECT StokKodu, F1Fiyat, AlisKdv FROM TBLSTOKKARTLARI").Rows(0)
         Assert.Equal("S1", stok(0)) : Assert.Equal(3.75, CDbl(stok(1))) : Assert.Equal(18L, CLng(stok(2)))
         Assert.Equal(1L, Count("TBLYETKILER"))
+        Assert.All(others, Sub(name) Assert.Equal(1L, Count(name)))
         Assert.Equal(0, mgr.UpdateAll(ds))
     End Sub
 

@@ -19,7 +19,7 @@ Public Module TestEnv
     Private _folders As Integer
     Private ReadOnly _messages As New List(Of String)()
     Private _uiFailure As Exception
-    Private ReadOnly _answered As New HashSet(Of Form)()
+    Private ReadOnly _answering As New HashSet(Of Form)()
 
     Private Function FindRepoRoot() As String
         Dim starts As New List(Of String)()
@@ -188,7 +188,7 @@ Public Module TestEnv
     Public Sub RunUi(action As Action, Optional timeoutSeconds As Integer = 120)
         Dim failure As Exception = Nothing
         _uiFailure = Nothing
-        _answered.Clear()
+        _answering.Clear()
         Dim deadline As DateTime = DateTime.UtcNow.AddSeconds(timeoutSeconds)
         Dim ui As New Thread(
             Sub()
@@ -249,22 +249,26 @@ Public Module TestEnv
     Private Sub AnswerDialogs()
         Dim fields As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
         For Each box As Form In OpenForms()
-            If Not box.Visible OrElse box.DialogResult <> DialogResult.None Then Continue For
+            If Not box.Visible Then Continue For
             If box.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" Then
                 Dim dialog As Object = box.GetType().GetField("owner", fields).GetValue(box)
-                If TypeOf dialog Is FileDialog AndAlso _answered.Add(box) Then
+                If TypeOf dialog Is FileDialog AndAlso Not _answering.Contains(box) Then
                     If FileAnswer Is Nothing Then
                         box.DialogResult = DialogResult.Cancel
                     Else
                         ' Clicked from the message loop, not in this tick: an overwrite question must still be answered.
                         CType(GetType(FileDialog).GetField("fileNameComboBox", fields).GetValue(dialog), ComboBox).Text = Path.GetFullPath(FileAnswer)
                         Dim openSave As Button = CType(GetType(FileDialog).GetField("openSaveButton", fields).GetValue(dialog), Button)
-                        box.BeginInvoke(New Action(AddressOf openSave.PerformClick))
+                        _answering.Add(box)
+                        box.BeginInvoke(New Action(Sub()
+                                                       openSave.PerformClick()
+                                                       _answering.Remove(box)
+                                                   End Sub))
                     End If
                 End If
                 Continue For
             End If
-            If box.GetType().FullName <> "System.Windows.Forms.MessageBox+MessageBoxForm" Then Continue For
+            If box.GetType().FullName <> "System.Windows.Forms.MessageBox+MessageBoxForm" OrElse box.DialogResult <> DialogResult.None Then Continue For
             Dim text As String = CStr(box.GetType().GetField("msgbox_text", fields).GetValue(box))
             Dim offered As DialogResult()
             Select Case CType(box.GetType().GetField("msgbox_buttons", fields).GetValue(box), MessageBoxButtons)

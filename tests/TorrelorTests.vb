@@ -42,7 +42,7 @@ Public Class TorrelorTests
         Return CType(form.Controls.Find(name, True).Single(), T)
     End Function
 
-    ' Shows Step2 as the program does, lets choose sets the filters, ticks the depots and clicks "İleri".
+    ' Shows Step2 as the program does, lets choose set the filters, ticks the depots and clicks "İleri".
     Private Sub Send(choose As Action(Of Form), ParamArray depots As String())
         RunUi(Sub()
                   Dim step2 As Form = DefaultStep2()
@@ -72,7 +72,12 @@ Public Class TorrelorTests
         File.WriteAllText(Belmevo & "AktarimText.txt", "")
         File.WriteAllText(Belmevo & "KabulDetay.txt", "old line" & vbLf)
 
-        Send(Sub(f) Filter(f, "chkgrup", "cmbgrup", "GIDA"), "DEPO A", "DEPO C")
+        Send(Sub(f)
+                 ' Step2's Load listed the ERP's stock groups and depots.
+                 Assert.Equal({"GIDA", "TEMIZLIK"}, Find(Of ComboBox)(f, "cmbgrup").Items.Cast(Of Object)().Select(Function(i) Find(Of ComboBox)(f, "cmbgrup").GetItemText(i)).ToArray())
+                 Assert.Equal({"DEPO A", "DEPO B", "DEPO C"}, Find(Of CheckedListBox)(f, "chkdepolar").Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray())
+                 Filter(f, "chkgrup", "cmbgrup", "GIDA")
+             End Sub, "DEPO A", "DEPO C")
 
         Assert.Contains("Aktarım Başarıyla Tamamlandı", Messages)
         Assert.Equal({"K1", "K2"}, Column(SdfQuery(Sdf, "SELECT StokKodu FROM TBLSTOKKARTLARI ORDER BY StokKodu"), "StokKodu"))

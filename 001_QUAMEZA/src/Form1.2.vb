@@ -77,7 +77,9 @@ Partial Public Class Form1
     Private Sub TBLSTOKHARDETBAGBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBLSTOKHARDETBAGBindingSource.PositionChanged
         Dim ID3, ID As Integer
         ID3 = TBLSTOKHARDETBAGBindingSource.Count
-        If ID3 > 0 Then
+        ' Under Mono a Fill raises PositionChanged once with Position -1 while the rows are already there, and
+        ' Current cannot be read then; the next PositionChanged brings the first row.
+        If ID3 > 0 And TBLSTOKHARDETBAGBindingSource.Position >= 0 Then
             Dim rowView4 As DataRowView
             rowView4 = TBLSTOKHARDETBAGBindingSource.Current
             ID = rowView4("PocketIslemNo")
@@ -90,7 +92,8 @@ Partial Public Class Form1
     Private Sub TBLSTOKHARDETBAGBindingSource1_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBLSTOKHARDETBAGBindingSource1.PositionChanged
         Dim ID3, ID As Integer
         ID3 = TBLSTOKHARDETBAGBindingSource1.Count
-        If ID3 > 0 Then
+        ' Position -1 with rows: as in the handler above.
+        If ID3 > 0 And TBLSTOKHARDETBAGBindingSource1.Position >= 0 Then
             Dim rowView4 As DataRowView
             rowView4 = TBLSTOKHARDETBAGBindingSource1.Current
             ID = rowView4("PocketIslemNo")

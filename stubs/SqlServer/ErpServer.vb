@@ -7,6 +7,10 @@ Public Class ErpServer
 
     Private Shared ReadOnly FileLock As New Object()
 
+    Shared Sub New()
+        SqliteFunction.RegisterFunction(GetType(TurkishNoCase))
+    End Sub
+
     Private ReadOnly _dataFolder As String
     Private ReadOnly _requestedPort As Integer
     Private _listener As TcpListener
@@ -91,6 +95,12 @@ Public Class ErpServer
         Next
         Dim file As String = Path.Combine(_dataFolder, name & ".sqlite")
         SyncLock FileLock
+            If Not IO.File.Exists(file) AndAlso Directory.Exists(_dataFolder) Then
+                ' database names are case-insensitive, as in SQL Server
+                For Each existing As String In Directory.GetFiles(_dataFolder, "*.sqlite")
+                    If String.Equals(Path.GetFileName(existing), name & ".sqlite", StringComparison.OrdinalIgnoreCase) Then file = existing
+                Next
+            End If
             If Not IO.File.Exists(file) Then
                 Directory.CreateDirectory(_dataFolder)
                 Dim temp As String = file & ".new"

@@ -136,8 +136,8 @@ Friend Class ResultSet
                 k = ColKind.Bit
             ElseIf TypeOf v Is Byte() Then
                 k = ColKind.VarBinary
-            ElseIf RegularExpressions.Regex.IsMatch(v.ToString(), "^\d{4}-\d{2}-\d{2} \d{2}:\d{2}:\d{2}(\.\d+)?$") Then
-                k = ColKind.DateTime ' GETDATE()
+            ElseIf RegularExpressions.Regex.IsMatch(v.ToString(), "^\d{4}-\d{2}-\d{2}( \d{2}:\d{2}:\d{2}(\.\d+)?)?$") Then
+                k = ColKind.DateTime ' GETDATE(), a date cast or a MAX of dates
             Else
                 k = ColKind.NVarChar
             End If

@@ -14,6 +14,17 @@ Friend Class TSqlStatement
     Public Kind As String
     Public Sql As String
     Public FormatOnly As Boolean
+    Public Parameters As New List(Of String)()
+End Class
+
+' An error that SQL Server would report with its own number.
+Friend Class TSqlException
+    Inherits Exception
+    Public ReadOnly Number As Integer
+    Public Sub New(number As Integer, message As String)
+        MyBase.New(message)
+        Me.Number = number
+    End Sub
 End Class
 
 Friend Module TSql
@@ -84,7 +95,7 @@ Friend Module TSql
             Case Else
                 st.Kind = "OTHER"
         End Select
-        st.Sql = Emit(Rewrite(tokens))
+        st.Sql = Emit(Rewrite(tokens), st.Parameters)
         result.Add(st)
     End Sub
 
@@ -313,7 +324,7 @@ Friend Module TSql
         Return tokens
     End Function
 
-    Private Function Emit(tokens As List(Of Tok)) As String
+    Private Function Emit(tokens As List(Of Tok), parameters As List(Of String)) As String
         Dim b As New StringBuilder()
         Dim depth As Integer = 0
         Dim limits As New List(Of KeyValuePair(Of Integer, String))()
@@ -327,7 +338,9 @@ Friend Module TSql
                     Select Case t.Text.ToUpperInvariant()
                         Case "@@IDENTITY" : b.Append("last_insert_rowid()")
                         Case "@@ROWCOUNT" : b.Append("changes()")
-                        Case Else : b.Append(t.Text.ToLowerInvariant())
+                        Case Else
+                            b.Append(t.Text.ToLowerInvariant())
+                            If Not parameters.Contains(t.Text.ToLowerInvariant()) Then parameters.Add(t.Text.ToLowerInvariant())
                     End Select
                 Case TokKind.Ident
                     Dim upper As String = t.Text.ToUpperInvariant()

@@ -60,6 +60,9 @@ Friend Class TdsSession
         Catch ex As IOException
         Catch ex As SocketException
         Catch ex As ObjectDisposedException
+        Catch ex As Exception
+            ' a request the stand-in cannot read: the connection ends, as SQL Server ends it on a broken stream
+            Console.Error.WriteLine("ERP stand-in: connection closed after " & ex.GetType().Name & ": " & ex.Message)
         Finally
             Try
                 If _db IsNot Nothing Then _db.Dispose()
@@ -373,6 +376,11 @@ Friend Class TdsSession
 
     Private Shared Sub TranslateError(ex As Exception, ByRef number As Integer, ByRef message As String)
         message = ex.Message
+        If TypeOf ex Is TSqlException Then
+            number = CType(ex, TSqlException).Number
+            Return
+        End If
+        If TypeOf ex Is SqliteException Then message = message.Replace("SQLite error", "").Trim()
         Dim m As RegularExpressions.Match = RegularExpressions.Regex.Match(message, "no such table: (\S+)")
         If m.Success Then
             number = 208 : message = "Invalid object name '" & m.Groups(1).Value & "'."
@@ -392,12 +400,20 @@ Friend Class TdsSession
             number = 2627
         ElseIf message.Contains("NOT NULL constraint failed") Then
             number = 515
-        ElseIf message.Contains("syntax error") Then
+        ElseIf message.Contains("syntax error") OrElse message.Contains("incomplete input") Then
             number = 102
         Else
             number = 50000
         End If
     End Sub
+
+    ' Decimals go to SQLite as numbers (Mono.Data.Sqlite would bind them as text), times of day as text.
+    Private Shared Function SqliteValue(v As Object) As Object
+        If v Is Nothing Then Return DBNull.Value
+        If TypeOf v Is Decimal Then Return CDbl(CDec(v))
+        If TypeOf v Is TimeSpan Then Return CType(v, TimeSpan).ToString()
+        Return v
+    End Function
 
     Private Sub RunStatement(st As TSqlStatement, parameters As List(Of SqlParam), w As TdsWriter, doneToken As Integer)
         Select Case st.Kind
@@ -410,10 +426,15 @@ Friend Class TdsSession
                 Return
         End Select
         If Log Then Console.Error.WriteLine("sqlite: " & st.Sql)
+        For Each name As String In st.Parameters
+            If Not parameters.Exists(Function(p) String.Equals(p.Name, name, StringComparison.OrdinalIgnoreCase)) Then
+                Throw New TSqlException(137, "Must declare the scalar variable """ & name & """.")
+            End If
+        Next
         Using cmd As SqliteCommand = _db.CreateCommand()
             cmd.CommandText = st.Sql
             For Each p As SqlParam In parameters
-                cmd.Parameters.AddWithValue(p.Name.ToLowerInvariant(), If(p.Value, DBNull.Value))
+                cmd.Parameters.AddWithValue(p.Name.ToLowerInvariant(), SqliteValue(p.Value))
             Next
             Using reader As SqliteDataReader = cmd.ExecuteReader()
                 If reader.FieldCount > 0 Then

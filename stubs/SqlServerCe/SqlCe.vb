@@ -6,10 +6,11 @@
 ' data, else the application base folder. Opening a missing file fails, as in SQL Server CE.
 '
 ' Declared column types for .sdf schemas (what Mono.Data.Sqlite hands back, and so what a typed DataTable gets):
-'   int -> Int32, smallint -> Int16, float -> Double, money / numeric(p,s) -> Decimal, datetime -> DateTime,
-'   bit -> Boolean, nvarchar(n) / ntext -> String, image -> Byte().
+'   int -> Int32, smallint -> Int16, float -> Double (real -> Single), money / numeric(p,s) -> Decimal,
+'   datetime -> DateTime, bit -> Boolean, nvarchar(n) / ntext -> String, image -> Byte().
 '   An identity key: [Noid] integer PRIMARY KEY AUTOINCREMENT (a rowid alias; "integer" reads back as Int64, which the
 '   typed Int32 column takes). Write "int", not "integer", for every other Int32 column.
+'   SQL Server CE compares text without regard to case; "nvarchar(n) COLLATE NOCASE" does the same for ASCII letters.
 
 Imports System.Data.Common
 Imports Mono.Data.Sqlite
@@ -21,6 +22,8 @@ Namespace System.Data.SqlServerCe
 
         Private _connectionString As String = ""
         Private _sqlite As SqliteConnection
+        ' The commands behind the readers handed out; closed with the connection, so that it lets go of the file.
+        Friend ReadOnly ReaderCommands As New List(Of SqliteCommand)()
 
         Public Sub New()
         End Sub
@@ -82,6 +85,10 @@ Namespace System.Data.SqlServerCe
 
         Public Overrides Sub Close()
             If _sqlite IsNot Nothing Then
+                For Each command As SqliteCommand In ReaderCommands
+                    command.Dispose()
+                Next
+                ReaderCommands.Clear()
                 _sqlite.Dispose()
                 _sqlite = Nothing
             End If
@@ -245,7 +252,9 @@ Namespace System.Data.SqlServerCe
         End Function
 
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
-            Return SqliteCommand().ExecuteReader(behavior)
+            Dim command As SqliteCommand = SqliteCommand()
+            _connection.ReaderCommands.Add(command)
+            Return command.ExecuteReader(behavior)
         End Function
 
         Protected Overrides Function CreateDbParameter() As DbParameter
@@ -296,15 +305,10 @@ Namespace System.Data.SqlServerCe
                 Select Case _sqlDbType
                     Case SqlDbType.Int : Return DbType.Int32
                     Case SqlDbType.SmallInt : Return DbType.Int16
-                    Case SqlDbType.TinyInt : Return DbType.Byte
-                    Case SqlDbType.BigInt : Return DbType.Int64
                     Case SqlDbType.Float : Return DbType.Double
-                    Case SqlDbType.Real : Return DbType.Single
-                    Case SqlDbType.Money, SqlDbType.Decimal : Return DbType.Decimal
                     Case SqlDbType.DateTime : Return DbType.DateTime
                     Case SqlDbType.Bit : Return DbType.Boolean
-                    Case SqlDbType.Image, SqlDbType.VarBinary, SqlDbType.Binary : Return DbType.Binary
-                    Case SqlDbType.UniqueIdentifier : Return DbType.Guid
+                    Case SqlDbType.Image : Return DbType.Binary
                     Case Else : Return DbType.String
                 End Select
             End Get
@@ -471,6 +475,25 @@ Namespace System.Data.SqlServerCe
                 MyBase.DeleteCommand = value
             End Set
         End Property
+    End Class
+
+    ' SqlCeEngine: Compact with no destination rebuilds the file in place, here with SQLite's VACUUM.
+    Public Class SqlCeEngine
+        Private ReadOnly _connectionString As String
+
+        Public Sub New(connectionString As String)
+            _connectionString = connectionString
+        End Sub
+
+        Public Sub Compact(destinationConnectionString As String)
+            If Not String.IsNullOrEmpty(destinationConnectionString) Then Throw New NotSupportedException("Compacting into another file is not part of the stand-in.")
+            Using connection As New SqlCeConnection(_connectionString)
+                connection.Open()
+                Using command As New SqliteCommand("VACUUM", connection.Sqlite)
+                    command.ExecuteNonQuery()
+                End Using
+            End Using
+        End Sub
     End Class
 
 End Namespace
