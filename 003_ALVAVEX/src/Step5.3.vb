@@ -293,7 +293,7 @@ Partial Public Class Step5
                     refCari!TaksitBakiye = dr("TaksitTutari")
                     refCari!PckCari = CStr("H")
 
-                    TBLCARIKARTLARBindingSource.EndEdit()
+                    refCari.EndEdit()
 
                     CariIslemlerOku()
 
@@ -342,7 +342,7 @@ Partial Public Class Step5
             refCariislem!Bakiye = 0
 
 
-            TBLCARIISLEMLERBindingSource.EndEdit()
+            refCariislem.EndEdit()
             Dim faturano As String = okuyucu("TESSIRNO")
             If faturano <> "" Then
                 anaislemno = okuyucu("ISLEMNO")
@@ -416,7 +416,7 @@ Partial Public Class Step5
             refCariislem!PocketIslemNo = 0
             refCariislem!Bakiye = 0
 
-            TBLCARIISLEMLERBindingSource.EndEdit()
+            refCariislem.EndEdit()
         End While
 
         okuyucu.Close()
@@ -460,7 +460,7 @@ Partial Public Class Step5
                     refCariclub!Enlem = dr("Enlem")
                     refCariclub!Boylam = dr("Boylam")
 
-                    TBLCARICLUBKARTBindingSource.EndEdit()
+                    refCariclub.EndEdit()
                 Next
             End If
         End If

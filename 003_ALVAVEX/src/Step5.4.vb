@@ -178,7 +178,7 @@ Partial Public Class Step5
 
                 ' EndEdit must commit the row before StokFiyatlariOku runs, and that call must
                 ' come before the next AddNew, because it writes to whichever card is Current.
-                TBLSTOKKARTLARIBindingSource.EndEdit()
+                drv.EndEdit()
                 StokFiyatlariOku()
             Next
         End If
@@ -361,7 +361,7 @@ Partial Public Class Step5
                 drv.Item("IslemNo") = 0
                 drv.Item("PocketIslemNo") = 1
 
-                TBLSTOKHARBindingSource.EndEdit()
+                drv.EndEdit()
 
                 ' Precondition: StokKartlarOku has already loaded a card with this code, or
                 ' Current is Nothing. The filter is removed once the edit is committed, so later
@@ -435,7 +435,7 @@ Partial Public Class Step5
             drv.Item("IslemNo") = 0
             drv.Item("PocketIslemNo") = 1
 
-            TBLSTOKHARBindingSource.EndEdit()
+            drv.EndEdit()
 
             TBLSTOKKARTLARIBindingSource.Filter = "StokKodu='" & sqlokuyucu("StokKodu") & "'"
             Dim drw_stok As DataRowView = CType(TBLSTOKKARTLARIBindingSource.Current, DataRowView)
@@ -468,7 +468,7 @@ Partial Public Class Step5
             drv.Item("FiyatGrupAdi") = sqlokuyucu("FiyatGrupAdi")
             drv.Item("AlisFiyat") = sqlokuyucu("AlisFiyati")
             drv.Item("SatisFiyat") = sqlokuyucu("SatisFiyati")
-            TBLFIYATGRUPBindingSource.EndEdit()
+            drv.EndEdit()
         Loop
         sqlokuyucu.Close()
         sqlbaglantisii.Close()

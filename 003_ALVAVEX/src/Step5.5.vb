@@ -30,7 +30,7 @@ Partial Public Class Step5
                 drv("GrupKodu") = oku("GrupKodu")
                 drv("GrupAdi") = oku("GrupAdi")
                 drv("Turu") = oku("Turu")
-                TBLGRUPBindingSource.EndEdit()
+                drv.EndEdit()
 
             End If
         End While
@@ -44,14 +44,14 @@ Partial Public Class Step5
         drv2("GrupKodu") = ""
         drv2("GrupAdi") = ""
         drv2("Turu") = "T"
-        TBLGRUPBindingSource.EndEdit()
+        drv2.EndEdit()
 
         Dim drv3 As DataRowView
         drv3 = TBLGRUPBindingSource.AddNew()
         drv3("GrupKodu") = ""
         drv3("GrupAdi") = ""
         drv3("Turu") = "F"
-        TBLGRUPBindingSource.EndEdit()
+        drv3.EndEdit()
 
 
         Dim drv4 As DataRowView
@@ -59,21 +59,21 @@ Partial Public Class Step5
         drv4("GrupKodu") = ""
         drv4("GrupAdi") = ""
         drv4("Turu") = "G"
-        TBLGRUPBindingSource.EndEdit()
+        drv4.EndEdit()
 
         Dim drv6 As DataRowView
         drv6 = TBLGRUPBindingSource.AddNew()
         drv6("GrupKodu") = ""
         drv6("GrupAdi") = ""
         drv6("Turu") = "O"
-        TBLGRUPBindingSource.EndEdit()
+        drv6.EndEdit()
 
         Dim drv5 As DataRowView
         drv5 = TBLGRUPBindingSource.AddNew()
         drv5("GrupKodu") = ""
         drv5("GrupAdi") = ""
         drv5("Turu") = "U"
-        TBLGRUPBindingSource.EndEdit()
+        drv5.EndEdit()
 
     End Sub
 
@@ -232,7 +232,7 @@ Partial Public Class Step5
             drv("TaksitBakiye") = carioku.Item("TaksitTutari")
             drv("PckCari") = "H"
 
-            TBLCARIKARTLARBindingSource.EndEdit()
+            drv.EndEdit()
             ' Builds a quoted, comma-separated code list: C1 then C2 gives 'C1','C2'. A customer
             ' at two stops is appended twice.
             If RutCariKodlari = "" Then
@@ -520,7 +520,7 @@ Partial Public Class Step5
             drv("DepartmanKodu") = DepartmanKodu
             drv("DepartmanAdi") = DepartmanAdi
             drv("DepartmanDuzeyi") = DepartmanDuzeyi
-            TBLSABITLERBindingSource.EndEdit()
+            drv.EndEdit()
 
             TBLYETKILERTableAdapter.Sil()
             TBLYETKILERTableAdapter.Fill(PocketDataSet.TBLYETKILER)
@@ -542,7 +542,7 @@ Partial Public Class Step5
             drv5("KdvDegistir") = KullaniciAdi.ToString()
             drv5("TahsilatSil") = disyoldatasyonu.ToString()
 
-            TBLYETKILERBindingSource.EndEdit()
+            drv5.EndEdit()
 
         End If
 
@@ -722,7 +722,7 @@ Partial Public Class Step5
                 drv("Cikan") = 0
                 drv("Bakiye") = 0
 
-                TBLKASABindingSource.EndEdit()
+                drv.EndEdit()
 
             End If
         End While

@@ -49,7 +49,7 @@ Partial Public Class Step5
             newrow("Parcali") = reader("Parcali")
             newrow("ParcaliBakiye") = reader("ParcaliBakiye")
             ' This commits the row started by AddNew so it is kept in the bound table.
-            TBLCEKSENETBindingSource.EndEdit()
+            newrow.EndEdit()
         End While
         reader.Close()
         baglanti.Close()
@@ -76,7 +76,7 @@ Partial Public Class Step5
             newrow("Bakiye") = 0
             newrow("Turu") = reader("KOD")
 
-            TBLGELIRGIDERTANIMBindingSource.EndEdit()
+            newrow.EndEdit()
         End While
         reader.Close()
         baglanti.Close()

@@ -222,7 +222,7 @@ Partial Public Class Step5
 
                 ' Commits the pending header row to the underlying table before the next AddNew.
                 ' Until then, a CancelEdit on this binding source would discard it.
-                TBLYAZICIUSTTASARIMBindingSource.EndEdit()
+                yeniUstDr.EndEdit()
 
                 ' Detail section: 11 columns, S1 to S11, with the same number on both sides and no
                 ' block remapping.
@@ -283,7 +283,7 @@ Partial Public Class Step5
                 ' The source line count per page is stored in KalemSayisi.
                 yeniDetayDr("KalemSayisi") = dr("SayfaSatirSayisi")
 
-                TBLYAZICIDETAYTASARIMBindingSource.EndEdit()
+                yeniDetayDr.EndEdit()
 
                 ' Footer section. The local table has 25 blocks: A1 to A10 keep their number, and
                 ' AltBlok1 to AltBlok15 go to A11 to A25.
@@ -428,7 +428,7 @@ Partial Public Class Step5
                 yeniAltDr("AltBlokSayisi") = dr("SayfaAltBlok")
                 ' Commits the footer row, so all three sections of this design are in their tables
                 ' before the next source row starts.
-                TBLYAZICIALTTASARIMBindingSource.EndEdit()
+                yeniAltDr.EndEdit()
 
             Next
         End If

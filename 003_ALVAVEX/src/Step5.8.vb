@@ -47,7 +47,7 @@ Partial Public Class Step5
             drw("IslemNo") = dr("IslemNo")
             drw("PocketIslemNo") = 0
 
-            TBLSTOKHARBindingSource.EndEdit()
+            drw.EndEdit()
         End While
         dr.Close()
         cn.Close()
@@ -162,7 +162,7 @@ Partial Public Class Step5
                 drw("StokAdi") = dr("StokAdi")
                 drw("SatisKdvHaric") = dr("NBirimFiyatSatisKdvHaric")
                 drw("AlisKdvHaric") = dr("NBirimFiyatAlisKdvHaric")
-                TBLSONSATISFIYATBindingSource.EndEdit()
+                drw.EndEdit()
 
             End While
             dr.Close()
@@ -206,7 +206,7 @@ Partial Public Class Step5
                 drw("Iskonto2") = dr("Iskonto2")
                 drw("Iskonto3") = dr("Iskonto3")
                 drw("Iskonto4") = dr("Iskonto4")
-                TBLKAMPANYABindingSource.EndEdit()
+                drw.EndEdit()
             End If
         End While
         dr.Close()
@@ -222,7 +222,7 @@ Partial Public Class Step5
             drw("KullaniciAdi") = Step4.cmbkullanici.Text
             drw("Sifre") = KullaniciSifreGetir(Step4.txtkulno.Text)
 
-            TBLKULLANICILARBindingSource.EndEdit()
+            drw.EndEdit()
             TBLKULLANICILARTableAdapter.Update(Me.PocketDataSet.TBLKULLANICILAR)
 
         Catch ex As Exception
@@ -280,7 +280,7 @@ Partial Public Class Step5
                 drw("YaziciPortu") = dr("YaziciPortu")
                 drw("GostergePortu") = dr("GostergePortu")
                 drw("Deposu") = dr("Deposu")
-                TBLISTASYONLARBindingSource.EndEdit()
+                drw.EndEdit()
 
             End While
             dr.Close()

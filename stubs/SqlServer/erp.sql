@@ -1,7 +1,8 @@
 -- The ERP's database Ent_<company> in its plainest form, for the SQL Server stand-in (stubs/SqlServer): the tables,
 -- columns and views that the four programs read and write, with the SQL Server types that their code expects.
 -- The stand-in makes each database's SQLite file from this script on first use; it holds no rows.
--- Text columns are COLLATE NOCASE (SQL Server's case-insensitive collation). Types map to the client as
+-- Text columns are COLLATE NOCASE: in the stand-in's process that is SQL Server's Turkish case-insensitive collation
+-- (TurkishNoCase.vb), elsewhere SQLite's own. Types map to the client as
 -- int -> Int32, smallint -> Int16, float -> Double, datetime -> DateTime, bit -> Boolean, money/decimal -> Decimal,
 -- nvarchar -> String. An identity key is "INTEGER PRIMARY KEY AUTOINCREMENT".
 
