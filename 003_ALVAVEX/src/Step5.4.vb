@@ -97,7 +97,7 @@ Partial Public Class Step5
 
                 row = dt.Rows(i)
 
-                ' AddNew makes the new row Current, which StokFiyatlariOku relies on later in this
+                ' The new row is the last card, which StokFiyatlariOku relies on later in this
                 ' pass.
                 Dim drv As DataRowView = CType(TBLSTOKKARTLARIBindingSource.AddNew, DataRowView)
 
@@ -177,7 +177,7 @@ Partial Public Class Step5
                 drv.Item("StokAdedi") = 0
 
                 ' EndEdit must commit the row before StokFiyatlariOku runs, and that call must
-                ' come before the next AddNew, because it writes to whichever card is Current.
+                ' come before the next AddNew, because it writes to the last card.
                 drv.EndEdit()
                 StokFiyatlariOku()
             Next
@@ -185,14 +185,14 @@ Partial Public Class Step5
     End Sub
 
     ''' <summary>
-    ''' Overwrites all 20 prices and VAT flags of the current card with its StokFiyat row, matched
+    ''' Overwrites all 20 prices and VAT flags of the last card with its StokFiyat row, matched
     ''' on the card code.
     ''' </summary>
     Private Sub StokFiyatlariOku()
         lbladim.Text = "Stok Fiyatları Aktarılıyor..."
-        ' This is the card just added by StokKartlarOku, because no filter or sort is set while
-        ' that loop runs.
-        Dim drv As DataRowView = CType(TBLSTOKKARTLARIBindingSource.Current, DataRowView)
+        ' The last card is the one just added by StokKartlarOku, because no filter or sort is set
+        ' while that loop runs.
+        Dim drv As DataRowView = CType(TBLSTOKKARTLARIBindingSource(TBLSTOKKARTLARIBindingSource.Count - 1), DataRowView)
         Dim stok As String = drv.Item("StokKodu")
 
         Dim sqlbaglantisi As New SqlConnection
