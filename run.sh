@@ -38,12 +38,11 @@ case "$prog" in
     exe="$root/001_QUAMEZA/src/bin/Debug/QUAMEZA.exe"
     ini 'C:\SBSNET\Aktarim.ini'
     [ -f 'C:\SBSNET\PocketData.sdf' ] || sql 'C:\SBSNET\PocketData.sdf' "$root/005_ALVAVEX/src/PocketData.sql" "$root/examples/handheld.sql"
-    mkdir -p C:/SBSNET/EVAS/Yedek
     stub Yedekle.bat 'C:\SBSNET\EVAS\Yedekle.bat'; stub Gonder.bat 'C:\SBSNET\EVAS\Gonder.bat' ;;
   prirero)
     exe="$root/002_PRIRERO/src/bin/Debug/PRIRERO.exe"
     ini 'C:\EntegreSQL\Aktarim.ini'
-    [ -f 'C:\EntegreSQL\Data\EntDepo.sdf' ] || sql 'C:\EntegreSQL\Data\EntDepo.sdf' "$root/002_PRIRERO/src/EntDepo.sql"
+    [ -f 'C:\EntegreSQL\Data\EntDepo.sdf' ] || sql 'C:\EntegreSQL\Data\EntDepo.sdf' "$root/002_PRIRERO/src/EntDepo.sql" "$root/examples/entdepo.sql"
     for f in "$root"/examples/BELMEVO/*.txt; do cp "$f" "C:\\EntegreSQL\\BELMEVO\\$(basename "$f")"; done ;;
   torrelor)
     exe="$root/004_TORRELOR/src/bin/Debug/TORRELOR.exe"
@@ -55,8 +54,11 @@ case "$prog" in
     exe="$root/003_ALVAVEX/src/bin/Debug/ALVAVEX.exe"
     ini 'C:\EntegreSQL\Aktarim.ini'
     [ -f 'C:\EntegreSQL\Evas\PocketData.sdf' ] || sql 'C:\EntegreSQL\Evas\PocketData.sdf' "$root/005_ALVAVEX/src/PocketData.sql"
-    mkdir -p C:/EntegreSQL/Evas/Yedek
+    # the terminal's last file, which Yedekle.bat backs up before the new one is made
+    [ -f 'C:\EntegreSQL\Data\PocketData.sdf' ] || cp 'C:\EntegreSQL\Evas\PocketData.sdf' 'C:\EntegreSQL\Data\PocketData.sdf'
     stub Yedekle.bat 'C:\EntegreSQL\Evas\Yedekle.bat'; stub Gonder.bat 'C:\EntegreSQL\Evas\Gonder.bat' ;;
   *) echo "unknown program: $prog" >&2; exit 2 ;;
 esac
+# a Turkish culture, as on the programs' own machines (dates and numbers in names and files)
+export LANG=tr_TR.UTF-8
 if [ -n "${DISPLAY:-}" ]; then exec mono "$exe"; else exec xvfb-run -a mono "$exe"; fi

@@ -27,8 +27,9 @@ Partial Public Class Form1
         TBLSTOKHARDETBAGBindingSource.Filter = "HareketTuru='D'"
         Dim RecordCount As Integer = 0
         ' The count is taken before this method sets a PocketIslemNo filter on
-        ' TBLSTOKHARBindingSource. If there are any stock movement rows, the 'D' rows are shown,
-        ' otherwise the 'F' rows.
+        ' TBLSTOKHARBindingSource, but the PositionChanged handler has already filtered it to the lines
+        ' of the current TBLSTOKHARDETBAG row. If that row has lines, the 'D' rows are shown, otherwise
+        ' the 'F' rows.
         RecordCount = TBLSTOKHARBindingSource.Count
         If RecordCount > 0 Then
             TBLSTOKHARDETBAGBindingSource.Filter = "HareketTuru='D'"
