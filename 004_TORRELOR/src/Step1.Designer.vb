@@ -44,13 +44,13 @@ Partial Class Step1
         Me.TBLDEPOHARDETBAGBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TBLDEPOHARDETBAGTableAdapter = New TORRELOR.EntDepoDataSetTableAdapters.TBLDEPOHARDETBAGTableAdapter
         Me.TBLSTOKKARTLARIBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TBLSTOKKARTLARITableAdapter = New TORRELOR.EntDepoDataSetTableAdapters.TBLSTOKKARTLARITableAdapter
+        Me.TBLSTOKKARTLARITableAdapter = New PRIRERO.EntDepoDataSetTableAdapters.TBLSTOKKARTLARITableAdapter
         Me.TBLCARIKARTLARBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TBLCARIKARTLARTableAdapter = New PRIRERO.EntDepoDataSetTableAdapters.TBLCARIKARTLARTableAdapter
         Me.TBLDEPOLARBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TBLDEPOLARTableAdapter = New PRIRERO.EntDepoDataSetTableAdapters.TBLDEPOLARTableAdapter
         Me.TBLHAREKETLERBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TBLHAREKETLERTableAdapter = New TORRELOR.EntDepoDataSetTableAdapters.TBLHAREKETLERTableAdapter
+        Me.TBLHAREKETLERTableAdapter = New PRIRERO.EntDepoDataSetTableAdapters.TBLHAREKETLERTableAdapter
         Me.TBLFISLERBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TBLFISLERTableAdapter = New PRIRERO.EntDepoDataSetTableAdapters.TBLFISLERTableAdapter
         Me.Panel1.SuspendLayout()
@@ -351,13 +351,13 @@ Partial Class Step1
     Friend WithEvents TBLDEPOHARDETBAGBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TBLDEPOHARDETBAGTableAdapter As TORRELOR.EntDepoDataSetTableAdapters.TBLDEPOHARDETBAGTableAdapter
     Friend WithEvents TBLSTOKKARTLARIBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TBLSTOKKARTLARITableAdapter As TORRELOR.EntDepoDataSetTableAdapters.TBLSTOKKARTLARITableAdapter
+    Friend WithEvents TBLSTOKKARTLARITableAdapter As PRIRERO.EntDepoDataSetTableAdapters.TBLSTOKKARTLARITableAdapter
     Friend WithEvents TBLCARIKARTLARBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TBLCARIKARTLARTableAdapter As PRIRERO.EntDepoDataSetTableAdapters.TBLCARIKARTLARTableAdapter
     Friend WithEvents TBLDEPOLARBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TBLDEPOLARTableAdapter As PRIRERO.EntDepoDataSetTableAdapters.TBLDEPOLARTableAdapter
     Friend WithEvents TBLHAREKETLERBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TBLHAREKETLERTableAdapter As TORRELOR.EntDepoDataSetTableAdapters.TBLHAREKETLERTableAdapter
+    Friend WithEvents TBLHAREKETLERTableAdapter As PRIRERO.EntDepoDataSetTableAdapters.TBLHAREKETLERTableAdapter
     Friend WithEvents TBLFISLERBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TBLFISLERTableAdapter As PRIRERO.EntDepoDataSetTableAdapters.TBLFISLERTableAdapter
 End Class
