@@ -24,10 +24,11 @@ INSERT INTO STOKHAR (IslemTuru, GC, Depo, FaturaTarihi, Miktar, BirimMiktar, Sto
 -- Loading orders waiting for the depot terminal (TORRELOR).
 INSERT INTO ElTerminaliYukleme (IslemNo, IslemTarihi, StokKodu, StokAdi, AnaBirim, AnaBirimMiktar, YuklenenMiktar, KalanMiktar, Depo, Durumu) VALUES
   (55, '2024-01-02 00:00:00', 'K1', 'Kart Bir', 'AD', 1, 0, 12, 'MERKEZ', '1'), (56, '2024-01-03 00:00:00', 'K2', 'Kart Iki', 'KG', 1, 0, 7, 'SUBE', '1');
--- The terminal user 1 (ALVAVEX Step4), its defaults and its 23 terminal settings, read in Ayar order (the 5th a number).
+-- The terminal user 1 (ALVAVEX Step4), its defaults (the top department: no limit) and its 23 terminal settings, read in Ayar order (the 5th a number).
 INSERT INTO Kullanicilar (No, GirisAdi, AdsSifre, FatSerNo, FATURANO, IrsSerNo, IrsaliyeNo, BORDRONO, PORTFOYNO) VALUES (1, 'DEMO', '', 'KF', 1, 'KI', 1, 1, 1);
 INSERT INTO KullaniciAyarlari (KullaniciNo, Ayar, Deger) VALUES (1, 'Varsayılan Depo', 'MERKEZ'), (1, 'Varsayılan Satıcı Kodu', 'S1'), (1, 'Varsayilan Satıcı Adı', 'Satici Bir'),
-  (1, 'Varsayılan Kasa Kodu', 'K01'), (1, 'Varsayılan Kasa Adi', 'Kasa'), (1, 'Varsayılan Visa Kasa Kodu', 'P01'), (1, 'Varsayılan Visa Kasa Adi', 'Pos');
+  (1, 'Varsayılan Kasa Kodu', 'K01'), (1, 'Varsayılan Kasa Adi', 'Kasa'), (1, 'Varsayılan Visa Kasa Kodu', 'P01'), (1, 'Varsayılan Visa Kasa Adi', 'Pos'),
+  (1, 'VarsayilanDepartmanAdi', 'MERKEZ'), (1, 'VarsayilanDepartmanDuzeyi', '01000000'), (1, 'VarsayilanDepartmanKodu', 'D01');
 INSERT INTO KullaniciAyarlari (KullaniciNo, Ayar, Deger) VALUES (1, 'ElTerm00', '1'), (1, 'ElTerm01', '1'), (1, 'ElTerm02', '1'), (1, 'ElTerm03', '1'), (1, 'ElTerm04', '2'),
   (1, 'ElTerm05', '1'), (1, 'ElTerm06', '1'), (1, 'ElTerm07', '1'), (1, 'ElTerm08', '1'), (1, 'ElTerm09', '1'), (1, 'ElTerm10', '1'), (1, 'ElTerm11', '1'), (1, 'ElTerm12', '1'),
   (1, 'ElTerm13', '1'), (1, 'ElTerm14', '1'), (1, 'ElTerm15', '1'), (1, 'ElTerm16', '1'), (1, 'ElTerm17', '1'), (1, 'ElTerm18', '1'), (1, 'ElTerm19', '1'), (1, 'ElTerm20', '1'),

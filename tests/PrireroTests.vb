@@ -52,10 +52,10 @@ Public Class PrireroTests
         Assert.Equal(3, SdfQuery(Sdf, "SELECT * FROM TBLFISLER").Rows.Count)
         Assert.Equal(4, SdfQuery(Sdf, "SELECT * FROM TBLHAREKETLER").Rows.Count)
 
-        ' Counted pairs with their quantities; every card and depot pair that no line names gets a zero row. All under
-        ' the first ISLEMNO, with the ini's user.
+        ' Counted pairs with their quantities; every card and depot pair that no count line names gets a zero row, the
+        ' received-only S3 / DEPO A too. All under the first ISLEMNO, with the ini's user.
         Dim counts As DataTable = ErpQuery(company, "SELECT StokKodu, Depo, Miktar, IslemNo, KulNo, KulAdi FROM ElTerminaliDepoSayim ORDER BY StokKodu, Depo")
-        Assert.Equal({"S1|DEPO A|5", "S1|DEPO B|0", "S2|DEPO A|0", "S2|DEPO B|3", "S3|DEPO B|0"},
+        Assert.Equal({"S1|DEPO A|5", "S1|DEPO B|0", "S2|DEPO A|0", "S2|DEPO B|3", "S3|DEPO A|0", "S3|DEPO B|0"},
                      counts.Rows.Cast(Of DataRow)().Select(Function(r) r("StokKodu") & "|" & r("Depo") & "|" & CDbl(r("Miktar"))).ToArray())
         For Each row As DataRow In counts.Rows
             Assert.Equal(100, CInt(row("IslemNo")))

@@ -214,13 +214,14 @@ Public Class QuamezaTransferTests
     End Sub
 
     ' BordroAktar: each bordro under the next BORDRONO, each cheque or note under the next PORTFOYNO, and the total
-    ' credited to the customer.
+    ' credited to the customer; the handheld's bordros are emptied, so a second transfer sends none again.
     <Fact>
-    Public Sub BordrosGoToCekAndTheCustomerAccount()
+    Public Sub BordrosGoToCekAndTheCustomerAccountAndLeaveTheHandheld()
         Assert.Equal({"20|3001|7100|Çek|C1|300|CG|508", "21|3002|7101|Senet|C2|200|SG|509"},
                      run.Erp("SELECT BORDRONO, CEKNO, PORTFOYNO, EVRAKTUR, MUSKODU, TUTAR, DURUM, ISLEMNO FROM CEK WHERE ISLEMNO BETWEEN 508 AND 509 ORDER BY BORDRONO"))
         Assert.Equal({"508|10|Çek|A|0|300", "509|11|Senet|A|0|200"},
                      run.Erp("SELECT ISLEMNO, MUSNO, BAACIKLA, BA, BORC, ALACAK FROM ACARI WHERE ISLEMNO IN (508, 509) ORDER BY ISLEMNO"))
+        Assert.Empty(run.Handheld("SELECT * FROM TBLBORDRO"))
     End Sub
 
     <Fact>
@@ -243,9 +244,10 @@ Public Class QuamezaTransferTests
     End Sub
 
     <Fact>
-    Public Sub CustomerBarcodesGoToCariBarkodlari()
+    Public Sub CustomerBarcodesGoToCariBarkodlariAndLeaveTheHandheld()
         Assert.Equal({"C1|869000001|Raf", "C2|869000002|Kasa onu"},
                      run.Erp("SELECT CariKodu, Barkodu, Aciklama FROM CariBarkodlari ORDER BY CariKodu"))
+        Assert.Empty(run.Handheld("SELECT * FROM TBLCARIBARKODLARI"))
     End Sub
 
     <Fact>

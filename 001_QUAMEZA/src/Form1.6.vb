@@ -480,7 +480,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Writes each bordro under a new BORDRONO and ISLEMNO: its cheques and notes go to CEK,
-    ''' each under a new PORTFOYNO, and its total to the customer's credit in ACARI.
+    ''' each under a new PORTFOYNO, and its total to the customer's credit in ACARI. Then empties
+    ''' the handheld's TBLBORDRO.
     ''' </summary>
     Private Sub BordroAktar()
         Dim KayitAdedi As Integer = TBLBORDROBindingSource.Count
@@ -539,6 +540,7 @@ Partial Public Class Form1
                 TBLBORDROBindingSource.MoveNext()
             Next
         End If
+        TBLBORDROTableAdapter.Sil()
     End Sub
 
     ''' <summary>
@@ -659,7 +661,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Writes the customer barcodes read on the handheld, with their check dates, to
-    ''' CariBarkodlari.
+    ''' CariBarkodlari, then empties the handheld's TBLCARIBARKODLARI.
     ''' </summary>
     Private Sub CariBarkodAktar()
         Dim KayitAdedi As Integer = TBLCARIBARKODLARIBindingSource.Count
@@ -687,6 +689,7 @@ Partial Public Class Form1
                 TBLCARIBARKODLARIBindingSource.MoveNext()
             Next
         End If
+        TBLCARIBARKODLARITableAdapter.Sil()
     End Sub
 
     ''' <summary>

@@ -311,10 +311,7 @@ Public Class Form1
                 ' connection for the insert.
                 For DepoIlk = 1 To DepoSayisi
                     DepoKayit = CType(Me.TBLDEPOLARBindingSource.Current, DataRowView)
-                    ' This filter replaces the Turu='Sayim' filter, so any local movement row for
-                    ' the pair, a goods-receipt row included, counts as present and suppresses the
-                    ' zero row.
-                    Me.TBLHAREKETLERBindingSource.Filter = "StokKodu= '" & OankiKayit("StokKodu").ToString & "' And Depo = '" & DepoKayit("GrupAdi").ToString & "'"
+                    Me.TBLHAREKETLERBindingSource.Filter = "Turu='Sayim' And StokKodu= '" & OankiKayit("StokKodu").ToString & "' And Depo = '" & DepoKayit("GrupAdi").ToString & "'"
                     If Me.TBLHAREKETLERBindingSource.Count = 0 Then
                         ' A pair that no terminal counted is written with quantity 0 and the
                         ' current time under the same ISLEMNO as the counted rows.

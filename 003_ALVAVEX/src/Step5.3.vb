@@ -200,8 +200,7 @@ Partial Public Class Step5
             sorgu = sorgu & " AND OZELKOD4=@OZELKOD4"
             parametreler("@OZELKOD4") = Step1.cmbok4.Text
         End If
-        ' No department setting (Nothing) means no department limit, like the top level "01000000".
-        If DepartmanDuzeyi <> "" AndAlso DepartmanDuzeyi <> "01000000" Then
+        If DepartmanDuzeyi <> "01000000" Then
             sorgu = sorgu & " AND Departman=@Departman"
             parametreler("@Departman") = DepartmanDuzeyi
         End If

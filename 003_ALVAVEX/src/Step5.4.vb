@@ -155,6 +155,9 @@ Partial Public Class Step5
                 drv.Item("F2Kdv") = row("F2Kdv").ToString
                 drv.Item("F3Kdv") = row("F3Kdv").ToString
                 drv.Item("F4Kdv") = row("F4Kdv").ToString
+                drv.Item("StokAgirlik") = row("StokAgirlik")
+                drv.Item("StokMaxAgirlik") = row("StokMaxAgirlik")
+                drv.Item("StokMinAgirlik") = row("StokMinAgirlik")
                 drv.Item("F5Kdv") = "H"
                 drv.Item("F6Kdv") = "H"
                 drv.Item("F7Kdv") = "H"
@@ -261,9 +264,7 @@ Partial Public Class Step5
         sorgu = "SELECT * FROM Vstk_DepoDurumlari"
         deger = 0
 
-        ' Only the group and producer filters apply here. The special-code filters used for the
-        ' cards are not applied.
-        If Step2.chkgrup.Checked = True Or Step2.chkuretici.Checked = True Then
+        If Step2.chkgrup.Checked = True Or Step2.chkuretici.Checked = True Or Step2.chkok1.Checked = True Or Step2.chkok2.Checked = True Then
             sorgu &= " WHERE"
             deger += 1
             If Step2.chkgrup.Checked = True Then
@@ -277,6 +278,24 @@ Partial Public Class Step5
                 Else
                     deger += 1
                     sorgu &= " AND UreticiFirmaKodu=@UreticiFirmaKodu"
+                End If
+            End If
+            If Step2.chkok1.Checked = True Then
+                If deger = 1 Then
+                    deger += 1
+                    sorgu &= " OzelKod1=@OzelKod1"
+                Else
+                    deger += 1
+                    sorgu &= " AND OzelKod1=@OzelKod1"
+                End If
+            End If
+            If Step2.chkok2.Checked = True Then
+                If deger = 1 Then
+                    deger += 1
+                    sorgu &= " OzelKod2=@OzelKod2"
+                Else
+                    deger += 1
+                    sorgu &= " AND OzelKod2=@OzelKod2"
                 End If
             End If
         End If
@@ -294,6 +313,8 @@ Partial Public Class Step5
         Dim sqlad As New SqlDataAdapter(sorgu, sqlbaglantisi)
         sqlad.SelectCommand.Parameters.AddWithValue("@GrupAdi", Step2.cmbgrup.Text)
         sqlad.SelectCommand.Parameters.AddWithValue("@UreticiFirmaKodu", Step2.cmburetici.Text)
+        sqlad.SelectCommand.Parameters.AddWithValue("@OzelKod1", Step2.cmbstok1.Text)
+        sqlad.SelectCommand.Parameters.AddWithValue("@OzelKod2", Step2.cmbstok2.Text)
         sqlad.SelectCommand.Parameters.AddWithValue("@Depo", Step3.cmbdepo.Text)
         Dim ds As New DataSet
 
@@ -382,8 +403,8 @@ Partial Public Class Step5
     End Sub
 
     ''' <summary>
-    ''' Adds a movement for each incoming depot transfer into the Step3 depot dated today, and sets
-    ''' the card quantity from it.
+    ''' Adds a movement for each incoming depot transfer into the Step3 depot dated today, and adds
+    ''' its quantity to the card.
     ''' </summary>
     Private Sub StokDurumlariDepoVirmandanOku()
         lbladim.Text = "Depo Durumları Aktarılıyor..."
@@ -439,10 +460,9 @@ Partial Public Class Step5
 
             TBLSTOKKARTLARIBindingSource.Filter = "StokKodu='" & sqlokuyucu("StokKodu") & "'"
             Dim drw_stok As DataRowView = CType(TBLSTOKKARTLARIBindingSource.Current, DataRowView)
-            ' The quantity is assigned, not added. If a card has several transfers, it keeps the
-            ' quantity of the last one read.
-            drw_stok.Item("StokAdedi") = miktar
-            drw_stok.Item("YuklemeMiktari") = miktar
+            ' Each transfer's quantity is added, so a card with several transfers gets their sum.
+            drw_stok.Item("StokAdedi") += miktar
+            drw_stok.Item("YuklemeMiktari") += miktar
             TBLSTOKKARTLARIBindingSource.EndEdit()
             TBLSTOKKARTLARIBindingSource.RemoveFilter()
         Loop

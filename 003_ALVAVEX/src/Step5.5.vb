@@ -361,9 +361,7 @@ Partial Public Class Step5
             sifrekod = tablo("Deger").ToString()
 
             tablo = VTablosu.Rows(3)
-            ' Deger is assigned here without ToString, so a null value throws on conversion
-            ' instead of becoming "E".
-            havadatasyonu = tablo("Deger")
+            havadatasyonu = tablo("Deger").ToString()
             If havadatasyonu = "0" Then
                 havadatasyonu = "H"
             Else
@@ -402,8 +400,7 @@ Partial Public Class Step5
             End If
 
             tablo = VTablosu.Rows(9)
-            ' As with row 3, Deger is assigned without ToString, so a null value throws here.
-            KullaniciAdi = tablo("Deger")
+            KullaniciAdi = tablo("Deger").ToString()
             If KullaniciAdi = "0" Then
                 KullaniciAdi = "H"
             Else

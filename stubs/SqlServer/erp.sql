@@ -1188,7 +1188,8 @@ CREATE TABLE RutIslem (
 -- Stock on hand per stock card and depot: the movements in (GC 'G') less the movements out, in the main unit.
 CREATE VIEW Vstk_DepoDurumlari AS
 SELECT k.Kodu AS StokKodu, k.StokAdi AS StokAdi, k.AnaBirim AS AnaBirim, k.GrupAdi AS GrupAdi,
-       k.UreticiFirmaKodu AS UreticiFirmaKodu, k.AktifPasif AS AktifPasif, h.Depo AS Depo,
+       k.UreticiFirmaKodu AS UreticiFirmaKodu, k.OzelKod1 AS OzelKod1, k.OzelKod2 AS OzelKod2,
+       k.AktifPasif AS AktifPasif, h.Depo AS Depo,
        CAST(SUM(CASE WHEN h.GC = 'C' THEN -1 ELSE 1 END * IFNULL(h.Miktar, 0) * IFNULL(NULLIF(h.BirimMiktar, 0), 1)) AS REAL) AS StokAdedi
 FROM STOKKARTI k JOIN STOKHAR h ON h.StokKodu = k.Kodu
 GROUP BY k.Kodu, h.Depo;
