@@ -18,41 +18,7 @@ Partial Public Class Step5
         "FROM STOKKARTI"
         ' Example: with the group and first special-code boxes ticked, the text ends " WHERE
         ' GrupAdi=@GrupAdi AND OzelKod1=@OzelKod1 AND AktifPasif='A'".
-        If Step2.chkgrup.Checked = True Or Step2.chkuretici.Checked = True Or Step2.chkok1.Checked = True Or Step2.chkok2.Checked = True Then
-            sorgu &= " WHERE"
-            deger += 1
-            If Step2.chkgrup.Checked = True Then
-                sorgu &= " GrupAdi=@GrupAdi"
-                deger += 1
-            End If
-            If Step2.chkuretici.Checked = True Then
-                If deger = 1 Then
-                    deger += 1
-                    sorgu &= " UreticiFirmaKodu=@UreticiFirmaKodu"
-                Else
-                    deger += 1
-                    sorgu &= " AND UreticiFirmaKodu=@UreticiFirmaKodu"
-                End If
-            End If
-            If Step2.chkok1.Checked = True Then
-                If deger = 1 Then
-                    deger += 1
-                    sorgu &= " OzelKod1=@OzelKod1"
-                Else
-                    deger += 1
-                    sorgu &= " AND OzelKod1=@OzelKod1"
-                End If
-            End If
-            If Step2.chkok2.Checked = True Then
-                If deger = 1 Then
-                    deger += 1
-                    sorgu &= " OzelKod2=@OzelKod2"
-                Else
-                    deger += 1
-                    sorgu &= " AND OzelKod2=@OzelKod2"
-                End If
-            End If
-        End If
+        StokFiltreleriEkle()
         ' The active-only condition is always added, so deger decides whether it opens the WHERE
         ' or joins the conditions already written.
         If deger = 0 Then
@@ -188,6 +154,49 @@ Partial Public Class Step5
     End Sub
 
     ''' <summary>
+    ''' Adds the ticked Step2 stock filters (group, producer, special codes 1 and 2) to sorgu
+    ''' after a WHERE and counts them in deger. The caller adds their values as @GrupAdi,
+    ''' @UreticiFirmaKodu, @OzelKod1 and @OzelKod2.
+    ''' </summary>
+    Private Sub StokFiltreleriEkle()
+        If Step2.chkgrup.Checked = True Or Step2.chkuretici.Checked = True Or Step2.chkok1.Checked = True Or Step2.chkok2.Checked = True Then
+            sorgu &= " WHERE"
+            deger += 1
+            If Step2.chkgrup.Checked = True Then
+                sorgu &= " GrupAdi=@GrupAdi"
+                deger += 1
+            End If
+            If Step2.chkuretici.Checked = True Then
+                If deger = 1 Then
+                    deger += 1
+                    sorgu &= " UreticiFirmaKodu=@UreticiFirmaKodu"
+                Else
+                    deger += 1
+                    sorgu &= " AND UreticiFirmaKodu=@UreticiFirmaKodu"
+                End If
+            End If
+            If Step2.chkok1.Checked = True Then
+                If deger = 1 Then
+                    deger += 1
+                    sorgu &= " OzelKod1=@OzelKod1"
+                Else
+                    deger += 1
+                    sorgu &= " AND OzelKod1=@OzelKod1"
+                End If
+            End If
+            If Step2.chkok2.Checked = True Then
+                If deger = 1 Then
+                    deger += 1
+                    sorgu &= " OzelKod2=@OzelKod2"
+                Else
+                    deger += 1
+                    sorgu &= " AND OzelKod2=@OzelKod2"
+                End If
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Overwrites all 20 prices and VAT flags of the last card with its StokFiyat row, matched
     ''' on the card code.
     ''' </summary>
@@ -264,41 +273,7 @@ Partial Public Class Step5
         sorgu = "SELECT * FROM Vstk_DepoDurumlari"
         deger = 0
 
-        If Step2.chkgrup.Checked = True Or Step2.chkuretici.Checked = True Or Step2.chkok1.Checked = True Or Step2.chkok2.Checked = True Then
-            sorgu &= " WHERE"
-            deger += 1
-            If Step2.chkgrup.Checked = True Then
-                sorgu &= " GrupAdi=@GrupAdi"
-                deger += 1
-            End If
-            If Step2.chkuretici.Checked = True Then
-                If deger = 1 Then
-                    deger += 1
-                    sorgu &= " UreticiFirmaKodu=@UreticiFirmaKodu"
-                Else
-                    deger += 1
-                    sorgu &= " AND UreticiFirmaKodu=@UreticiFirmaKodu"
-                End If
-            End If
-            If Step2.chkok1.Checked = True Then
-                If deger = 1 Then
-                    deger += 1
-                    sorgu &= " OzelKod1=@OzelKod1"
-                Else
-                    deger += 1
-                    sorgu &= " AND OzelKod1=@OzelKod1"
-                End If
-            End If
-            If Step2.chkok2.Checked = True Then
-                If deger = 1 Then
-                    deger += 1
-                    sorgu &= " OzelKod2=@OzelKod2"
-                Else
-                    deger += 1
-                    sorgu &= " AND OzelKod2=@OzelKod2"
-                End If
-            End If
-        End If
+        StokFiltreleriEkle()
         If deger = 0 Then
             sorgu &= " Where Depo=@Depo and AktifPasif='A'"
         Else
