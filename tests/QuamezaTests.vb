@@ -113,11 +113,11 @@ Public Class QuamezaTests
         ' The other programs' ini, pointing at a live company: QUAMEZA reads only C:\SBSNET\Aktarim.ini.
         WriteIni("C:\EntegreSQL\Aktarim.ini", company)
         Dim before As String = ErpRowCounts(company)
-        RunQuameza(
+        Assert.IsType(Of IO.FileNotFoundException)(Record.Exception(Sub() RunQuameza(
             Sub(form)
                 CType(form.Controls.Find("chksil", True)(0), CheckBox).Checked = False
                 CType(form.Controls.Find("Button2", True)(0), Button).PerformClick()
-            End Sub)
+            End Sub)))
         Assert.Contains("Aktarim.ini dosyası okunamıyor. Dosyanın C:\SBSNET\Aktarim.ini yolunda olduğundan emin olunuz.", Messages)
         Assert.Equal(before, ErpRowCounts(company))
     End Sub

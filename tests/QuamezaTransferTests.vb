@@ -287,7 +287,7 @@ Public Class QuamezaTransferTests
     <Fact>
     Public Sub TheTickedBackupRenamesTheCopyAndSendsIt()
         Dim now As DateTime = DateTime.Now
-        Assert.True(File.Exists(Path.Combine(run.Folder, "C:\SBSNET\EVAS\Yedek\SS07T" & now.Day & now.Month & now.Year & ".sdf")))
+        Assert.True(File.Exists(Path.Combine(run.Folder, "C:\SBSNET\EVAS\Yedek\SS07T" & now.Day.ToString("00") & now.Month.ToString("00") & now.Year & ".sdf")))
         Assert.False(File.Exists(Path.Combine(run.Folder, "C:\SBSNET\EVAS\Yedek\PocketData.sdf")))
         Assert.True(File.Exists(Path.Combine(run.Folder, "gonderildi.txt")))
     End Sub

@@ -110,7 +110,7 @@ Partial Public Class Form1
             pbaktif.Value = 0
             pbaktif.Maximum = 6
             pbaktif.Value = 1
-            Dim dosya As New System.IO.StreamReader("C:\SBSNET\Aktarim.ini")
+            Using dosya As New System.IO.StreamReader("C:\SBSNET\Aktarim.ini")
             pbaktif.Value = 2
             ' The first line of the file is read and ignored. The next four lines each carry a
             ' fixed-length prefix that Substring drops: 7, 7, 12 and 13 characters.
@@ -126,9 +126,11 @@ Partial Public Class Form1
             pbaktif.Value = 6
             KULADI = dosya.ReadLine().Substring(13)
             dosya.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox("Aktarim.ini dosyası okunamıyor. Dosyanın C:\SBSNET\Aktarim.ini yolunda olduğundan emin olunuz.")
+            Throw
         End Try
     End Sub
 
@@ -142,11 +144,13 @@ Partial Public Class Form1
 
     Private Sub IslemNoAl(ByVal Modul As String)
         Try
-            Dim PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
             PKSNCon.Open()
             Dim PKSNCmd As SqlCommand
             PKSNCmd = PKSNCon.CreateCommand
-            PKSNCmd.CommandText = "select ISLEMNO from ADIGSABITLER"
+            Dim IslemTx As SqlTransaction = PKSNCon.BeginTransaction()
+            PKSNCmd.Transaction = IslemTx
+            PKSNCmd.CommandText = "select ISLEMNO from ADIGSABITLER WITH (UPDLOCK, HOLDLOCK)"
             Dim reader As SqlDataReader
             reader = PKSNCmd.ExecuteReader()
             ' If ADIGSABITLER has several rows, the last row read wins. If it has none, ISLEMNO
@@ -155,7 +159,7 @@ Partial Public Class Form1
                 ISLEMNO = reader.GetValue(0)
                 TAHSILATISLEMNO = ISLEMNO
             End While
-            PKSNCon.Close()
+            reader.Close()
 
             Dim PKSNConn As New SqlConnection
             PKSNConn.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
@@ -165,28 +169,30 @@ Partial Public Class Form1
                 ' collection, so the stored counter moves by two. With a stored value of 500, the
                 ' invoice gets 500, the collection gets 501 and the table then holds 502.
                 TAHSILATISLEMNO = ISLEMNO + 1
-                Dim CmdFatura As New SqlCommand("UPDATE ADIGSABITLER SET ISLEMNO=ISLEMNO+2", PKSNConn)
-                PKSNConn.Open()
+                Dim CmdFatura As New SqlCommand("UPDATE ADIGSABITLER SET ISLEMNO=ISLEMNO+2", PKSNCon, IslemTx)
                 CmdFatura.ExecuteNonQuery()
-                PKSNConn.Close()
             Else
-                Dim CmdDiger As New SqlCommand("UPDATE ADIGSABITLER SET ISLEMNO=ISLEMNO+1", PKSNConn)
-                PKSNConn.Open()
+                Dim CmdDiger As New SqlCommand("UPDATE ADIGSABITLER SET ISLEMNO=ISLEMNO+1", PKSNCon, IslemTx)
                 CmdDiger.ExecuteNonQuery()
-                PKSNConn.Close()
             End If
+            IslemTx.Commit()
+            PKSNCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox("Yeni kayıt için gerekli İşlem Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
+            Throw
         End Try
     End Sub
     Private Sub BordroNoAl()
         Try
-            Dim PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
             PKSNCon.Open()
             Dim PKSNCmd As SqlCommand
             PKSNCmd = PKSNCon.CreateCommand
-            PKSNCmd.CommandText = "select BORDRONO from ADIGSABITLER"
+            Dim IslemTx As SqlTransaction = PKSNCon.BeginTransaction()
+            PKSNCmd.Transaction = IslemTx
+            PKSNCmd.CommandText = "select BORDRONO from ADIGSABITLER WITH (UPDLOCK, HOLDLOCK)"
             Dim reader As SqlDataReader
             reader = PKSNCmd.ExecuteReader()
             ' The value read is the one used. The stored counter is then moved past it, so the
@@ -194,25 +200,29 @@ Partial Public Class Form1
             While reader.Read()
                 BORDRONO = reader.GetValue(0)
             End While
-            PKSNCon.Close()
+            reader.Close()
             Dim PKSNConn As New SqlConnection
             PKSNConn.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
             Dim PKSNDa As New SqlDataAdapter("select BORDRONO from ADIGSABITLER", PKSNConn)
-            Dim CmdDiger As New SqlCommand("UPDATE ADIGSABITLER SET BORDRONO=BORDRONO+1", PKSNConn)
-            PKSNConn.Open()
+            Dim CmdDiger As New SqlCommand("UPDATE ADIGSABITLER SET BORDRONO=BORDRONO+1", PKSNCon, IslemTx)
             CmdDiger.ExecuteNonQuery()
-            PKSNConn.Close()
+            IslemTx.Commit()
+            PKSNCon.Close()
+            End Using
         Catch ex As Exception
             MsgBox("Yeni bordro için gerekli Bordro Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
+            Throw
         End Try
     End Sub
     Private Sub PortfoyNoAl()
         Try
-            Dim PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
             PKSNCon.Open()
             Dim PKSNCmd As SqlCommand
             PKSNCmd = PKSNCon.CreateCommand
-            PKSNCmd.CommandText = "select PORTFOYNO from ADIGSABITLER"
+            Dim IslemTx As SqlTransaction = PKSNCon.BeginTransaction()
+            PKSNCmd.Transaction = IslemTx
+            PKSNCmd.CommandText = "select PORTFOYNO from ADIGSABITLER WITH (UPDLOCK, HOLDLOCK)"
             Dim reader As SqlDataReader
             reader = PKSNCmd.ExecuteReader()
             ' Same pattern as BordroNoAl: PORTFOYNO holds the number read and the table keeps the
@@ -220,16 +230,18 @@ Partial Public Class Form1
             While reader.Read()
                 PORTFOYNO = reader.GetValue(0)
             End While
-            PKSNCon.Close()
+            reader.Close()
             Dim PKSNConn As New SqlConnection
             PKSNConn.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
             Dim PKSNDa As New SqlDataAdapter("select PORTFOYNO from ADIGSABITLER", PKSNConn)
-            Dim CmdDiger As New SqlCommand("UPDATE ADIGSABITLER SET PORTFOYNO=PORTFOYNO+1", PKSNConn)
-            PKSNConn.Open()
+            Dim CmdDiger As New SqlCommand("UPDATE ADIGSABITLER SET PORTFOYNO=PORTFOYNO+1", PKSNCon, IslemTx)
             CmdDiger.ExecuteNonQuery()
-            PKSNConn.Close()
+            IslemTx.Commit()
+            PKSNCon.Close()
+            End Using
         Catch ex As Exception
             MsgBox("Yeni bordro hareket kaydı için gerekli Portföy Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
+            Throw
         End Try
     End Sub
 
@@ -285,15 +297,15 @@ Partial Public Class Form1
             If chksil.Checked = True Then
                 Dim rowViewS As DataRowView
                 rowViewS = TBLSABITLERBindingSource.Current
-                ' Day, month and year are joined without zero padding. Day 5 and month 3 give "53"
+                ' Day and month are zero padded to two digits. Day 5 and month 3 give "0503"
                 ' followed by the year.
-                Dim sz As String = "C:\SBSNET\EVAS\Yedek\S" & rowViewS("VSaticiKodu") & "T" & DateTime.Now.Day.ToString() & DateTime.Now.Month.ToString() & DateTime.Now.Year.ToString()
+                Dim sz As String = "C:\SBSNET\EVAS\Yedek\S" & rowViewS("VSaticiKodu") & "T" & DateTime.Now.Day.ToString("00") & DateTime.Now.Month.ToString("00") & DateTime.Now.Year.ToString()
                 ' The backup runs only while no file with this name exists, so at most once a day
                 ' for each seller code.
                 If Not System.IO.File.Exists(sz & ".sdf") Then
                     Shell("C:\SBSNET\EVAS\Yedekle.bat", AppWinStyle.NormalNoFocus, True)
                     'İşlemlerin birbirini beklemesi için kullanılır [wait, NoRekodlamAsKrann İşlemşn devam etmek için kullanılcak olan sistem komudu]
-                    Rename("C:\SBSNET\EVAS\Yedek\PocketData.sdf", "C:\SBSNET\EVAS\Yedek\S" & rowViewS("VSaticiKodu") & "T" & DateTime.Now.Day.ToString() & DateTime.Now.Month.ToString() & DateTime.Now.Year.ToString() & ".sdf")
+                    Rename("C:\SBSNET\EVAS\Yedek\PocketData.sdf", "C:\SBSNET\EVAS\Yedek\S" & rowViewS("VSaticiKodu") & "T" & DateTime.Now.Day.ToString("00") & DateTime.Now.Month.ToString("00") & DateTime.Now.Year.ToString() & ".sdf")
                     Shell("C:\SBSNET\EVAS\Gonder.bat", AppWinStyle.NormalNoFocus, True)
                 End If
             End If
@@ -333,7 +345,8 @@ Partial Public Class Form1
             Me.TBLCARIKARTLARTableAdapter.Fill(Me.PocketDataSet.TBLCARIKARTLAR)
             Me.TBLSTOKHARTableAdapter.Fill(Me.PocketDataSet.TBLSTOKHAR)
         Catch ex As Exception
-
+            MsgBox("El terminali tabloları boşaltılamadı.")
+            Throw
         End Try
     End Sub
 
@@ -376,6 +389,7 @@ Partial Public Class Form1
             MUSNO = MUSNO + 1
         Catch ex As Exception
             MsgBox("Yeni Cari Kart için gerekli Son Müşteri Numarası alınamadı. SQL Server ile bağlantı kesilmediğinden emin olunuz.")
+            Throw
         End Try
     End Sub
 

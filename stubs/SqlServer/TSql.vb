@@ -2,7 +2,7 @@
 ' - the batch is split at ";" into statements; the SET FMTONLY / SET NO_BROWSETABLE wrappers of SqlClient are dropped
 '   (FMTONLY ON: the result sets go out without rows); other SET and USE statements do nothing
 ' - [name] -> "name"; N'..' -> '..'; [Ent_X].dbo.T, Ent_X..T, dbo.T and dbo.T.Column lose their database and dbo. parts
-' - TOP n / TOP (n) -> LIMIT n at the end of its SELECT; WITH (NOLOCK) is dropped
+' - TOP n / TOP (n) -> LIMIT n at the end of its SELECT; table hints WITH (NOLOCK) and WITH (UPDLOCK, ...) are dropped (SQLite locks the whole file)
 ' - ISNULL -> IFNULL, LEN -> LENGTH, SUBSTRING -> SUBSTR, GETDATE() -> the local time as text, @@IDENTITY and
 '   SCOPE_IDENTITY() -> last_insert_rowid(), @@ROWCOUNT -> changes()
 ' - CONVERT(type, x[, style]) -> CAST(x AS type); CAST to a date type leaves the value as it is, CAST to a text type is TEXT
@@ -362,7 +362,7 @@ Friend Module TSql
                             Continue While
                         End If
                         b.Append(t.Text)
-                    ElseIf upper = "WITH" AndAlso callNext AndAlso At(tokens, NextSig(tokens, nx)).Is_("NOLOCK") Then
+                    ElseIf upper = "WITH" AndAlso callNext AndAlso (At(tokens, NextSig(tokens, nx)).Is_("NOLOCK") OrElse At(tokens, NextSig(tokens, nx)).Is_("UPDLOCK")) Then
                         i = Closing(tokens, nx) + 1
                         If i <= 0 Then i = tokens.Count
                         Continue While
