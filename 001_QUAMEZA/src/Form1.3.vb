@@ -84,8 +84,13 @@ Partial Public Class Form1
             HataIslem = DrvStok.Item("PocketIslemNo")
 
             SqlBaglantiNesnesi.Open()
-            Siphar.ExecuteNonQuery()
-            SqlBaglantiNesnesi.Close()
+            Try
+                Siphar.ExecuteNonQuery()
+            Finally
+                SqlBaglantiNesnesi.Close()
+                Siphar.Dispose()
+                SqlBaglantiNesnesi.Dispose()
+            End Try
 
             ' Lines are written only after the header insert has succeeded, because an exception
             ' above skips this call. No transaction links the two methods, so a header stays in
@@ -217,8 +222,11 @@ Partial Public Class Form1
                 HataIslem = DrvStokKalemleri.Item("PocketIslemNo").ToString & "Stok Kodu = " & DrvStokKalemleri.Item("StokKodu")
 
                 SqlBaglantiNesnesi.Open()
-                Siphar.ExecuteNonQuery()
-                SqlBaglantiNesnesi.Close()
+                Try
+                    Siphar.ExecuteNonQuery()
+                Finally
+                    SqlBaglantiNesnesi.Close()
+                End Try
 
                 ' Parameters are added afresh on every pass. Clearing them keeps the command
                 ' holding one set of values per row instead of piling them up.
