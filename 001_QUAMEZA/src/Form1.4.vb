@@ -119,9 +119,12 @@ Partial Public Class Form1
             ' whatever value HataIslem held before.
             HataIslem = irsaliyedetay("PocketIslemNo")
 
-            baglanti.Open()
-            komut.ExecuteNonQuery()
-            baglanti.Close()
+            Try
+                baglanti.Open()
+                komut.ExecuteNonQuery()
+            Finally
+                baglanti.Close()
+            End Try
 
             ' Runs only after the header insert succeeds.
             YeniSiparisDetayYaz()
