@@ -34,7 +34,7 @@ Partial Public Class Form1
                 ' drvStok is the first stock card that matches. If no card matches, Current is
                 ' Nothing, the AnaBirim read below throws, and the whole run ends through the
                 ' catch.
-                TBLSTOKKARTLARIBindingSource.Filter = "StokKodu like '" & drvSTOKHAR.Item("StokKodu") & "'"
+                TBLSTOKKARTLARIBindingSource.Filter = "StokKodu = '" & drvSTOKHAR.Item("StokKodu").ToString().Replace("'", "''") & "'"
                 Dim drvStok As DataRowView = TBLSTOKKARTLARIBindingSource.Current
                 cmd2.Parameters.Add("@IslemNo", SqlDbType.Int).Value = ISLEMNO
                 cmd2.Parameters.Add("@IslemTuru", SqlDbType.NVarChar).Value = drvSTOKHAR.Item("IslemTipi")
@@ -137,18 +137,23 @@ Partial Public Class Form1
                 HataIslem = drvSTOKHAR.Item("PocketIslemNo").ToString & "Stok Kodu = " & drvSTOKHAR.Item("StokKodu")
                 ' The connection is opened and closed once per row.
                 con.Open()
-                cmd2.ExecuteNonQuery()
-                con.Close()
+                Try
+                    cmd2.ExecuteNonQuery()
+                Finally
+                    con.Close()
+                End Try
                 ' Without clearing, the next pass would add a second set of parameters with the
                 ' same names.
                 cmd2.Parameters.Clear()
-                ' This runs only after a successful insert. After a failure, the last stock filter
-                ' stays applied.
+                ' This runs after a successful insert. After a failure, the Finally block below
+                ' clears the last stock filter.
                 TBLSTOKKARTLARIBindingSource.RemoveFilter()
                 TBLSTOKHARBindingSource1.MoveNext()
             Next
         Catch ex As Exception
             MsgBox("Yeni Sipariş Modülü Detay Kalemi Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz. Oluşturulamayan Hareket PocketIslemNo = " & HataIslem, MsgBoxStyle.OkOnly)
+        Finally
+            TBLSTOKKARTLARIBindingSource.RemoveFilter()
         End Try
     End Sub
 
