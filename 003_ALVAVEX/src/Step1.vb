@@ -12,11 +12,12 @@ Public Class Step1
     ''' </summary>
     Private Sub iniOku()
         Dim satir As String
-        Dim oku As New StreamReader("C:\EntegreSQL\Aktarim.ini")
+        Using oku As New StreamReader("C:\EntegreSQL\Aktarim.ini")
         satir = oku.ReadLine
         txtsunucu.Text = oku.ReadLine.Substring(7)
         txtsirket.Text = oku.ReadLine.Substring(7)
         oku.Close()
+        End Using
     End Sub
     Private Sub Step1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' This form is only hidden when the wizard moves on, so closing it ends the whole
@@ -239,6 +240,7 @@ Public Class Step1
         sablonkullan = "EVET"
         Dim okunan As String
         Dim oku As New StreamReader(dosyaadi)
+        Try
         okunan = oku.ReadLine
         If okunan = "Checked" Then
             ' Changing CheckState raises CheckedChanged, so each filter box's combo is enabled or
@@ -307,7 +309,9 @@ Public Class Step1
         ' The last line must be a date the picker can parse.
         dtcarihareket.Text = oku.ReadLine
 
-        oku.Close()
+        Finally
+            oku.Close()
+        End Try
     End Sub
 
 
