@@ -237,8 +237,8 @@ Public Class Step4
 
     Public Sub KullaniciVarsayilanGetir()
 
-        ' Each loader reads txtkulno separately and throws if its setting row is missing, so the
-        ' loaders after the failing one do not run.
+        ' Each loader reads txtkulno separately and leaves its boxes empty if its setting row is
+        ' missing.
         DepoGetir()
         SaticiGetir()
         KasaGetir()
@@ -276,7 +276,12 @@ Public Class Step4
         Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
 
         dt = ds.Tables("KullaniciAyarlari")
-        ' When the user has no row for this setting, Rows(0) throws.
+        ' When the user has no row for this setting, the depot boxes are left empty.
+        If dt.Rows.Count = 0 Then
+            txtdepokodu.Text = ""
+            txtdepoadi.Text = ""
+            Exit Sub
+        End If
         d = dt.Rows(0)
 
         ' Code and name both come from the same Deger value.
@@ -318,6 +323,10 @@ Public Class Step4
         Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
 
         dt = ds.Tables("KullaniciAyarlari")
+        If dt.Rows.Count = 0 Then
+            txtsaticikodu.Text = ""
+            Exit Sub
+        End If
         d = dt.Rows(0)
 
         txtsaticikodu.Text = d("Deger").ToString
@@ -350,6 +359,10 @@ Public Class Step4
         Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
 
         dt = ds.Tables("KullaniciAyarlari")
+        If dt.Rows.Count = 0 Then
+            txtsaticiadi.Text = ""
+            Exit Sub
+        End If
         d = dt.Rows(0)
 
         txtsaticiadi.Text = d("Deger").ToString
@@ -389,6 +402,10 @@ Public Class Step4
         Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
 
         dt = ds.Tables("KullaniciAyarlari")
+        If dt.Rows.Count = 0 Then
+            txtkasakodu.Text = ""
+            Exit Sub
+        End If
         d = dt.Rows(0)
 
         txtkasakodu.Text = d("Deger").ToString
@@ -421,6 +438,10 @@ Public Class Step4
         Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
 
         dt = ds.Tables("KullaniciAyarlari")
+        If dt.Rows.Count = 0 Then
+            txtkasaadi.Text = ""
+            Exit Sub
+        End If
         d = dt.Rows(0)
 
         txtkasaadi.Text = d("Deger").ToString
@@ -454,6 +475,10 @@ Public Class Step4
         Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
 
         dt = ds.Tables("KullaniciAyarlari")
+        If dt.Rows.Count = 0 Then
+            txtposkodu.Text = ""
+            Exit Sub
+        End If
         d = dt.Rows(0)
 
         txtposkodu.Text = d("Deger").ToString
@@ -486,6 +511,10 @@ Public Class Step4
         Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
 
         dt = ds.Tables("KullaniciAyarlari")
+        If dt.Rows.Count = 0 Then
+            txtposadi.Text = ""
+            Exit Sub
+        End If
         d = dt.Rows(0)
 
         txtposadi.Text = d("Deger").ToString
