@@ -12,9 +12,9 @@ Partial Public Class Step5
 
         '------------YEDEKLEME-------------
         If lblbilgi.ForeColor <> Color.Black Then
-            If Not System.IO.File.Exists("C:\EntegreSQL\Evas\Yedek\S" & Step4.txtsaticikodu.Text & "T" & CType(Date.Now.Date, String) & ".sdf") Then
+            If Not System.IO.File.Exists("C:\EntegreSQL\Evas\Yedek\S" & Step4.txtsaticikodu.Text & "T" & CType(Date.Now.Date, String).Replace("/", ".") & ".sdf") Then
                 Shell("C:\EntegreSQL\Evas\Yedekle.bat", AppWinStyle.NormalNoFocus, True)
-                Rename("C:\EntegreSQL\Evas\Yedek\PocketData.sdf", "C:\EntegreSQL\Evas\Yedek\S" & Step4.txtsaticikodu.Text & "T" & CType(Date.Now.Date, String) & ".sdf")
+                Rename("C:\EntegreSQL\Evas\Yedek\PocketData.sdf", "C:\EntegreSQL\Evas\Yedek\S" & Step4.txtsaticikodu.Text & "T" & CType(Date.Now.Date, String).Replace("/", ".") & ".sdf")
             End If
         End If
         '------------YEDEKLEME-------------
@@ -28,6 +28,10 @@ Partial Public Class Step5
 
         drgenel.Value = 2
         DosyaIslemleri()
+        If durum.Value <> 1 Then
+            durum.Visible = False
+            Exit Sub
+        End If
 
         drgenel.Value = 3
         Dim uygulananrut As Integer = 0
@@ -316,7 +320,8 @@ Partial Public Class Step5
         komut.Parameters.Add("@MUSNO", SqlDbType.Int).Value = carino
 
         calistir.Open()
-        Dim okuyucu As System.Data.SqlClient.SqlDataReader
+        Dim okuyucu As System.Data.SqlClient.SqlDataReader = Nothing
+        Try
         okuyucu = komut.ExecuteReader
 
         While okuyucu.Read
@@ -342,16 +347,17 @@ Partial Public Class Step5
 
 
             refCariislem.EndEdit()
-            Dim faturano As String = okuyucu("TESSIRNO")
+            Dim faturano As String = okuyucu("TESSIRNO").ToString
             If faturano <> "" Then
                 anaislemno = okuyucu("ISLEMNO")
                 FaturaDetayAktar()
             End If
         End While
-
-        okuyucu.Close()
+        Finally
+        If okuyucu IsNot Nothing Then okuyucu.Close()
 
         calistir.Close()
+        End Try
     End Sub
 
     Private Sub CariDevirOku()
