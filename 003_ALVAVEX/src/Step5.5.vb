@@ -96,6 +96,7 @@ Partial Public Class Step5
 
         durum.Value = 1
         baglan4.Open()
+        Try
 
         Dim rutoku As SqlDataReader
         rutoku = rut.ExecuteReader()
@@ -114,7 +115,9 @@ Partial Public Class Step5
 
         End While
         rutoku.Close()
+        Finally
         baglan4.Close()
+        End Try
         durum.Value = 2
 
 
@@ -140,6 +143,7 @@ Partial Public Class Step5
         rut.Parameters.Add("@AdresNo", SqlDbType.Int).Value = rutadresno
 
         baglan4.Open()
+        Try
 
         Dim rutoku As SqlDataReader
         rutoku = rut.ExecuteReader()
@@ -161,7 +165,9 @@ Partial Public Class Step5
 
         End While
         rutoku.Close()
+        Finally
         baglan4.Close()
+        End Try
 
     End Sub
 
@@ -177,6 +183,7 @@ Partial Public Class Step5
         carikart.Parameters.Add("@CariKodu", SqlDbType.NVarChar).Value = rutcarikodu
         Dim carioku As SqlDataReader
         baglan3.Open()
+        Try
         carioku = carikart.ExecuteReader()
 
         Dim bakiye As Double
@@ -255,7 +262,9 @@ Partial Public Class Step5
             TBLCARIKARTLARBindingSource.RemoveFilter()
         End While
         carioku.Close()
+        Finally
         baglan3.Close()
+        End Try
 
 
     End Sub
@@ -314,9 +323,9 @@ Partial Public Class Step5
         ' none.
         durum.Maximum = recordcount
 
-        ' With no settings for this user, neither the constants row nor the permissions row is
-        ' added.
-        If recordcount > 0 Then
+        ' With fewer settings than the positions read below, neither the constants row nor the
+        ' permissions row is added.
+        If recordcount > 22 Then
 
             durum.Value = 0
             Dim drv As DataRowView
@@ -547,7 +556,7 @@ Partial Public Class Step5
 
     ''' <summary>
     ''' Must run before SabitlerOku, which copies DepartmanKodu, DepartmanAdi and DepartmanDuzeyi
-    ''' into the constants row. If the user has none of these settings, the fields keep their
+    ''' into the constants row. If the user lacks any of these settings, the fields keep their
     ''' earlier value.
     ''' </summary>
     Private Sub DepartmanAl()
@@ -575,7 +584,7 @@ Partial Public Class Step5
         recordcount = bDataVeri.Count
         durum.Maximum = recordcount
 
-        If recordcount > 0 Then
+        If recordcount > 2 Then
 
             ' Her bir kolon değeri bir satır
             tablo = VTablosu.Rows(0)
@@ -639,8 +648,10 @@ Partial Public Class Step5
         ' Writes into the current constants row, so SabitlerOku must have added that row first.
         ' SabitlerOku adds no row when the user has no settings.
         drv = TBLSABITLERBindingSource.Current
+        If drv IsNot Nothing Then
         drv("TevkifatOrani") = TevkifatOrani
         TBLSABITLERBindingSource.EndEdit()
+        End If
 
 
     End Sub
@@ -686,8 +697,10 @@ Partial Public Class Step5
         Dim drv As DataRowView
         ' Also writes into the row added by SabitlerOku, so the same ordering applies.
         drv = TBLSABITLERBindingSource.Current
+        If drv IsNot Nothing Then
         drv("FaturaKalemSayisi") = FaturaKalemSayisi
         TBLSABITLERBindingSource.EndEdit()
+        End If
 
     End Sub
 
