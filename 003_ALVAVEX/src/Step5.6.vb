@@ -15,7 +15,7 @@ Partial Public Class Step5
         ' Only rows with status SG, ST or CG and a remaining partial balance above zero are read.
         ' Both due-date bounds are inclusive.
         Dim komut As New SqlCommand("select * from CEK where DURUM in ('SG','ST','CG') and VADETARIH>=@VADEBASLANGIC and VADETARIH<=@VADEBITIS and ParcaliBakiye>0", baglanti)
-        komut.Parameters.Add("@VADEBASLANGIC", SqlDbType.DateTime).Value = Step3.dtvadebas.Value
+        komut.Parameters.Add("@VADEBASLANGIC", SqlDbType.DateTime).Value = Step3.dtvadebas.Value.Date
         komut.Parameters.Add("@VADEBITIS", SqlDbType.DateTime).Value = Step3.dtvadeson.Value
         baglanti.Open()
         reader = komut.ExecuteReader
