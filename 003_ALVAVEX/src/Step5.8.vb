@@ -10,6 +10,7 @@ Partial Public Class Step5
         Dim cmd As New SqlClient.SqlCommand("select * from STOKHAR Where IslemNo=@IslemNo", cn)
         cmd.Parameters.Add("@IslemNo", SqlDbType.Int).Value = anaislemno
         cn.Open()
+        Try
         Dim dr As SqlDataReader = cmd.ExecuteReader
         While dr.Read
             Dim drw As DataRowView = TBLSTOKHARBindingSource.AddNew
@@ -50,7 +51,9 @@ Partial Public Class Step5
             drw.EndEdit()
         End While
         dr.Close()
+        Finally
         cn.Close()
+        End Try
 
     End Sub
 
