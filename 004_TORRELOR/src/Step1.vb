@@ -27,9 +27,9 @@ Public Class Step1
 
         ' These three files are created empty, so they exist on every run. Nothing in this class
         ' writes to them.
-        CreateText("C:\EntegreSQL\Belmevo\FisDetay.txt")
-        CreateText("C:\EntegreSQL\Belmevo\KabulFisleri.txt")
-        CreateText("C:\EntegreSQL\Belmevo\KabulDetay.txt")
+        CreateText("C:\EntegreSQL\Belmevo\FisDetay.txt").Close()
+        CreateText("C:\EntegreSQL\Belmevo\KabulFisleri.txt").Close()
+        CreateText("C:\EntegreSQL\Belmevo\KabulDetay.txt").Close()
 
 
         Me.TBLDEPOHARDETBAGTableAdapter.TabloBosalt()
