@@ -8,13 +8,14 @@ Public Class Step2
     Private Sub iniOku()
         Dim sira, index As String
         Dim satir As String
-        Dim oku As New System.IO.StreamReader("C:\EntegreSQL\Aktarim.ini")
+        Using oku As New System.IO.StreamReader("C:\EntegreSQL\Aktarim.ini")
         sira = oku.ReadLine()
         satir = oku.ReadLine()
         txtsunucu.Text = satir.Substring(7)
         satir = oku.ReadLine()
         txtsirket.Text = satir.Substring(7)
         oku.Close()
+        End Using
     End Sub
     Sub StokGrupGetir()
         Dim BaglantiAdresi As New SqlClient.SqlConnection
