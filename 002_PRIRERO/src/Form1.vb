@@ -242,13 +242,14 @@ Public Class Form1
 
     Private Sub iniOku()
         Dim Atlanacak As String
-        Dim dosya As New System.IO.StreamReader("C:\EntegreSQL\Aktarim.ini")
+        Using dosya As New System.IO.StreamReader("C:\EntegreSQL\Aktarim.ini")
         Atlanacak = dosya.ReadLine
         sunucu = dosya.ReadLine.Substring(7)
         sirket = dosya.ReadLine.Substring(7)
         KULNO = dosya.ReadLine.Substring(12)
         KULADI = dosya.ReadLine.Substring(13)
         dosya.Close()
+        End Using
     End Sub
     ''' <summary>
     ''' This reads the current ISLEMNO and then raises the stored value by one, so the next caller
@@ -256,22 +257,25 @@ Public Class Form1
     ''' 100 stored, the counts use 100, two waybills get 101 and 102, and 103 is left stored.
     ''' </summary>
     Private Sub IslemNoAl()
-        Dim baglantı As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & sirket & ";")
+        Using baglantı As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & sirket & ";")
         baglantı.Open()
         Dim command As SqlCommand = baglantı.CreateCommand()
-        command.CommandText = "select ISLEMNO from ADIGSABITLER"
+        Dim IslemTx As SqlTransaction = baglantı.BeginTransaction()
+        command.Transaction = IslemTx
+        command.CommandText = "select ISLEMNO from ADIGSABITLER WITH (UPDLOCK, HOLDLOCK)"
         Dim reader As SqlDataReader = command.ExecuteReader()
         Do While reader.Read
             ISLEMNO = reader.GetValue(0)
         Loop
-        baglantı.Close()
+        reader.Close()
         Dim SqlBaglanti As SqlConnection = New SqlConnection
         SqlBaglanti.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & sirket & ";")
         Dim da As New SqlDataAdapter("select ISLEMNO from ADIGSABITLER", SqlBaglanti)
-        Dim SqlKomut As SqlCommand = New SqlCommand("UPDATE ADIGSABITLER SET ISLEMNO=ISLEMNO+1", SqlBaglanti)
-        SqlBaglanti.Open()
+        Dim SqlKomut As SqlCommand = New SqlCommand("UPDATE ADIGSABITLER SET ISLEMNO=ISLEMNO+1", baglantı, IslemTx)
         SqlKomut.ExecuteNonQuery()
-        SqlBaglanti.Close()
+        IslemTx.Commit()
+        baglantı.Close()
+        End Using
     End Sub
     Private Sub DepoSayimAktar()
         Me.TBLHAREKETLERBindingSource.Filter = "Turu='Sayim'"
