@@ -70,7 +70,7 @@ Public Class Step3
 
             Dim satir As String
 
-            Dim dosya As StreamReader = New StreamReader(Step1.dosyaadi)
+            Using dosya As StreamReader = New StreamReader(Step1.dosyaadi)
 
             For sayac As Integer = 1 To 28
                 satir = dosya.ReadLine
@@ -82,6 +82,7 @@ Public Class Step3
             dtvadeson.Text = dosya.ReadLine
 
             dosya.Close()
+            End Using
 
         End If
 
