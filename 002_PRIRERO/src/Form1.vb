@@ -315,7 +315,7 @@ Public Class Form1
                 ' connection for the insert.
                 For DepoIlk = 1 To DepoSayisi
                     DepoKayit = CType(Me.TBLDEPOLARBindingSource.Current, DataRowView)
-                    Me.TBLHAREKETLERBindingSource.Filter = "Turu='Sayim' And StokKodu= '" & OankiKayit("StokKodu").ToString & "' And Depo = '" & DepoKayit("GrupAdi").ToString & "'"
+                    Me.TBLHAREKETLERBindingSource.Filter = "Turu='Sayim' And StokKodu= '" & OankiKayit("StokKodu").ToString.Replace("'", "''") & "' And Depo = '" & DepoKayit("GrupAdi").ToString & "'"
                     If Me.TBLHAREKETLERBindingSource.Count = 0 Then
                         ' A pair that no terminal counted is written with quantity 0 and the
                         ' current time under the same ISLEMNO as the counted rows.

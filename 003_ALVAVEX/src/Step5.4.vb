@@ -362,7 +362,7 @@ Partial Public Class Step5
                 ' Precondition: StokKartlarOku has already loaded a card with this code, or
                 ' Current is Nothing. The filter is removed once the edit is committed, so later
                 ' AddNew and Current calls see every card.
-                TBLSTOKKARTLARIBindingSource.Filter = "StokKodu='" & row("StokKodu") & "'"
+                TBLSTOKKARTLARIBindingSource.Filter = "StokKodu='" & row("StokKodu").ToString.Replace("'", "''") & "'"
                 Dim drw_stok As DataRowView = CType(TBLSTOKKARTLARIBindingSource.Current, DataRowView)
                 miktar = row("StokAdedi")
                 ' The card keeps the signed level rounded to two decimals, so 3.14159 becomes
@@ -433,7 +433,7 @@ Partial Public Class Step5
 
             drv.EndEdit()
 
-            TBLSTOKKARTLARIBindingSource.Filter = "StokKodu='" & sqlokuyucu("StokKodu") & "'"
+            TBLSTOKKARTLARIBindingSource.Filter = "StokKodu='" & sqlokuyucu("StokKodu").ToString.Replace("'", "''") & "'"
             Dim drw_stok As DataRowView = CType(TBLSTOKKARTLARIBindingSource.Current, DataRowView)
             ' Each transfer's quantity is added, so a card with several transfers gets their sum.
             drw_stok.Item("StokAdedi") += miktar
