@@ -316,7 +316,7 @@ Partial Public Class Step5
         Dim komut As System.Data.SqlClient.SqlCommand
         komut = New SqlCommand("select * from ACARI Where TARIH>=@TARIH and MUSNO=@MUSNO", calistir)
 
-        komut.Parameters.Add("@TARIH", SqlDbType.DateTime).Value = Step1.dtcarihareket.Value
+        komut.Parameters.Add("@TARIH", SqlDbType.DateTime).Value = Step1.dtcarihareket.Value.Date
         komut.Parameters.Add("@MUSNO", SqlDbType.Int).Value = carino
 
         calistir.Open()
@@ -372,7 +372,7 @@ Partial Public Class Step5
         Dim komut As System.Data.SqlClient.SqlCommand
         komut = New SqlCommand("SELECT MUSNO,(select dbo.AMUSTERI.MUSADI from dbo.AMUSTERI where dbo.AMUSTERI.MUSNO=dbo.ACARI.MUSNO) as MUSADI,SUM(BORC) AS BORC,SUM(ALACAK) AS ALACAK,(SUM(BORC)-SUM(ALACAK)) AS BAKIYE FROM ACARI WHERE TARIH<@TARIH and MUSNO=@MUSNO GROUP BY MUSNO", calistir)
 
-        komut.Parameters.Add("@TARIH", SqlDbType.DateTime).Value = Step1.dtcarihareket.Value
+        komut.Parameters.Add("@TARIH", SqlDbType.DateTime).Value = Step1.dtcarihareket.Value.Date
         komut.Parameters.Add("@MUSNO", SqlDbType.Int).Value = carino
 
         calistir.Open()
