@@ -102,7 +102,9 @@ Public Class QuamezaTransferFixture
         ' Customer transactions: a cash collection, a debit note without a cash box, and a row of the ERP's history.
         SdfExec(Sdf, "INSERT INTO TBLCARIISLEMLER (CariNo, CariKodu, CariAdi, Tarih, IslemTipi, Aciklama, BA, Borc, Alacak, MakbuzNo, FaturaNo, KasaTipi, KasaKodu, KasaAdi, IslemNo, PocketIslemNo, Bakiye) VALUES (10, 'C1', 'Cari Bir', '2026-12-14 11:00:00', 'Tahsilat', 'Nakit', 'A', 0, 150, 77, 0, 'N', 'K1', 'KASA 1', 0, 107, 0), (11, 'C2', 'Cari Iki', '2026-12-14 12:00:00', 'Borc Dekontu', 'Fark', 'B', 40, 0, 0, 0, '', '', '', 0, 108, 0), (10, 'C1', 'Cari Bir', '2026-12-01 00:00:00', 'Fatura', 'Eski', 'B', 99, 0, 0, 0, '', '', '', 450, 0, 0)")
         Document(101, 501, "S", "C1", "Cari Bir", "Verilen", "ST1", 2, 10, "ST2", 3, 5)
-        Document(102, 502, "S", "Y1", "Yeni Bir", "Verilen", "ST1", 1, 10)
+        ' The new customer's order is for a card whose code holds an apostrophe.
+        SdfExec(Sdf, "INSERT INTO TBLSTOKKARTLARI (StokNo, StokKodu, StokAdi, AnaBirim) VALUES (3, 'ST''3', 'Ayva', 'KG')")
+        Document(102, 502, "S", "Y1", "Yeni Bir", "Verilen", "ST'3", 1, 10)
         Document(103, 601, "D", "C1", "Cari Bir", "Satış", "ST1", 4, 10, "ST2", 1, 5)
         Document(104, 602, "D", "C2", "Cari Iki", "Satış", "ST2", 2, 5)
         ' A line outside stock (kept by TablolariBosalt) of the new customer Y1.
@@ -194,7 +196,7 @@ Public Class QuamezaTransferTests
     Public Sub OrdersGoToTheNewOrderModuleWithTheirLinesAndRouteOperations()
         Assert.Equal({"502|501|10|C1|V|C|43.75|5|5", "503|502|12|Y1|V|C|12.5|1|1"},
                      run.Erp("SELECT IslemNo, SiparisNo, CariNo, CariKodu, FisTuru, GC, Tutar, Kalan, ToplamMiktar FROM SIPARISHARDETBAG ORDER BY IslemNo"))
-        Assert.Equal({"502|10|ST1|2|KG|1", "502|10|ST2|3|AD|2", "503|12|ST1|1|KG|1"},
+        Assert.Equal({"502|10|ST1|2|KG|1", "502|10|ST2|3|AD|2", "503|12|ST'3|1|KG|1"},
                      run.Erp("SELECT IslemNo, CariNo, StokKodu, Miktar, AnaBirim, SiraNo FROM SIPARISHAR ORDER BY IslemNo, SiraNo"))
         Assert.Equal({"R1|RUT 1|C1|502|Verilen|43.75|S07", "R1|RUT 1|Y1|503|Verilen|12.5|S07"},
                      run.Erp("SELECT RutKodu, RutAdi, CariKodu, IslemNo, IslemTuru, Tutar, SaticiKodu FROM RutIslem ORDER BY IslemNo"))
