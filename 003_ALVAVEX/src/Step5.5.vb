@@ -269,12 +269,12 @@ Partial Public Class Step5
 
     End Sub
     Private Sub SabitlerOku()
-        Dim KullaniciAdi As String
-        Dim TevkifatTutar As Double = 0
-        Dim disyoldatasyonu As String
-        Dim tutarhesaplama As String
+        Dim KdvDegistir As String
+        Dim PesinIskonto As Double = 0
+        Dim TahsilatSil As String
+        Dim Iskontolar As String
         Dim recordcount As Integer
-        Dim VKullaniciAdi As String
+        Dim SiparisKdv As String
         '*******************************************************************
         '**************************SABİTLERE AKTAR**************************
         '*******************************************************************
@@ -286,24 +286,24 @@ Partial Public Class Step5
         'TERMİNALİN ENTEGRE İÇİN AYARLANAN DEĞİŞKENLER
 
         sorgu = "select * from dbo.Vuser_KullaniciAyarlariElTerm where KullaniciNo=@KullaniciNo order by Ayar"
-        Dim aparat As String
-        Dim fiyattipi As String
-        Dim sifrekod As String
-        Dim nakliyekodu As String
+        Dim AracAdi As String
+        Dim FaturaKdv As String
+        Dim AracPlaka As String
+        Dim FiyatDegistir As String
         Dim nakliyeadi As String
-        Dim dovizkodu As String
-        Dim dovizadi As String
-        Dim tarihcevirimi As String
-        Dim yoldatasyonu As String
-        Dim havadatasyonu As String
+        Dim PetrolSistemi As String
+        Dim RiskKontrol As String
+        Dim YazarKasaNo As String
+        Dim KmTakibi As String
+        Dim CariSec As String
         Dim yazicibaglanti As String
-        Dim KartCariSec As String
+        Dim RutDisi As String
         Dim CariFiyatGoster As String
-        Dim CadStokFiyat As String
-        Dim CadStokMiktar As String
-        Dim fiyatgrubu As String
-        Dim cariadicarikodu As String
-        Dim Evi2020 As String
+        Dim StokKontrol As String
+        Dim StokKontrolGec As String
+        Dim FiyatGrup As String
+        Dim YaziciPortu As String
+        Dim YeniCariKart As String
 
         Dim sCnnStr As New SqlConnection
 
@@ -354,42 +354,42 @@ Partial Public Class Step5
 
             ' Her bir kolon değeri bir satır
             tablo = VTablosu.Rows(0)
-            aparat = tablo("Deger").ToString()
+            AracAdi = tablo("Deger").ToString()
 
             tablo = VTablosu.Rows(1)
-            yoldatasyonu = tablo("Deger").ToString()
+            KmTakibi = tablo("Deger").ToString()
             ' Flag rule used throughout: "0" becomes "H", and any other text becomes "E",
             ' including an empty or null value.
-            If yoldatasyonu = "0" Then
-                yoldatasyonu = "H"
+            If KmTakibi = "0" Then
+                KmTakibi = "H"
             Else
-                yoldatasyonu = "E"
+                KmTakibi = "E"
             End If
 
             tablo = VTablosu.Rows(2)
-            sifrekod = tablo("Deger").ToString()
+            AracPlaka = tablo("Deger").ToString()
 
             tablo = VTablosu.Rows(3)
-            havadatasyonu = tablo("Deger").ToString()
-            If havadatasyonu = "0" Then
-                havadatasyonu = "H"
+            CariSec = tablo("Deger").ToString()
+            If CariSec = "0" Then
+                CariSec = "H"
             Else
-                havadatasyonu = "E"
+                CariSec = "E"
             End If
 
             tablo = VTablosu.Rows(4)
             ' Deger is converted to Double here, so a null or non-numeric value throws.
-            TevkifatTutar = tablo("Deger")
+            PesinIskonto = tablo("Deger")
 
             tablo = VTablosu.Rows(5)
-            fiyattipi = tablo("Deger").ToString()
+            FaturaKdv = tablo("Deger").ToString()
 
             tablo = VTablosu.Rows(6)
-            nakliyekodu = tablo("Deger").ToString()
-            If nakliyekodu = "0" Then
-                nakliyekodu = "H"
+            FiyatDegistir = tablo("Deger").ToString()
+            If FiyatDegistir = "0" Then
+                FiyatDegistir = "H"
             Else
-                nakliyekodu = "E"
+                FiyatDegistir = "E"
             End If
 
             tablo = VTablosu.Rows(7)
@@ -409,113 +409,113 @@ Partial Public Class Step5
             End If
 
             tablo = VTablosu.Rows(9)
-            KullaniciAdi = tablo("Deger").ToString()
-            If KullaniciAdi = "0" Then
-                KullaniciAdi = "H"
+            KdvDegistir = tablo("Deger").ToString()
+            If KdvDegistir = "0" Then
+                KdvDegistir = "H"
             Else
-                KullaniciAdi = "E"
+                KdvDegistir = "E"
             End If
 
             tablo = VTablosu.Rows(10)
             nakliyeadi = tablo("Deger").ToString()
 
             tablo = VTablosu.Rows(11)
-            dovizkodu = tablo("Deger").ToString()
-            If dovizkodu = "0" Then
-                dovizkodu = "H"
+            PetrolSistemi = tablo("Deger").ToString()
+            If PetrolSistemi = "0" Then
+                PetrolSistemi = "H"
             Else
-                dovizkodu = "E"
+                PetrolSistemi = "E"
             End If
 
             tablo = VTablosu.Rows(12)
-            tarihcevirimi = tablo("Deger").ToString()
+            YazarKasaNo = tablo("Deger").ToString()
             ' An empty value defaults to "1". Any other value is copied as it is and is not turned
             ' into a flag.
-            If tarihcevirimi = "" Then
-                tarihcevirimi = "1"
+            If YazarKasaNo = "" Then
+                YazarKasaNo = "1"
             End If
 
             tablo = VTablosu.Rows(13)
-            dovizadi = tablo("Deger").ToString()
-            If dovizadi = "0" Then
-                dovizadi = "H"
+            RiskKontrol = tablo("Deger").ToString()
+            If RiskKontrol = "0" Then
+                RiskKontrol = "H"
             Else
-                dovizadi = "E"
+                RiskKontrol = "E"
             End If
 
             tablo = VTablosu.Rows(14)
-            KartCariSec = tablo("Deger").ToString()
-            If KartCariSec = "0" Then
-                KartCariSec = "H"
+            RutDisi = tablo("Deger").ToString()
+            If RutDisi = "0" Then
+                RutDisi = "H"
             Else
-                KartCariSec = "E"
+                RutDisi = "E"
             End If
 
             tablo = VTablosu.Rows(15)
-            tutarhesaplama = tablo("Deger").ToString()
+            Iskontolar = tablo("Deger").ToString()
             ' This flag uses its own letters: "0" becomes "P", and anything else becomes "A".
-            If tutarhesaplama = "0" Then
-                tutarhesaplama = "P"
+            If Iskontolar = "0" Then
+                Iskontolar = "P"
             Else
-                tutarhesaplama = "A"
+                Iskontolar = "A"
             End If
 
             tablo = VTablosu.Rows(16)
-            VKullaniciAdi = tablo("Deger").ToString()
+            SiparisKdv = tablo("Deger").ToString()
 
             tablo = VTablosu.Rows(17)
-            CadStokFiyat = tablo("Deger").ToString()
-            If CadStokFiyat = "0" Then
-                CadStokFiyat = "H"
+            StokKontrol = tablo("Deger").ToString()
+            If StokKontrol = "0" Then
+                StokKontrol = "H"
             Else
-                CadStokFiyat = "E"
+                StokKontrol = "E"
             End If
 
             tablo = VTablosu.Rows(18)
-            CadStokMiktar = tablo("Deger").ToString()
-            If CadStokMiktar = "0" Then
-                CadStokMiktar = "H"
+            StokKontrolGec = tablo("Deger").ToString()
+            If StokKontrolGec = "0" Then
+                StokKontrolGec = "H"
             Else
-                CadStokMiktar = "E"
+                StokKontrolGec = "E"
             End If
 
             tablo = VTablosu.Rows(19)
-            disyoldatasyonu = tablo("Deger").ToString()
-            If disyoldatasyonu = "0" Then
-                disyoldatasyonu = "H"
+            TahsilatSil = tablo("Deger").ToString()
+            If TahsilatSil = "0" Then
+                TahsilatSil = "H"
             Else
-                disyoldatasyonu = "E"
+                TahsilatSil = "E"
             End If
 
             tablo = VTablosu.Rows(20)
-            fiyatgrubu = tablo("Deger").ToString()
+            FiyatGrup = tablo("Deger").ToString()
 
             tablo = VTablosu.Rows(21)
-            cariadicarikodu = tablo("Deger").ToString()
+            YaziciPortu = tablo("Deger").ToString()
 
             tablo = VTablosu.Rows(22)
-            Evi2020 = tablo("Deger").ToString()
-            If Evi2020 = "0" Then
-                Evi2020 = "H"
+            YeniCariKart = tablo("Deger").ToString()
+            If YeniCariKart = "0" Then
+                YeniCariKart = "H"
             Else
-                Evi2020 = "E"
+                YeniCariKart = "E"
             End If
 
-            ' The target column depends on the row position read above, not on the local
-            ' variable's name. Keep this mapping in step with the row order.
-            drv("YaziciPortu") = cariadicarikodu
-            drv("FaturaKdv") = fiyattipi
-            drv("SiparisKdv") = VKullaniciAdi
-            drv("PetrolSistemi") = dovizkodu
+            ' Each value fills the column of its name; the row positions above follow the settings'
+            ' order by Ayar.
+            drv("YaziciPortu") = YaziciPortu
+            drv("FaturaKdv") = FaturaKdv
+            drv("SiparisKdv") = SiparisKdv
+            drv("PetrolSistemi") = PetrolSistemi
             drv("AdminSifre") = "123456"
             drv("PocketIslemNo") = 100
             drv("RutKodu") = aktarilacakrutadi
             drv("RutAdi") = aktarilacakrutadi
             drv("RutBaslangicKm") = 0
             drv("RutBitisKm") = 0
-            drv("AracAdi") = aparat.ToString()
-            drv("AracPlaka") = sifrekod.ToString()
-            drv("PesinIskonto") = TevkifatTutar
+            drv("AracAdi") = AracAdi.ToString()
+            drv("AracPlaka") = AracPlaka.ToString()
+            drv("PesinIskonto") = PesinIskonto
             drv("Online") = False
             drv("Sunucu") = ""
             drv("Firma") = ""
@@ -534,19 +534,19 @@ Partial Public Class Step5
             Dim drv5 As DataRowView
             ' Only one permissions row is added per run, built from the flags above.
             drv5 = TBLYETKILERBindingSource.AddNew()
-            drv5("YeniCariKart") = Evi2020.ToString()
-            drv5("FiyatDegistir") = nakliyekodu.ToString()
-            drv5("Iskontolar") = tutarhesaplama.ToString()
-            drv5("RutDisi") = KartCariSec.ToString()
-            drv5("RiskKontrol") = dovizadi.ToString()
-            drv5("FiyatGrup") = fiyatgrubu.ToString()
-            drv5("YazarKasaNo") = tarihcevirimi.ToString()
-            drv5("StokKontrol") = CadStokFiyat.ToString()
-            drv5("StokKontrolGec") = CadStokMiktar.ToString()
-            drv5("KmTakibi") = yoldatasyonu.ToString()
-            drv5("CariSec") = havadatasyonu.ToString()
-            drv5("KdvDegistir") = KullaniciAdi.ToString()
-            drv5("TahsilatSil") = disyoldatasyonu.ToString()
+            drv5("YeniCariKart") = YeniCariKart.ToString()
+            drv5("FiyatDegistir") = FiyatDegistir.ToString()
+            drv5("Iskontolar") = Iskontolar.ToString()
+            drv5("RutDisi") = RutDisi.ToString()
+            drv5("RiskKontrol") = RiskKontrol.ToString()
+            drv5("FiyatGrup") = FiyatGrup.ToString()
+            drv5("YazarKasaNo") = YazarKasaNo.ToString()
+            drv5("StokKontrol") = StokKontrol.ToString()
+            drv5("StokKontrolGec") = StokKontrolGec.ToString()
+            drv5("KmTakibi") = KmTakibi.ToString()
+            drv5("CariSec") = CariSec.ToString()
+            drv5("KdvDegistir") = KdvDegistir.ToString()
+            drv5("TahsilatSil") = TahsilatSil.ToString()
 
             drv5.EndEdit()
 
