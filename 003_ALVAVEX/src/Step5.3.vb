@@ -37,7 +37,7 @@ Partial Public Class Step5
         Dim uygulananrut As Integer = 0
         For uygulananrut = 0 To Step3.chkrutlar.Items.Count - 1
             If Step3.chkrutlar.GetItemCheckState(uygulananrut) = CheckState.Checked Then
-                aktarilacakrutadi = CType(Step3.chkrutlar.Items(uygulananrut).ToString, String)
+                aktarilacakrutadi = Step3.chkrutlar.Items(uygulananrut).ToString
                 RutOku()
             End If
         Next
@@ -239,7 +239,7 @@ Partial Public Class Step5
                 dr = dtcari.Rows(sayac)
 
                 carino = CInt(dr("MUSNO"))
-                carikodu = CStr(dr("MUSKOD").ToString)
+                carikodu = dr("MUSKOD").ToString
 
                 TBLCARIKARTLARBindingSource.Filter = "CariKodu='" & carikodu & "'"
 
@@ -247,35 +247,35 @@ Partial Public Class Step5
                 If KayitSayisi = 0 Then 'KayitSayisi > 0 yukardi yeni kayit da yazdırmasi icin KayitSayisi=0 konuldu
                     Dim refCari As DataRowView = CType(Me.TBLCARIKARTLARBindingSource.AddNew, DataRowView)
                     refCari!CariNo = dr("MUSNO")
-                    refCari!CariKodu = CType(dr("MUSKOD").ToString, String)
-                    refCari!CariAdi = CType(dr("MUSADI").ToString, String)
-                    refCari!Yetkili = CType(dr("YETKILI").ToString, String)
+                    refCari!CariKodu = dr("MUSKOD").ToString
+                    refCari!CariAdi = dr("MUSADI").ToString
+                    refCari!Yetkili = dr("YETKILI").ToString
 
-                    refCari!Adres1 = CType(dr("MUSADRES1").ToString, String)
-                    refCari!Adres2 = CType(dr("MUSADRES2").ToString, String)
-                    refCari!Tel1 = CStr(dr("MUSTEL").ToString)
-                    refCari!Tel2 = CStr(dr("MUSTEL2").ToString)
-                    refCari!Cep = CStr(dr("MUSCEP").ToString)
-                    refCari!Il = CStr(dr("MUSIL").ToString)
-                    refCari!Ilce = CStr(dr("MUSILCE").ToString)
+                    refCari!Adres1 = dr("MUSADRES1").ToString
+                    refCari!Adres2 = dr("MUSADRES2").ToString
+                    refCari!Tel1 = dr("MUSTEL").ToString
+                    refCari!Tel2 = dr("MUSTEL2").ToString
+                    refCari!Cep = dr("MUSCEP").ToString
+                    refCari!Il = dr("MUSIL").ToString
+                    refCari!Ilce = dr("MUSILCE").ToString
                     refCari!RiskLimiti = dr("RISK")
 
-                    refCari!FiyatGrup = CType(dr("FiyatGrupAdi").ToString, String)
-                    refCari!CariTipi = CType(dr("Tipi").ToString, String)
-                    refCari!VergiDairesi = CStr(dr("MUSVERGI").ToString)
-                    refCari!VergiNo = CStr(dr("MUSVERNO").ToString)
-                    refCari!Aciklama1 = CStr(dr("MUSACIKLA1").ToString)
-                    refCari!Aciklama2 = CStr(dr("MUSACIKLA2").ToString)
-                    refCari!Aciklama3 = CStr(dr("MUSACIKLA3").ToString)
+                    refCari!FiyatGrup = dr("FiyatGrupAdi").ToString
+                    refCari!CariTipi = dr("Tipi").ToString
+                    refCari!VergiDairesi = dr("MUSVERGI").ToString
+                    refCari!VergiNo = dr("MUSVERNO").ToString
+                    refCari!Aciklama1 = dr("MUSACIKLA1").ToString
+                    refCari!Aciklama2 = dr("MUSACIKLA2").ToString
+                    refCari!Aciklama3 = dr("MUSACIKLA3").ToString
                     refCari!Iskonto1 = dr("Iskonto1")
                     refCari!Iskonto2 = dr("Iskonto2")
                     refCari!Iskonto3 = dr("Iskonto3")
                     refCari!VadeGun = dr("FaturaOPlanGunu")
                     refCari!GunAy = dr("GunAy").ToString
-                    refCari!FaturaKes = CStr(dr("FatKes").ToString)
-                    refCari!Kilitli = CStr(dr("Kilitli").ToString)
+                    refCari!FaturaKes = dr("FatKes").ToString
+                    refCari!Kilitli = dr("Kilitli").ToString
 
-                    refCari!RutIci = CStr("H")
+                    refCari!RutIci = "H"
                     refCari!RutSira = CInt(0)
 
                     refCari!Borc = dr("MUSBORC")
@@ -294,7 +294,7 @@ Partial Public Class Step5
 
                     refCari!Bakiye = bakiye
                     refCari!TaksitBakiye = dr("TaksitTutari")
-                    refCari!PckCari = CStr("H")
+                    refCari!PckCari = "H"
 
                     refCari.EndEdit()
 
@@ -310,8 +310,7 @@ Partial Public Class Step5
     Private Sub CariIslemlerOku()
         lbladim.Text = "Cari İşlemler Aktarılıyor..."
 
-        Dim calistir As New System.Data.SqlClient.SqlConnection()
-        calistir = New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
+        Dim calistir As New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
 
         Dim komut As System.Data.SqlClient.SqlCommand
         komut = New SqlCommand("select * from ACARI Where TARIH>=@TARIH and MUSNO=@MUSNO", calistir)
@@ -333,14 +332,14 @@ Partial Public Class Step5
             refCariislem!Tarih = okuyucu("TARIH")
             refCariislem!IslemTipi = okuyucu("BAACIKLA")
             refCariislem!Aciklama = okuyucu("ACIKLAMA")
-            refCariislem!BA = CStr(okuyucu("BA").ToString)
+            refCariislem!BA = okuyucu("BA").ToString
             refCariislem!Borc = okuyucu("BORC")
             refCariislem!Alacak = okuyucu("ALACAK")
             refCariislem!MakbuzNo = 0
             refCariislem!FaturaNo = 0
-            refCariislem!KasaTipi = CStr("")
-            refCariislem!KasaKodu = CStr("")
-            refCariislem!KasaAdi = CStr("")
+            refCariislem!KasaTipi = ""
+            refCariislem!KasaKodu = ""
+            refCariislem!KasaAdi = ""
             refCariislem!IslemNo = okuyucu("ISLEMNO")
             refCariislem!PocketIslemNo = 0
             refCariislem!Bakiye = 0
@@ -363,9 +362,8 @@ Partial Public Class Step5
     Private Sub CariDevirOku()
         lbladim.Text = "Cari Devir İşlemleri Aktarılıyor..."
 
-        Dim calistir As New System.Data.SqlClient.SqlConnection()
+        Dim calistir As New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
 
-        calistir = New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
 
         ' Bu sorgunun sonucunda cari hesap özetinde göründüğü gibi devir rakamını verir...
 
@@ -383,11 +381,11 @@ Partial Public Class Step5
 
             Dim refCariislem As DataRowView = CType(Me.TBLCARIISLEMLERBindingSource.AddNew, DataRowView)
             refCariislem!CariNo = okuyucu("MUSNO")
-            refCariislem!CariKodu = CType(carikodu, String)
-            refCariislem!CariAdi = CType(okuyucu("MUSADI").ToString, String)
+            refCariislem!CariKodu = carikodu
+            refCariislem!CariAdi = okuyucu("MUSADI").ToString
             refCariislem!Tarih = Step1.dtcarihareket.Text
-            refCariislem!IslemTipi = CType("Devir", String)
-            refCariislem!Aciklama = CType("Devir", String)
+            refCariislem!IslemTipi = "Devir"
+            refCariislem!Aciklama = "Devir"
 
             Dim aldeger As Double
             Dim bordeger As Double
@@ -413,9 +411,9 @@ Partial Public Class Step5
 
             refCariislem!MakbuzNo = 0
             refCariislem!FaturaNo = 0
-            refCariislem!KasaTipi = CStr("")
-            refCariislem!KasaKodu = CStr("")
-            refCariislem!KasaAdi = CStr("")
+            refCariislem!KasaTipi = ""
+            refCariislem!KasaKodu = ""
+            refCariislem!KasaAdi = ""
 
             refCariislem!IslemNo = 0
             refCariislem!PocketIslemNo = 0

@@ -86,9 +86,8 @@ Partial Public Class Step5
 
         lbladim.Text = "Rutlar Aktarılıyor..."
 
-        Dim baglan4 As New SqlClient.SqlConnection()
+        Dim baglan4 As New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
 
-        baglan4 = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
 
         ' Sorted by RutSirasi so the cards are added in visiting order.
         Dim rut As New SqlClient.SqlCommand("SELECT * FROM Rut WHERE RutAdi=@RutAdi order by RutSirasi", baglan4)
@@ -176,8 +175,7 @@ Partial Public Class Step5
         Dim drv As DataRowView
 
         'Cari kart bilgilerini al
-        Dim baglan3 As New SqlClient.SqlConnection()
-        baglan3 = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
+        Dim baglan3 As New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
 
         Dim carikart As New SqlClient.SqlCommand("SELECT * FROM AMUSTERI WHERE MUSKOD=@CariKodu", baglan3)
         carikart.Parameters.Add("@CariKodu", SqlDbType.NVarChar).Value = rutcarikodu
@@ -513,8 +511,8 @@ Partial Public Class Step5
             drv("RutAdi") = aktarilacakrutadi
             drv("RutBaslangicKm") = 0
             drv("RutBitisKm") = 0
-            drv("AracAdi") = AracAdi.ToString()
-            drv("AracPlaka") = AracPlaka.ToString()
+            drv("AracAdi") = AracAdi
+            drv("AracPlaka") = AracPlaka
             drv("PesinIskonto") = PesinIskonto
             drv("Online") = False
             drv("Sunucu") = ""
@@ -534,19 +532,19 @@ Partial Public Class Step5
             Dim drv5 As DataRowView
             ' Only one permissions row is added per run, built from the flags above.
             drv5 = TBLYETKILERBindingSource.AddNew()
-            drv5("YeniCariKart") = YeniCariKart.ToString()
-            drv5("FiyatDegistir") = FiyatDegistir.ToString()
-            drv5("Iskontolar") = Iskontolar.ToString()
-            drv5("RutDisi") = RutDisi.ToString()
-            drv5("RiskKontrol") = RiskKontrol.ToString()
-            drv5("FiyatGrup") = FiyatGrup.ToString()
-            drv5("YazarKasaNo") = YazarKasaNo.ToString()
-            drv5("StokKontrol") = StokKontrol.ToString()
-            drv5("StokKontrolGec") = StokKontrolGec.ToString()
-            drv5("KmTakibi") = KmTakibi.ToString()
-            drv5("CariSec") = CariSec.ToString()
-            drv5("KdvDegistir") = KdvDegistir.ToString()
-            drv5("TahsilatSil") = TahsilatSil.ToString()
+            drv5("YeniCariKart") = YeniCariKart
+            drv5("FiyatDegistir") = FiyatDegistir
+            drv5("Iskontolar") = Iskontolar
+            drv5("RutDisi") = RutDisi
+            drv5("RiskKontrol") = RiskKontrol
+            drv5("FiyatGrup") = FiyatGrup
+            drv5("YazarKasaNo") = YazarKasaNo
+            drv5("StokKontrol") = StokKontrol
+            drv5("StokKontrolGec") = StokKontrolGec
+            drv5("KmTakibi") = KmTakibi
+            drv5("CariSec") = CariSec
+            drv5("KdvDegistir") = KdvDegistir
+            drv5("TahsilatSil") = TahsilatSil
 
             drv5.EndEdit()
 
@@ -709,8 +707,7 @@ Partial Public Class Step5
         lbladim.Text = "Kasalar Aktarılıyor..."
         Dim sorgu As String
 
-        Dim baglan5 As New SqlClient.SqlConnection()
-        baglan5 = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
+        Dim baglan5 As New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
         sorgu = "select * from KASAT"
         Dim komut1 As New SqlCommand(sorgu, baglan5)
         baglan5.Open()
