@@ -161,9 +161,6 @@ Partial Public Class Form1
             End While
             reader.Close()
 
-            Dim PKSNConn As New SqlConnection
-            PKSNConn.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
-            Dim PKSNDa As New SqlDataAdapter("select ISLEMNO from ADIGSABITLER", PKSNConn)
             If Modul = "Fatura" Then
                 ' An invoice takes two numbers: ISLEMNO for the invoice and ISLEMNO + 1 for its
                 ' collection, so the stored counter moves by two. With a stored value of 500, the
@@ -201,9 +198,6 @@ Partial Public Class Form1
                 BORDRONO = reader.GetValue(0)
             End While
             reader.Close()
-            Dim PKSNConn As New SqlConnection
-            PKSNConn.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
-            Dim PKSNDa As New SqlDataAdapter("select BORDRONO from ADIGSABITLER", PKSNConn)
             Dim CmdDiger As New SqlCommand("UPDATE ADIGSABITLER SET BORDRONO=BORDRONO+1", PKSNCon, IslemTx)
             CmdDiger.ExecuteNonQuery()
             IslemTx.Commit()
@@ -231,9 +225,6 @@ Partial Public Class Form1
                 PORTFOYNO = reader.GetValue(0)
             End While
             reader.Close()
-            Dim PKSNConn As New SqlConnection
-            PKSNConn.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
-            Dim PKSNDa As New SqlDataAdapter("select PORTFOYNO from ADIGSABITLER", PKSNConn)
             Dim CmdDiger As New SqlCommand("UPDATE ADIGSABITLER SET PORTFOYNO=PORTFOYNO+1", PKSNCon, IslemTx)
             CmdDiger.ExecuteNonQuery()
             IslemTx.Commit()

@@ -268,9 +268,6 @@ Public Class Form1
             ISLEMNO = reader.GetValue(0)
         Loop
         reader.Close()
-        Dim SqlBaglanti As SqlConnection = New SqlConnection
-        SqlBaglanti.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & sirket & ";")
-        Dim da As New SqlDataAdapter("select ISLEMNO from ADIGSABITLER", SqlBaglanti)
         Dim SqlKomut As SqlCommand = New SqlCommand("UPDATE ADIGSABITLER SET ISLEMNO=ISLEMNO+1", baglantı, IslemTx)
         SqlKomut.ExecuteNonQuery()
         IslemTx.Commit()
