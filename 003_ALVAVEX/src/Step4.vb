@@ -104,8 +104,6 @@ Public Class Step4
 
         adp.Fill(ds, "ADIGSABITLER")
 
-        Dim bsMain As New BindingSource(ds, "ADIGSABITLER")
-
         dtx = ds.Tables("ADIGSABITLER")
         ' Only the first ADIGSABITLER row is used; an empty table makes Rows(0) throw.
         dx = dtx.Rows(0)
@@ -273,8 +271,6 @@ Public Class Step4
         ' Fill opens and closes the connection itself.
         adp.Fill(ds, "KullaniciAyarlari")
 
-        Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
-
         dt = ds.Tables("KullaniciAyarlari")
         ' When the user has no row for this setting, the depot boxes are left empty.
         If dt.Rows.Count = 0 Then
@@ -320,8 +316,6 @@ Public Class Step4
 
         adp.Fill(ds, "KullaniciAyarlari")
 
-        Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
-
         dt = ds.Tables("KullaniciAyarlari")
         If dt.Rows.Count = 0 Then
             txtsaticikodu.Text = ""
@@ -355,8 +349,6 @@ Public Class Step4
         Dim ds As New DataSet()
 
         adp.Fill(ds, "KullaniciAyarlari")
-
-        Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
 
         dt = ds.Tables("KullaniciAyarlari")
         If dt.Rows.Count = 0 Then
@@ -399,8 +391,6 @@ Public Class Step4
 
         adp.Fill(ds, "KullaniciAyarlari")
 
-        Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
-
         dt = ds.Tables("KullaniciAyarlari")
         If dt.Rows.Count = 0 Then
             txtkasakodu.Text = ""
@@ -434,8 +424,6 @@ Public Class Step4
         Dim ds As New DataSet()
 
         adp.Fill(ds, "KullaniciAyarlari")
-
-        Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
 
         dt = ds.Tables("KullaniciAyarlari")
         If dt.Rows.Count = 0 Then
@@ -472,8 +460,6 @@ Public Class Step4
 
         adp.Fill(ds, "KullaniciAyarlari")
 
-        Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
-
         dt = ds.Tables("KullaniciAyarlari")
         If dt.Rows.Count = 0 Then
             txtposkodu.Text = ""
@@ -507,8 +493,6 @@ Public Class Step4
         Dim ds As New DataSet()
 
         adp.Fill(ds, "KullaniciAyarlari")
-
-        Dim bsMain As New BindingSource(ds, "KullaniciAyarlari")
 
         dt = ds.Tables("KullaniciAyarlari")
         If dt.Rows.Count = 0 Then
