@@ -303,14 +303,14 @@ Partial Public Class Step5
         Dim YaziciPortu As String
         Dim YeniCariKart As String
 
-        Dim sCnnStr As New SqlConnection
+        Dim baglanti As New SqlConnection
 
         Dim VTablosu As New DataTable
         Dim tablo As DataRow
 
-        sCnnStr.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+        baglanti.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
-        Dim adtr As New SqlDataAdapter(sorgu, sCnnStr)
+        Dim adtr As New SqlDataAdapter(sorgu, baglanti)
         adtr.SelectCommand.Parameters.AddWithValue("@KullaniciNo", Step4.txtkulno.Text)
         Dim dshVeri As New DataSet
         adtr.Fill(dshVeri, "Vuser_KullaniciAyarlariElTerm")
@@ -565,15 +565,15 @@ Partial Public Class Step5
 
         sorgu = "select Deger from dbo.KullaniciAyarlari where Ayar in ('VarsayilanDepartmanAdi','VarsayilanDepartmanDuzeyi','VarsayilanDepartmanKodu') and KullaniciNo=@KullaniciNo order by Ayar"
 
-        Dim sCnnStr As New SqlConnection
+        Dim baglanti As New SqlConnection
 
         Dim VTablosu As New DataTable
         Dim tablo As DataRow
         Dim recordcount As Integer
 
-        sCnnStr.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+        baglanti.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
-        Dim adtr As New SqlDataAdapter(sorgu, sCnnStr)
+        Dim adtr As New SqlDataAdapter(sorgu, baglanti)
         adtr.SelectCommand.Parameters.AddWithValue("@KullaniciNo", Step4.txtkulno.Text)
         Dim dshVeri As New DataSet
         adtr.Fill(dshVeri, "KullaniciAyarlari")
@@ -616,15 +616,15 @@ Partial Public Class Step5
         sorgu = "SELECT * FROM Parametre where Param='Tevkifat Oranı'"
 
 
-        Dim sCnnStr As New SqlConnection
+        Dim baglanti As New SqlConnection
 
         Dim VTablosu As New DataTable
         Dim tablo As DataRow
         Dim recordcount As Integer
 
-        sCnnStr.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+        baglanti.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
-        Dim adtr As New SqlDataAdapter(sorgu, sCnnStr)
+        Dim adtr As New SqlDataAdapter(sorgu, baglanti)
         Dim dshVeri As New DataSet
         adtr.Fill(dshVeri, "Parametre")
         Dim bDataVeri As New BindingSource(dshVeri, "Parametre")
@@ -669,15 +669,15 @@ Partial Public Class Step5
         sorgu = "SELECT * FROM Parametre where Param='Fatura Satır Sayısı'"
 
 
-        Dim sCnnStr As New SqlConnection
+        Dim baglanti As New SqlConnection
 
         Dim VTablosu As New DataTable
         Dim tablo As DataRow
         Dim recordcount As Integer
 
-        sCnnStr.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+        baglanti.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
-        Dim adtr As New SqlDataAdapter(sorgu, sCnnStr)
+        Dim adtr As New SqlDataAdapter(sorgu, baglanti)
         Dim dshVeri As New DataSet
         adtr.Fill(dshVeri, "Parametre")
         Dim bDataVeri As New BindingSource(dshVeri, "Parametre")
