@@ -296,7 +296,7 @@ Partial Public Class Form1
                 If Not System.IO.File.Exists(sz & ".sdf") Then
                     Shell("C:\SBSNET\EVAS\Yedekle.bat", AppWinStyle.NormalNoFocus, True)
                     'İşlemlerin birbirini beklemesi için kullanılır [wait, NoRekodlamAsKrann İşlemşn devam etmek için kullanılcak olan sistem komudu]
-                    Rename("C:\SBSNET\EVAS\Yedek\PocketData.sdf", "C:\SBSNET\EVAS\Yedek\S" & rowViewS("VSaticiKodu") & "T" & DateTime.Now.Day.ToString("00") & DateTime.Now.Month.ToString("00") & DateTime.Now.Year.ToString() & ".sdf")
+                    Rename("C:\SBSNET\EVAS\Yedek\PocketData.sdf", sz & ".sdf")
                     Shell("C:\SBSNET\EVAS\Gonder.bat", AppWinStyle.NormalNoFocus, True)
                 End If
             End If

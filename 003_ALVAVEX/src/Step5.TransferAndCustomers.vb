@@ -12,9 +12,10 @@ Partial Public Class Step5
 
         '------------YEDEKLEME-------------
         If lblbilgi.ForeColor <> Color.Black Then
-            If Not System.IO.File.Exists("C:\EntegreSQL\Evas\Yedek\S" & Step4.txtsaticikodu.Text & "T" & CType(Date.Now.Date, String).Replace("/", ".") & ".sdf") Then
+            Dim yedek As String = "C:\EntegreSQL\Evas\Yedek\S" & Step4.txtsaticikodu.Text & "T" & CType(Date.Now.Date, String).Replace("/", ".") & ".sdf"
+            If Not System.IO.File.Exists(yedek) Then
                 Shell("C:\EntegreSQL\Evas\Yedekle.bat", AppWinStyle.NormalNoFocus, True)
-                Rename("C:\EntegreSQL\Evas\Yedek\PocketData.sdf", "C:\EntegreSQL\Evas\Yedek\S" & Step4.txtsaticikodu.Text & "T" & CType(Date.Now.Date, String).Replace("/", ".") & ".sdf")
+                Rename("C:\EntegreSQL\Evas\Yedek\PocketData.sdf", yedek)
             End If
         End If
         '------------YEDEKLEME-------------
