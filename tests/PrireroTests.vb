@@ -81,6 +81,20 @@ Public Class PrireroTests
         Assert.Equal(102, CInt(ErpQuery(company, "SELECT ISLEMNO FROM ADIGSABITLER").Rows(0)(0)))
     End Sub
 
+    ' A receipt after the first whose customer code and name the ERP lacks: customer and address 0, not the first's.
+    <Fact>
+    Public Sub AReceiptOfAnUnknownCustomerTakesNotThePreviousCustomerOrAddress()
+        Dim company As String = Setup()
+        WriteTerminalFiles("")
+        File.AppendAllText(Belmevo & "KabulFisleri.txt", "8,Cari Yok,C9,DEPO A,2023-12-26," & vbLf)
+        File.AppendAllText(Belmevo & "KabulDetay.txt", "8,x,Elma,1,DEPO A,S1,AD," & vbLf)
+
+        RunForm1()
+
+        Assert.Equal({"7|42|9|9", "8|0|0|0"}, ErpQuery(company, "SELECT IrsNo, CariNo, FaturaAdresNo, SevkAdresNo FROM STOKHARDETBAG ORDER BY IrsNo").Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
+        Assert.Equal({"42", "42", "0"}, ErpQuery(company, "SELECT CariNo FROM STOKHAR ORDER BY IslemNo, StokKodu").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()).ToArray())
+    End Sub
+
     <Fact>
     Public Sub WithoutTheFlagFileTheSdfSlipsArePostedAndNoTextIsRead()
         Dim company As String = Setup()

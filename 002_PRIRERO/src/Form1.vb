@@ -408,6 +408,7 @@ Public Class Form1
         baglantı.Close()
     End Sub
     Private Sub CariBilgiAl()
+        MUSNO = 0
         Dim gelecekTumVeri As String = "SELECT * FROM AMUSTERI Where MUSKOD=@MUSKOD"
         Dim dt As New DataTable
         Dim myConnection As New SqlConnection
@@ -423,12 +424,12 @@ Public Class Form1
         Dim satir As DataRow
         If icerikSayisi > 0 Then
             satir = dt.Rows(0)
-            ' If no customer matches MUSKOD, MUSNO keeps the value from the previous waybill, or 0
-            ' on the first one.
+            ' If no customer matches MUSKOD, MUSNO stays 0, never the previous waybill's customer.
             MUSNO = CType(satir("MUSNO"), Integer)
         End If
     End Sub
     Private Sub FaturaAdresNoAl()
+        AdresNo = 0
         Dim oankikayit As DataRowView = CType(Me.TBLFISLERBindingSource.Current, DataRowView)
         Dim gelecekTumVeri As String = "select AdresNo from Adres Where CariAdi=@CariAdi"
         Dim dt As New DataTable
@@ -444,8 +445,8 @@ Public Class Form1
         Dim satir As DataRow
         If icerikSayisi > 0 Then
             satir = dt.Rows(0)
-            ' If no address matches CariAdi, AdresNo keeps its previous value. Only the first
-            ' match is used, for both the invoice and the shipping address.
+            ' If no address matches CariAdi, AdresNo stays 0. Only the first match is used, for
+            ' both the invoice and the shipping address.
             AdresNo = CType(satir("AdresNo"), Integer)
         End If
     End Sub
