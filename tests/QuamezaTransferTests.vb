@@ -314,6 +314,27 @@ Public Class QuamezaTransferPathTests
         Assert.Empty(Rows(ErpQuery(company, "SELECT * FROM RutIslem")))
     End Sub
 
+    ' An order whose second line cannot be written (its invoiced quantity is missing) is taken back whole, in either
+    ' order module: no header, no first line and no route operation stay; the line's and the order's failures are shown.
+    <Theory>
+    <InlineData("Yeni")>
+    <InlineData("Eski")>
+    Public Sub AnOrderWhoseLineFailsIsTakenBackWhole(modul As String)
+        Dim company As String = Setup()
+        ErpExec(company, "INSERT INTO Parametre (Param, Deger) VALUES ('Sipariş Modülü', '" & modul & "')")
+        Document(101, 501, "S", "C1", "Cari Bir", "Verilen", "ST1", 2, 10, "ST2", 3, 5)
+        SdfExec(Sdf, "UPDATE TBLSTOKHAR SET FaturaMiktari = NULL WHERE StokKodu = 'ST2'")
+
+        RunTransfer(gps:=False)
+
+        Assert.Equal(4, Messages.Count)
+        Assert.Contains("Başarısız", Messages(1))
+        Assert.Contains("Başarısız", Messages(2))
+        For Each table As String In {"SIPARISHARDETBAG", "SIPARISHAR", "SipHarDetBag", "SipHar", "RutIslem"}
+            Assert.Empty(Rows(ErpQuery(company, "SELECT * FROM " & table)))
+        Next
+    End Sub
+
     ' An invoice of a customer that the ERP lacks is written under CariNo 0, not under the previous invoice's
     ' customer, and the code is shown.
     <Fact>

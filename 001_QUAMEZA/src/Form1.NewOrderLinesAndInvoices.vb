@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Writes one SIPARISHAR row for each row in TBLSTOKHARBindingSource1, starting from the first.
     ''' Each insert commits on its own, with no enclosing transaction. If any row fails, the loop
-    ''' stops and the rows already written stay in the database.
+    ''' stops and the error goes on to YeniSiparisYaz, which takes back the rows already written.
     ''' </summary>
     Private Sub YeniSiparisDetayYaz()
         Dim FISTURU As String
@@ -152,6 +152,7 @@ Partial Public Class Form1
             Next
         Catch ex As Exception
             MsgBox("Yeni Sipariş Modülü Detay Kalemi Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz. Oluşturulamayan Hareket PocketIslemNo = " & HataIslem, MsgBoxStyle.OkOnly)
+            Throw
         Finally
             TBLSTOKKARTLARIBindingSource.RemoveFilter()
         End Try

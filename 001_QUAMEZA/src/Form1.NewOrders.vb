@@ -9,8 +9,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Writes the order header for the current handheld movement, then its lines and route records.
-    ''' The header insert is committed on its own, so a failure in the later writes leaves the
-    ''' header in place.
+    ''' The header insert is committed on its own; when a line fails, the header and the lines
+    ''' already written are taken back and no route record is written.
     ''' </summary>
     Private Sub YeniSiparisYaz()
         Try
@@ -126,7 +126,7 @@ Partial Public Class Form1
                 baglanti.Close()
             End Try
 
-            ' Runs only after the header insert succeeds.
+            ' Runs only after the header insert succeeds; a line error skips the route record.
             YeniSiparisDetayYaz()
             RutIslemTabloYaz()
 
@@ -134,6 +134,14 @@ Partial Public Class Form1
             ' Catches every exception from this method and the two follow-up writes, so the
             ' message appears for non-connection errors too.
             MsgBox("Yeni Sipariş Modülü Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz. Oluşturulamayan Hareket PocketIslemNo = " + HataIslem)
+            ' The header and the lines written before the failure are taken back, so that no order
+            ' stays in SIPARISHARDETBAG with lines missing.
+            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+                Dim geriAl As New SqlCommand("delete from SIPARISHAR where IslemNo=@IslemNo; delete from SIPARISHARDETBAG where IslemNo=@IslemNo", baglanti)
+                geriAl.Parameters.Add("@IslemNo", SqlDbType.Int).Value = ISLEMNO
+                baglanti.Open()
+                geriAl.ExecuteNonQuery()
+            End Using
         End Try
     End Sub
 

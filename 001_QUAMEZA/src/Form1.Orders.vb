@@ -7,7 +7,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Writes the header for the current TBLSTOKHARDETBAG record, then its lines. A failure is
-    ''' reported only by a message naming PocketIslemNo.
+    ''' reported by a message naming PocketIslemNo, and what was written of the order is taken back.
     ''' </summary>
     Private Sub SiparisYaz()
 
@@ -93,13 +93,20 @@ Partial Public Class Form1
             End Try
 
             ' Lines are written only after the header insert has succeeded, because an exception
-            ' above skips this call. No transaction links the two methods, so a header stays in
-            ' SipHarDetBag even if its lines then fail. Line errors are caught inside
-            ' SiparisDetayYaz and never reach the catch below.
+            ' above skips this call. A line error comes back from SiparisDetayYaz to the catch
+            ' below.
             SiparisDetayYaz()
 
         Catch ex As Exception
             MsgBox("Sipariş İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz. Oluşturulamayan Hareket PocketIslemNo = " & HataIslem)
+            ' The header and the lines written before the failure are taken back, so that no order
+            ' stays in SipHarDetBag with lines missing.
+            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+                Dim geriAl As New SqlCommand("delete from SipHar where IslemNo=@IslemNo; delete from SipHarDetBag where IslemNo=@IslemNo", baglanti)
+                geriAl.Parameters.Add("@IslemNo", SqlDbType.Int).Value = ISLEMNO
+                baglanti.Open()
+                geriAl.ExecuteNonQuery()
+            End Using
         End Try
 
     End Sub
@@ -233,13 +240,14 @@ Partial Public Class Form1
                 Siphar.Parameters.Clear()
 
                 ' The source advances only after a successful insert. On failure it stays on the
-                ' failed row, rows already inserted remain, and later rows are not written.
+                ' failed row, later rows are not written, and SiparisYaz takes back the order.
                 TBLSTOKHARBindingSource1.MoveNext()
 
             Next
 
         Catch ex As Exception
             MsgBox("Sipariş Detay Kalemi Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz. Oluşturulamayan Hareket PocketIslemNo = " & HataIslem)
+            Throw
         End Try
 
     End Sub
