@@ -62,7 +62,7 @@ Public Class Step1
             DepolarOku()
             FisOlustur()
             ' Must run after DepoHarDetBagOku and DepoHareketleriOku. Those two select the rows
-            ' with Durumu='1', and this call changes those same server rows to 'C'.
+            ' with Durumu='1', and this call changes the rows of the operations read to 'C'.
             AktarilanlariIsaretle()
 
             Me.TBLDEPOHARDETBAGTableAdapter.Update(Me.EntDepoDataSet.TBLDEPOHARDETBAG)
@@ -223,10 +223,16 @@ Public Class Step1
         ' the company text from Step2.
         myConnection.ConnectionString = String.Format("Data Source=" + Step2.txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" + Step2.txtsirket.Text + ";")
         myAdapter = New SqlDataAdapter("select * from ElTerminaliYukleme", myConnection)
-        Dim myCommand As New SqlCommand("UPDATE ElTerminaliYukleme SET Durumu='C' where Durumu='1'", myConnection)
+        ' Only the operations that DepoHarDetBagOku copied are marked; rows that reach the server
+        ' after its select stay at '1' for the next send.
+        Dim myCommand As New SqlCommand("UPDATE ElTerminaliYukleme SET Durumu='C' where Durumu='1' and IslemNo=@IslemNo", myConnection)
+        myCommand.Parameters.Add("@IslemNo", SqlDbType.Int)
 
         myConnection.Open()
-        myCommand.ExecuteNonQuery()
+        For Each satir As DataRow In Me.EntDepoDataSet.TBLDEPOHARDETBAG.Rows
+            myCommand.Parameters("@IslemNo").Value = satir("IslemNo")
+            myCommand.ExecuteNonQuery()
+        Next
         myConnection.Close()
 
     End Sub
