@@ -16,7 +16,7 @@ Partial Public Class Form1
             Dim con As New SqlConnection
             ' The catalog name is "Ent_" followed by the company code in sirket. The server comes
             ' from sunucu.
-            con.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            con.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             ' The count is read once, so the number of loop passes is fixed before any row is
             ' written.
             Dim KayitAdedi As Integer = TBLSTOKHARBindingSource1.Count

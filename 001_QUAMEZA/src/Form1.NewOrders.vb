@@ -18,7 +18,7 @@ Partial Public Class Form1
             ' The server comes from sunucu and the catalog is "Ent_" plus sirket, so both must be
             ' set before this runs.
             baglanti.ConnectionString = _
-            String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
 
             Dim komut As New SqlCommand("insert into SIPARISHARDETBAG (IslemNo,SiparisNo,SiparisNumarasi,IslemTuru,CariNo,CariKodu,CariAdi,KdvTutari,Tutar,SiparisTarihi,SiparisGecerlilikSuresi,TeslimTarihi,FisTuru,GC,EkIskTut1,EkIskTut2,EkIskTut3,EkIskTutTop,AltIskYuzde1,AltIskYuzde2,AltIskYuzde3,MasrafToplami,KDVHD,SaticiKodu,SaticiAdi,DovizTut,DovizKodu,BelgeNo,OzelKod1,OzelKod2,OzelKod3,IslemTipi,Ack1,Ack2,Ack3,Ack4,FaturaOPlanGunu,Depo,GunAy,OpsiyonGunu,AcikKapali,FYaz,YaziciCount,SecimEH,IslemNo2,IslemNo3,IslemNo4,VardiyaNo,VardiyaKodu,VardiyaDurumu,Departman,IsIstasyonKodu,IsIstasyonAdi,OdemeBilgisi,FaturaAdresNo,SevkAdresNo,SiparisDurumu,Durumu,UstAlt,SiparisYazisi,Kalan,KULNO,KULADI,ToplamMiktar)values (@IslemNo,@SiparisNo,@SiparisNumarasi,@IslemTuru,@CariNo,@CariKodu,@CariAdi,@KdvTutari,@Tutar,@SiparisTarihi,@SiparisGecerlilikSuresi,@TeslimTarihi,@FisTuru,@GC,@EkIskTut1,@EkIskTut2,@EkIskTut3,@EkIskTutTop,@AltIskYuzde1,@AltIskYuzde2,@AltIskYuzde3,@MasrafToplami,@KDVHD,@SaticiKodu,@SaticiAdi,@DovizTut,@DovizKodu,@BelgeNo,@OzelKod1,@OzelKod2,@OzelKod3,@IslemTipi,@Ack1,@Ack2,@Ack3,@Ack4,@FaturaOPlanGunu,@Depo,@GunAy,@OpsiyonGunu,@AcikKapali,@FYaz,@YaziciCount,@SecimEH,@IslemNo2,@IslemNo3,@IslemNo4,@VardiyaNo,@VardiyaKodu,@VardiyaDurumu,@Departman,@IsIstasyonKodu,@IsIstasyonAdi,@OdemeBilgisi,@FaturaAdresNo,@SevkAdresNo,@SiparisDurumu,@Durumu,@UstAlt,@SiparisYazisi,@Kalan,@KULNO,@KULADI,@ToplamMiktar)", baglanti)
             ' Reads the rows currently selected in the two binding sources. If either has no
@@ -136,7 +136,7 @@ Partial Public Class Form1
             MsgBox("Yeni Sipariş Modülü Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz. Oluşturulamayan Hareket PocketIslemNo = " + HataIslem)
             ' The header and the lines written before the failure are taken back, so that no order
             ' stays in SIPARISHARDETBAG with lines missing.
-            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
                 Dim geriAl As New SqlCommand("delete from SIPARISHAR where IslemNo=@IslemNo; delete from SIPARISHARDETBAG where IslemNo=@IslemNo", baglanti)
                 geriAl.Parameters.Add("@IslemNo", SqlDbType.Int).Value = ISLEMNO
                 baglanti.Open()

@@ -20,7 +20,7 @@ Partial Public Class Form1
                 ' sunucu and sirket are joined into the text that String.Format treats as its
                 ' format, so a brace in either makes the call throw. The catalog is always "Ent_"
                 ' followed by sirket.
-                .ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+                .ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             End With
 
             ' AK, AcikKapali and SecimEH are fixed in the SQL text as 'ATY', 'A' and 'H' rather
@@ -101,7 +101,7 @@ Partial Public Class Form1
             MsgBox("Sipariş İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz. Oluşturulamayan Hareket PocketIslemNo = " & HataIslem)
             ' The header and the lines written before the failure are taken back, so that no order
             ' stays in SipHarDetBag with lines missing.
-            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
                 Dim geriAl As New SqlCommand("delete from SipHar where IslemNo=@IslemNo; delete from SipHarDetBag where IslemNo=@IslemNo", baglanti)
                 geriAl.Parameters.Add("@IslemNo", SqlDbType.Int).Value = ISLEMNO
                 baglanti.Open()
@@ -119,7 +119,7 @@ Partial Public Class Form1
         Try
             Dim SqlBaglantiNesnesi As New SqlConnection
             With SqlBaglantiNesnesi
-                .ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+                .ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             End With
 
             Dim BindingDongu As Integer = TBLSTOKHARBindingSource1.Count

@@ -17,7 +17,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub SabitlerAl()
         Try
-            Using PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             PKSNCon.Open()
             Dim PKSNCmd As SqlCommand
             PKSNCmd = PKSNCon.CreateCommand
@@ -61,7 +61,7 @@ Partial Public Class Form1
         Try
             Dim gelecekTumVeri As String = "SELECT * FROM AMUSTERI Where MUSKOD=@MUSKOD"
             Dim dt As New DataTable
-            Dim myConnection As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Dim myConnection As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             Dim myAdapter As New SqlDataAdapter(gelecekTumVeri, myConnection)
             myAdapter.SelectCommand.Parameters.Add("@MUSKOD", SqlDbType.NVarChar).Value = If(MUSKOD, "")
             myAdapter.Fill(dt)
@@ -85,7 +85,7 @@ Partial Public Class Form1
             Dim drvCari As DataRowView = TBLCARIKARTLARBindingSource.Current
             Dim drvSabit As DataRowView = TBLSABITLERBindingSource.Current
             HataIslem = drvCari.Item("CariKodu")
-            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             ' The balances start at 0: the customer's invoices and collections reach ACARI in the
             ' later steps.
             Dim komut As New SqlCommand("insert into AMUSTERI (MUSNO,MUSKOD,MUSADI,YETKILI,MUSADRES1,MUSADRES2,MUSTEL,MUSTEL2,MUSCEP,MUSIL,MUSILCE,RISK,FiyatGrupAdi,Tipi,MUSVERGI,MUSVERNO,MUSACIKLA1,MUSACIKLA2,MUSACIKLA3,Iskonto1,Iskonto2,Iskonto3,FaturaOPlanGunu,GunAy,FatKes,Kilitli,MUSBORC,MUSALACAK,MUSBAKIYE,TaksitTutari,Gorunum,SaticiKodu,Departman)values (@MUSNO,@MUSKOD,@MUSADI,@YETKILI,@MUSADRES1,@MUSADRES2,@MUSTEL,@MUSTEL2,@MUSCEP,@MUSIL,@MUSILCE,@RISK,@FiyatGrupAdi,@Tipi,@MUSVERGI,@MUSVERNO,@MUSACIKLA1,@MUSACIKLA2,@MUSACIKLA3,@Iskonto1,@Iskonto2,@Iskonto3,@FaturaOPlanGunu,@GunAy,@FatKes,@Kilitli,@MUSBORC,@MUSALACAK,@MUSBAKIYE,@TaksitTutari,@Gorunum,@SaticiKodu,@Departman)", baglanti)
@@ -172,7 +172,7 @@ Partial Public Class Form1
                 Dim drvClub As DataRowView = TBLCARICLUBKARTBindingSource.Current
                 Try
                     HataIslem = drvClub.Item("CariKodu")
-                    Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+                    Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
                     Dim komut As New SqlCommand("UPDATE PPlaka SET Enlem=@Enlem, Boylam=@Boylam WHERE CariKodu=@CariKodu and KartNo=@KartNo", baglanti)
                     komut.Parameters.Add("@Enlem", SqlDbType.NVarChar).Value = drvClub.Item("Enlem")
                     komut.Parameters.Add("@Boylam", SqlDbType.NVarChar).Value = drvClub.Item("Boylam")
@@ -212,7 +212,7 @@ Partial Public Class Form1
                     HataIslem = drvIslem.Item("PocketIslemNo")
                     CariHareketYaz(ISLEMNO, drvIslem.Item("Tarih"), drvIslem.Item("CariAdi"), drvIslem.Item("IslemTipi"), drvIslem.Item("Aciklama"), drvIslem.Item("BA"), drvIslem.Item("Borc"), drvIslem.Item("Alacak"), "")
                     If drvIslem.Item("KasaKodu").ToString <> "" Then
-                        Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+                        Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
                         ' The cash box takes the opposite side: a collection credited to the
                         ' customer is a debit (money in) for the box.
                         Dim komut As New SqlCommand("insert into KASAHAR (ISLEMNO,KASAKODU,KASAADI,KasaPos,TARIH,MUSNO,MUSKOD,MUSADI,BAACIKLA,ACIKLAMA,BA,BORC,ALACAK,MAKBUZNO,KULNO,KULADI)values (@ISLEMNO,@KASAKODU,@KASAADI,@KasaPos,@TARIH,@MUSNO,@MUSKOD,@MUSADI,@BAACIKLA,@ACIKLAMA,@BA,@BORC,@ALACAK,@MAKBUZNO,@KULNO,@KULADI)", baglanti)
@@ -254,7 +254,7 @@ Partial Public Class Form1
     ''' which is empty for a movement that is not an invoice. Errors reach the caller's catch.
     ''' </summary>
     Private Sub CariHareketYaz(ByVal IslemNumarasi As Integer, ByVal Tarih As Object, ByVal CariAdi As Object, ByVal IslemTipi As Object, ByVal Aciklama As Object, ByVal BA As Object, ByVal Borc As Object, ByVal Alacak As Object, ByVal FaturaNo As String)
-        Using SqlBaglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+        Using SqlBaglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
         Dim SqlKomut As New SqlCommand("insert into ACARI (MUSNO,MUSKOD,MUSADI,TARIH,BAACIKLA,ACIKLAMA,BA,BORC,ALACAK,ISLEMNO,TESSIRNO)values (@MUSNO,@MUSKOD,@MUSADI,@TARIH,@BAACIKLA,@ACIKLAMA,@BA,@BORC,@ALACAK,@ISLEMNO,@TESSIRNO)", SqlBaglanti)
         SqlKomut.Parameters.Add("@MUSNO", SqlDbType.Int).Value = MUSNO
         SqlKomut.Parameters.Add("@MUSKOD", SqlDbType.NVarChar).Value = MUSKOD
@@ -309,7 +309,7 @@ Partial Public Class Form1
         Try
             Dim drvSiparis As DataRowView = TBLSTOKHARDETBAGBindingSource1.Current
             Dim drvSabit As DataRowView = TBLSABITLERBindingSource.Current
-            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             Dim komut As New SqlCommand("insert into RutIslem (RutKodu,RutAdi,CariKodu,CariAdi,AdresNo,Tarih,IslemNo,IslemTuru,Tutar,SaticiKodu,KULNO,KULADI)values (@RutKodu,@RutAdi,@CariKodu,@CariAdi,@AdresNo,@Tarih,@IslemNo,@IslemTuru,@Tutar,@SaticiKodu,@KULNO,@KULADI)", baglanti)
             komut.Parameters.Add("@RutKodu", SqlDbType.NVarChar).Value = drvSabit.Item("RutKodu")
             komut.Parameters.Add("@RutAdi", SqlDbType.NVarChar).Value = drvSabit.Item("RutAdi")
@@ -350,7 +350,7 @@ Partial Public Class Form1
             End If
             HataIslem = drvFatura.Item("PocketIslemNo")
 
-            Using SqlBaglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using SqlBaglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             Dim SqlKomut As New SqlCommand("insert into STOKHARDETBAG (IslemNo,IslemTuru,CariNo,CariKodu,CariAdi,Tutar,SiparisTarihi,KdvTutari,FisTuru,GC,EkIskTut1,EkIskTut2,EkIskTut3,EkIskTutTop,FaturaNo,FaturaTarihi,Satici,DovizTut,DovizCinsi,DovizKodu,IrsNo,Ack1,Ack2,Ack3,KULNO,KULADI,FatSerNo,SaticiAdi,AltIskYuzde1,AltIskYuzde2,AltIskYuzde3,FaturaOPlanGunu,Depo,GunAy,AcikKapali,FisNo,VardiyaNo,Departman,KDVHD,YazarKasaNo,TevkifatOrani,TevkifatTutari,FaturaAdresNo,SevkAdresNo)values (@IslemNo,@IslemTuru,@CariNo,@CariKodu,@CariAdi,@Tutar,@SiparisTarihi,@KdvTutari,@FisTuru,@GC,@EkIskTut1,@EkIskTut2,@EkIskTut3,@EkIskTutTop,@FaturaNo,@FaturaTarihi,@Satici,@DovizTut,@DovizCinsi,@DovizKodu,@IrsNo,@Ack1,@Ack2,@Ack3,@KULNO,@KULADI,@FatSerNo,@SaticiAdi,@AltIskYuzde1,@AltIskYuzde2,@AltIskYuzde3,@FaturaOPlanGunu,@Depo,@GunAy,@AcikKapali,@FisNo,@VardiyaNo,@Departman,@KDVHD,@YazarKasaNo,@TevkifatOrani,@TevkifatTutari,@FaturaAdresNo,@SevkAdresNo)", SqlBaglanti)
             SqlKomut.Parameters.Add("@IslemNo", SqlDbType.Int).Value = ISLEMNO
             SqlKomut.Parameters.Add("@IslemTuru", SqlDbType.NVarChar).Value = drvFatura.Item("IslemTipi")
@@ -423,7 +423,7 @@ Partial Public Class Form1
     ''' written stay.
     ''' </summary>
     Private Sub StokHareketleriYaz(ByVal IslemNumarasi As Integer, ByVal IslemTuru As Object, ByVal FisTuru As String, ByVal GC As String, ByVal CariNo As Integer, ByVal Depo As Object, ByVal Tarih As Object, ByVal FaturaNo As Object)
-        Using SqlBaglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+        Using SqlBaglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
         Dim SqlKomut As New SqlCommand("insert into STOKHAR (IslemNo,IslemTuru,CariNo,CariKodu,CariAdi,StokKodu,StokAdi,Miktar,FaturaMiktari,Birim,BirimMiktar,BirimFiyat,Iskonto1,Iskonto2,Iskonto3,Iskonto4,AltIskYuzde1,AltIskYuzde2,AltIskYuzde3,Tutar,SatirIskTut,EkIskTutTop,Kdv,KdvTutari,TopTutar,FisTuru,GC,FaturaNo,FaturaTarihi,SiparisTarihi,Satici,SaticiAdi,KDVHD,DovizTut,DovizCinsi,DovizKodu,Depo,KULNO,KULADI,VardiyaNo,Departman)values (@IslemNo,@IslemTuru,@CariNo,@CariKodu,@CariAdi,@StokKodu,@StokAdi,@Miktar,@FaturaMiktari,@Birim,@BirimMiktar,@BirimFiyat,@Iskonto1,@Iskonto2,@Iskonto3,@Iskonto4,@AltIskYuzde1,@AltIskYuzde2,@AltIskYuzde3,@Tutar,@SatirIskTut,@EkIskTutTop,@Kdv,@KdvTutari,@TopTutar,@FisTuru,@GC,@FaturaNo,@FaturaTarihi,@SiparisTarihi,@Satici,@SaticiAdi,@KDVHD,@DovizTut,@DovizCinsi,@DovizKodu,@Depo,@KULNO,@KULADI,@VardiyaNo,@Departman)", SqlBaglanti)
         Dim KayitAdedi As Integer = TBLSTOKHARBindingSource.Count
         TBLSTOKHARBindingSource.MoveFirst()
@@ -512,7 +512,7 @@ Partial Public Class Form1
                     For EvrakSiraNo As Integer = 1 To EvrakAdedi
                         Dim drvEvrak As DataRowView = TBLCEKSENETBindingSource.Current
                         PortfoyNoAl()
-                        Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+                        Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
                         Dim komut As New SqlCommand("insert into CEK (BORDRONO,CEKNO,PORTFOYNO,EVRAKTUR,CEKDURUM,TARIH,MUSKODU,MUSADI,VADETARIH,TUTAR,CIRO,BORCLU,ODEMEYERI,ODVERDA,ODNERNO,HESAPNO,BANKA,BANKASUBE,DURUM,ISLEMNO,Parcali,ParcaliBakiye)values (@BORDRONO,@CEKNO,@PORTFOYNO,@EVRAKTUR,@CEKDURUM,@TARIH,@MUSKODU,@MUSADI,@VADETARIH,@TUTAR,@CIRO,@BORCLU,@ODEMEYERI,@ODVERDA,@ODNERNO,@HESAPNO,@BANKA,@BANKASUBE,@DURUM,@ISLEMNO,@Parcali,@ParcaliBakiye)", baglanti)
                         komut.Parameters.Add("@BORDRONO", SqlDbType.Int).Value = BORDRONO
                         komut.Parameters.Add("@CEKNO", SqlDbType.Int).Value = drvEvrak.Item("EvrakNo")
@@ -568,7 +568,7 @@ Partial Public Class Form1
                 Dim drvEvrak As DataRowView = TBLCEKSENETBindingSource.Current
                 Try
                     HataIslem = drvEvrak.Item("PocketIslemNo")
-                    Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+                    Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
                     Dim komut As New SqlCommand("UPDATE CEK SET ParcaliBakiye=@ParcaliBakiye WHERE PORTFOYNO=@PORTFOYNO and ISLEMNO=@ISLEMNO", baglanti)
                     komut.Parameters.Add("@ParcaliBakiye", SqlDbType.Float).Value = drvEvrak.Item("ParcaliBakiye")
                     komut.Parameters.Add("@PORTFOYNO", SqlDbType.Int).Value = drvEvrak.Item("PortfoyNo")
@@ -601,7 +601,7 @@ Partial Public Class Form1
                 IslemNoAl("GelirGider")
                 Try
                     HataIslem = drvGG.Item("PocketIslemNo")
-                    Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+                    Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
                     Dim komut As New SqlCommand("insert into GELGIDHAR (ISLEMNO,GELGIDKODU,GELGIDADI,TARIH,ISLEMTURU,BA,BORC,ALACAK,KARSIHESAP,MUSKOD,MUSADI,KASAKODU,KASAADI,ACIKLAMA,KULNO,KULADI)values (@ISLEMNO,@GELGIDKODU,@GELGIDADI,@TARIH,@ISLEMTURU,@BA,@BORC,@ALACAK,@KARSIHESAP,@MUSKOD,@MUSADI,@KASAKODU,@KASAADI,@ACIKLAMA,@KULNO,@KULADI)", baglanti)
                     komut.Parameters.Add("@ISLEMNO", SqlDbType.Int).Value = ISLEMNO
                     komut.Parameters.Add("@GELGIDKODU", SqlDbType.NVarChar).Value = drvGG.Item("GGKodu")
@@ -647,7 +647,7 @@ Partial Public Class Form1
                 Dim drvSabit As DataRowView = TBLSABITLERBindingSource.Current
                 Try
                     HataIslem = drvZiyaret.Item("PocketIslemNo")
-                    Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+                    Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
                     Dim komut As New SqlCommand("insert into Ziyaret (CariKodu,CariAdi,AdresNo,Tarih,ZiyaretSaati,Aciklama,SaticiKodu,KULNO,KULADI)values (@CariKodu,@CariAdi,@AdresNo,@Tarih,@ZiyaretSaati,@Aciklama,@SaticiKodu,@KULNO,@KULADI)", baglanti)
                     komut.Parameters.Add("@CariKodu", SqlDbType.NVarChar).Value = drvZiyaret.Item("CariKodu")
                     komut.Parameters.Add("@CariAdi", SqlDbType.NVarChar).Value = drvZiyaret.Item("CariAdi")
@@ -686,7 +686,7 @@ Partial Public Class Form1
                 Dim drvBarkod As DataRowView = TBLCARIBARKODLARIBindingSource.Current
                 Try
                     HataIslem = drvBarkod.Item("CariKodu")
-                    Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+                    Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
                     Dim komut As New SqlCommand("insert into CariBarkodlari (CariKodu,Barkodu,Aciklama,KontrolTarihi)values (@CariKodu,@Barkodu,@Aciklama,@KontrolTarihi)", baglanti)
                     komut.Parameters.Add("@CariKodu", SqlDbType.NVarChar).Value = drvBarkod.Item("CariKodu")
                     komut.Parameters.Add("@Barkodu", SqlDbType.NVarChar).Value = drvBarkod.Item("Barkodu")
@@ -714,7 +714,7 @@ Partial Public Class Form1
         pbaktif.Maximum = 1
         Try
             Dim drvSabit As DataRowView = TBLSABITLERBindingSource.Current
-            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             Dim komut As New SqlCommand("insert into AracKm (AracAdi,AracPlaka,RutKodu,RutAdi,SaticiKodu,Tarih,BaslangicKm,BitisKm,KULNO,KULADI)values (@AracAdi,@AracPlaka,@RutKodu,@RutAdi,@SaticiKodu,@Tarih,@BaslangicKm,@BitisKm,@KULNO,@KULADI)", baglanti)
             komut.Parameters.Add("@AracAdi", SqlDbType.NVarChar).Value = drvSabit.Item("AracAdi")
             komut.Parameters.Add("@AracPlaka", SqlDbType.NVarChar).Value = drvSabit.Item("AracPlaka")
@@ -774,7 +774,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub DepoVirmanYaz(ByVal IslemNumarasi As Integer, ByVal GC As String, ByVal Depo As Object)
         Dim drvVirman As DataRowView = TBLDEPOHARDETBAGBindingSource.Current
-        Using SqlBaglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+        Using SqlBaglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
         Dim SqlKomut As New SqlCommand("insert into STOKHARDETBAG (IslemNo,IslemTuru,CariNo,FisTuru,GC,FaturaNo,FaturaTarihi,SiparisTarihi,FisNo,Depo,Ack1,KULNO,KULADI,VardiyaNo,Departman)values (@IslemNo,@IslemTuru,@CariNo,@FisTuru,@GC,@FaturaNo,@FaturaTarihi,@SiparisTarihi,@FisNo,@Depo,@Ack1,@KULNO,@KULADI,@VardiyaNo,@Departman)", SqlBaglanti)
         SqlKomut.Parameters.Add("@IslemNo", SqlDbType.Int).Value = IslemNumarasi
         SqlKomut.Parameters.Add("@IslemTuru", SqlDbType.NVarChar).Value = "Depo Vir."

@@ -144,7 +144,7 @@ Partial Public Class Form1
 
     Private Sub IslemNoAl(ByVal Modul As String)
         Try
-            Using PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             PKSNCon.Open()
             Dim PKSNCmd As SqlCommand
             PKSNCmd = PKSNCon.CreateCommand
@@ -183,7 +183,7 @@ Partial Public Class Form1
     End Sub
     Private Sub BordroNoAl()
         Try
-            Using PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             PKSNCon.Open()
             Dim PKSNCmd As SqlCommand
             PKSNCmd = PKSNCon.CreateCommand
@@ -210,7 +210,7 @@ Partial Public Class Form1
     End Sub
     Private Sub PortfoyNoAl()
         Try
-            Using PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Using PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             PKSNCon.Open()
             Dim PKSNCmd As SqlCommand
             PKSNCmd = PKSNCon.CreateCommand
@@ -362,7 +362,7 @@ Partial Public Class Form1
 
     Private Sub MusNoAl()
         Try
-            Dim PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & sirket & ";")
+            Dim PKSNCon As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
             PKSNCon.Open()
             Dim PKSNCmd As SqlCommand
             PKSNCmd = PKSNCon.CreateCommand

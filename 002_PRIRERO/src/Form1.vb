@@ -257,7 +257,7 @@ Public Class Form1
     ''' 100 stored, the counts use 100, two waybills get 101 and 102, and 103 is left stored.
     ''' </summary>
     Private Sub IslemNoAl()
-        Using baglantı As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & sirket & ";")
+        Using baglantı As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
         baglantı.Open()
         Dim command As SqlCommand = baglantı.CreateCommand()
         Dim IslemTx As SqlTransaction = baglantı.BeginTransaction()
@@ -339,7 +339,7 @@ Public Class Form1
     ''' </summary>
     Private Sub ElTerminaliDepoSayimYaz(ByVal IslemNumarasi As Integer, ByVal Tarih As Date, ByVal StokKodu As String, ByVal StokAdi As String, ByVal Miktar As Double, ByVal Depo As String)
         Dim SqlBaglanti As New SqlConnection
-        SqlBaglanti.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & sirket & ";")
+        SqlBaglanti.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
         Dim SqlKomut As New SqlCommand("insert into ElTerminaliDepoSayim " &
                                     "(IslemNo,IslemTarihi,StokKodu,StokAdi,Miktar,Depo,KulNo,KulAdi)" &
                                     "values " &
@@ -388,7 +388,7 @@ Public Class Form1
     ''' value from the previous call stays; if it returns several, the last one read is kept.
     ''' </summary>
     Private Sub SabitlerAl()
-        Dim baglantı As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & sirket & ";")
+        Dim baglantı As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
         baglantı.Open()
         Dim command As SqlCommand = baglantı.CreateCommand()
         ' The command object is reused after the connection is reopened, with only its text
@@ -412,7 +412,7 @@ Public Class Form1
         Dim gelecekTumVeri As String = "SELECT * FROM AMUSTERI Where MUSKOD=@MUSKOD"
         Dim dt As New DataTable
         Dim myConnection As New SqlConnection
-        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=<password>;initial catalog={1};", sunucu, "Ent_" & sirket)
+        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", sunucu, "Ent_" & sirket)
         Dim myAdapter As New SqlDataAdapter(gelecekTumVeri, myConnection)
         ' A Nothing customer code is sent as an empty string.
         myAdapter.SelectCommand.Parameters.Add("@MUSKOD", SqlDbType.NVarChar).Value = If(MUSKOD, "")
@@ -434,7 +434,7 @@ Public Class Form1
         Dim gelecekTumVeri As String = "select AdresNo from Adres Where CariAdi=@CariAdi"
         Dim dt As New DataTable
         Dim myConnection As New SqlConnection
-        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=<password>;initial catalog={1};", sunucu, "Ent_" & sirket)
+        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", sunucu, "Ent_" & sirket)
         Dim myAdapter As New SqlDataAdapter(gelecekTumVeri, myConnection)
         myAdapter.SelectCommand.Parameters.Add("@CariAdi", SqlDbType.NVarChar).Value = oankikayit("CariAdi").ToString()
         Dim ds As New DataSet
@@ -453,7 +453,7 @@ Public Class Form1
     Private Sub IrsaliyeYaz()
         Dim SqlBaglanti As SqlConnection = New SqlConnection
         Dim SqlKomut As SqlCommand
-        SqlBaglanti.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & sirket & ";")
+        SqlBaglanti.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
         ' This writes one waybill header with all amounts at 0. The local FisNo goes to both IrsNo
         ' and FisNo, and the text literals set the fixed type and status fields.
         SqlKomut = New SqlCommand("insert into STOKHARDETBAG " &
@@ -519,7 +519,7 @@ Public Class Form1
         Dim SqlKomut As SqlCommand
         Dim FisKayit, OankiKayit As DataRowView
         Dim i, kayitSayisi As Integer
-        SqlBaglanti.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=<password>;initial catalog=Ent_" & sirket & ";")
+        SqlBaglanti.ConnectionString = String.Format("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
         ' The count is taken after IrsaliyeYaz filtered to this waybill, and MoveFirst starts from
         ' its first line. If there are no lines, only the header is written.
         kayitSayisi = Me.TBLHAREKETLERBindingSource.Count

@@ -53,7 +53,7 @@ Public Class Step1
         Dim cn As New SqlConnection
         ' The catalog is "Ent_" plus the company, so "ADISYON" becomes "Ent_ADISYON". Fill opens
         ' and closes the connection itself when it is closed.
-        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
+        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
         ' GRUP holds several code lists, told apart by Turu: 'T' for account types and 'O1' to
         ' 'O4' for the four special codes.
         Dim da As New SqlDataAdapter("SELECT * FROM GRUP WHERE Turu='T'", cn)
@@ -67,7 +67,7 @@ Public Class Step1
 #Region "Ozel Kod Getir"
     Private Sub OzelKodGetir1()
         Dim cn As New SqlConnection
-        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
+        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
         Dim da As New SqlDataAdapter("SELECT * FROM GRUP WHERE Turu='O1'", cn)
         Dim ds As New DataSet
         da.Fill(ds, "GRUP")
@@ -77,7 +77,7 @@ Public Class Step1
     End Sub
     Private Sub OzelKodGetir2()
         Dim cn As New SqlConnection
-        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
+        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
         Dim da As New SqlDataAdapter("SELECT * FROM GRUP WHERE Turu='O2'", cn)
         Dim ds As New DataSet
         da.Fill(ds, "GRUP")
@@ -87,7 +87,7 @@ Public Class Step1
     End Sub
     Private Sub OzelKodGetir3()
         Dim cn As New SqlConnection
-        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
+        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
         Dim da As New SqlDataAdapter("SELECT * FROM GRUP WHERE Turu='O3'", cn)
         Dim ds As New DataSet
         da.Fill(ds, "GRUP")
@@ -97,7 +97,7 @@ Public Class Step1
     End Sub
     Private Sub OzelKodGetir4()
         Dim cn As New SqlConnection
-        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
+        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
         Dim da As New SqlDataAdapter("SELECT * FROM GRUP WHERE Turu='O4'", cn)
         Dim ds As New DataSet
         da.Fill(ds, "GRUP")
@@ -109,7 +109,7 @@ Public Class Step1
 #Region "Il Getir"
     Private Sub IlGetir()
         Dim cn As New SqlConnection
-        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
+        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
         ' GROUP BY gives one row per distinct city.
         Dim da As New SqlDataAdapter("SELECT MUSIL FROM AMUSTERI GROUP BY MUSIL", cn)
         Dim ds As New DataSet
@@ -122,7 +122,7 @@ Public Class Step1
 #Region "Ilce Getir"
     Private Sub IlceGetir()
         Dim cn As New SqlConnection
-        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
+        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", txtsunucu.Text, "Ent_" + txtsirket.Text)
         Dim da As New SqlDataAdapter("SELECT MUSILCE FROM AMUSTERI GROUP BY MUSILCE", cn)
         Dim ds As New DataSet
         da.Fill(ds, "AMUSTERI")

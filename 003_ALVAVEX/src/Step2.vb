@@ -10,7 +10,7 @@ Public Class Step2
     Sub StokGrupGetir()
 
         Dim conn As SqlConnection = New SqlConnection()
-        conn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=YOUR_DB_USER;password=YOUR_DB_PASSWORD;initial catalog={1};", _
+        conn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=YOUR_DB_USER;password=" & My.Settings.SqlSifre & ";initial catalog={1};", _
                                                         Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         Dim da As SqlDataAdapter = New SqlDataAdapter("SELECT * FROM GRUP WHERE Turu='G'", conn)
@@ -26,7 +26,7 @@ Public Class Step2
     Sub UreticiGetir()
 
         Dim conn As SqlConnection = New SqlConnection()
-        conn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=YOUR_DB_USER;password=YOUR_DB_PASSWORD;initial catalog={1};", _
+        conn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=YOUR_DB_USER;password=" & My.Settings.SqlSifre & ";initial catalog={1};", _
                                                         Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         ' This is the same GRUP table as StokGrupGetir and differs only in the Turu value.
@@ -41,7 +41,7 @@ Public Class Step2
     Sub OzelKod1Getir()
 
         Dim conn As SqlConnection = New SqlConnection()
-        conn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=YOUR_DB_USER;password=YOUR_DB_PASSWORD;initial catalog={1};", _
+        conn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=YOUR_DB_USER;password=" & My.Settings.SqlSifre & ";initial catalog={1};", _
                                                         Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         ' GROUP BY gives one row per distinct code. Rows with a NULL code collapse into a single
@@ -57,7 +57,7 @@ Public Class Step2
     Sub OzelKod2Getir()
 
         Dim conn As SqlConnection = New SqlConnection()
-        conn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=YOUR_DB_USER;password=YOUR_DB_PASSWORD;initial catalog={1};", _
+        conn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=YOUR_DB_USER;password=" & My.Settings.SqlSifre & ";initial catalog={1};", _
                                                         Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         Dim da As SqlDataAdapter = New SqlDataAdapter("select OzelKod2 from STOKKARTI Group by OzelKod2", conn)

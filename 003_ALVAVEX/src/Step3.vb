@@ -10,7 +10,7 @@ Public Class Step3
     Sub DepoGetir()
 
         Dim conn As SqlConnection = New SqlConnection()
-        conn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", _
+        conn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", _
                                                         Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         Dim da As SqlDataAdapter = New SqlDataAdapter("SELECT * FROM GRUP WHERE Turu=@Turu", conn)
@@ -30,7 +30,7 @@ Public Class Step3
         chkrutlar.Items.Clear()
 
         Dim conn As SqlConnection = New SqlConnection()
-        conn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", _
+        conn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", _
                                                         Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         Dim da As SqlDataAdapter = New SqlDataAdapter("SELECT RutAdi FROM Rut GROUP BY RutAdi", conn)

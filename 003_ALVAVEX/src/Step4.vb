@@ -53,7 +53,7 @@ Public Class Step4
         ' The catalog is "Ent_" plus the company text from Step1; for example, company "01" opens
         ' database Ent_01.
         cnn.ConnectionString = "Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;" & _
-                               "uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
+                               "uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
 
         Dim adp As New SqlDataAdapter("SELECT * FROM Kullanicilar", cnn)
         Dim ds As New DataSet()
@@ -97,7 +97,7 @@ Public Class Step4
         Dim cnn As New SqlConnection
 
         cnn.ConnectionString = "Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;" & _
-                               "uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
+                               "uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
 
         Dim adp As New SqlDataAdapter("SELECT * FROM ADIGSABITLER", cnn)
         Dim ds As New DataSet()
@@ -120,7 +120,7 @@ Public Class Step4
         Dim cnn As New SqlConnection
 
         cnn.ConnectionString = "Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;" & _
-                               "uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
+                               "uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
 
         Dim adp As New SqlDataAdapter("SELECT * FROM ADIGSABITLER", cnn)
         Dim ds As New DataSet()
@@ -173,7 +173,7 @@ Public Class Step4
         Dim cnn As New SqlConnection
 
         cnn.ConnectionString = "Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;" & _
-                               "uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
+                               "uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
 
         ' Without bulk series each user keeps his own series and numbers, in the same columns as
         ' ADIGSABITLER, on his own Kullanicilar row.
@@ -262,7 +262,7 @@ Public Class Step4
         Dim cnn As New SqlConnection
 
         cnn.ConnectionString = "Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;" & _
-                               "uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
+                               "uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
 
         Dim adp As New SqlDataAdapter(sor, cnn)
         adp.SelectCommand.Parameters.AddWithValue("@KullaniciNo", txtkulno.Text)
@@ -308,7 +308,7 @@ Public Class Step4
         Dim cnn As New SqlConnection
 
         cnn.ConnectionString = "Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;" & _
-                               "uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
+                               "uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
 
         Dim adp As New SqlDataAdapter(sor, cnn)
         adp.SelectCommand.Parameters.AddWithValue("@KullaniciNo", txtkulno.Text)
@@ -342,7 +342,7 @@ Public Class Step4
         Dim cnn As New SqlConnection
 
         cnn.ConnectionString = "Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;" & _
-                               "uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
+                               "uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
 
         Dim adp As New SqlDataAdapter(sor, cnn)
         adp.SelectCommand.Parameters.AddWithValue("@KullaniciNo", txtkulno.Text)
@@ -383,7 +383,7 @@ Public Class Step4
         Dim cnn As New SqlConnection
 
         cnn.ConnectionString = "Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;" & _
-                               "uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
+                               "uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
 
         Dim adp As New SqlDataAdapter(sor, cnn)
         adp.SelectCommand.Parameters.AddWithValue("@KullaniciNo", txtkulno.Text)
@@ -417,7 +417,7 @@ Public Class Step4
         Dim cnn As New SqlConnection
 
         cnn.ConnectionString = "Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;" & _
-                               "uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
+                               "uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
 
         Dim adp As New SqlDataAdapter(sor, cnn)
         adp.SelectCommand.Parameters.AddWithValue("@KullaniciNo", txtkulno.Text)
@@ -452,7 +452,7 @@ Public Class Step4
         Dim cnn As New SqlConnection
 
         cnn.ConnectionString = "Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;" & _
-                               "uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
+                               "uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
 
         Dim adp As New SqlDataAdapter(sor, cnn)
         adp.SelectCommand.Parameters.AddWithValue("@KullaniciNo", txtkulno.Text)
@@ -486,7 +486,7 @@ Public Class Step4
         Dim cnn As New SqlConnection
 
         cnn.ConnectionString = "Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;" & _
-                               "uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
+                               "uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";"
 
         Dim adp As New SqlDataAdapter(sor, cnn)
         adp.SelectCommand.Parameters.AddWithValue("@KullaniciNo", txtkulno.Text)

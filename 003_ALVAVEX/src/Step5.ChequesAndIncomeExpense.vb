@@ -10,7 +10,7 @@ Partial Public Class Step5
         Dim baglanti As New SqlConnection
         ' The database name is "Ent_" plus the company code from Step1, so company 001 reads from
         ' Ent_001.
-        baglanti = New SqlConnection("Data Source=" + Step1.txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" + Step1.txtsirket.Text + ";")
+        baglanti = New SqlConnection("Data Source=" + Step1.txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" + Step1.txtsirket.Text + ";")
         Dim reader As SqlDataReader
         ' Only rows with status SG, ST or CG and a remaining partial balance above zero are read.
         ' Both due-date bounds are inclusive.
@@ -60,7 +60,7 @@ Partial Public Class Step5
     Private Sub GelirGiderTanimOku()
         lbladim.Text = "Gelir Gider Tanımları Aktarılıyor..."
         Dim baglanti As New SqlConnection
-        baglanti = New SqlConnection("Data Source=" + Step1.txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" + Step1.txtsirket.Text + ";")
+        baglanti = New SqlConnection("Data Source=" + Step1.txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" + Step1.txtsirket.Text + ";")
         Dim reader As SqlDataReader
         Dim komut As New SqlCommand("select * from GELGIDT", baglanti)
         baglanti.Open()

@@ -23,7 +23,7 @@ Partial Public Class Step5
         ' The catalog is the company code from step 1 with an "Ent_" prefix; for example, company
         ' 01 gives catalog Ent_01. Server and company are read straight from the step 1 text
         ' boxes, so that step must be filled in before this runs.
-        St.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=<password>;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+        St.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
         Dim Adp As New SqlClient.SqlDataAdapter(sorgu, St)
         Dim Ds As New DataSet
         ' Fill opens and closes the connection itself when it is closed, so no explicit Open or

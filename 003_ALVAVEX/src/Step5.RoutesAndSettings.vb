@@ -13,7 +13,7 @@ Partial Public Class Step5
 
         Dim baglan5 As New SqlClient.SqlConnection()
         ' The catalog name is "Ent_" plus the company typed in Step1, so company 01 gives Ent_01.
-        baglan5 = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
+        baglan5 = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
         sorgu = "select * from GRUP"
         Dim komut1 As New SqlCommand(sorgu, baglan5)
         baglan5.Open()
@@ -86,7 +86,7 @@ Partial Public Class Step5
 
         lbladim.Text = "Rutlar Aktarılıyor..."
 
-        Dim baglan4 As New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
+        Dim baglan4 As New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
 
 
         ' Sorted by RutSirasi so the cards are added in visiting order.
@@ -133,7 +133,7 @@ Partial Public Class Step5
         ' A separate connection is needed because the caller's reader is still open on its own
         ' connection. A SqlConnection serves only one open reader at a time unless multiple active
         ' result sets are enabled.
-        baglan4 = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
+        baglan4 = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
 
         Dim rut As New SqlClient.SqlCommand("SELECT * FROM Adres WHERE CariKodu=@CariKodu and AdresNo=@AdresNo", baglan4)
 
@@ -175,7 +175,7 @@ Partial Public Class Step5
         Dim drv As DataRowView
 
         'Cari kart bilgilerini al
-        Dim baglan3 As New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
+        Dim baglan3 As New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
 
         Dim carikart As New SqlClient.SqlCommand("SELECT * FROM AMUSTERI WHERE MUSKOD=@CariKodu", baglan3)
         carikart.Parameters.Add("@CariKodu", SqlDbType.NVarChar).Value = rutcarikodu
@@ -308,7 +308,7 @@ Partial Public Class Step5
         Dim VTablosu As New DataTable
         Dim tablo As DataRow
 
-        baglanti.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+        baglanti.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         Dim adtr As New SqlDataAdapter(sorgu, baglanti)
         adtr.SelectCommand.Parameters.AddWithValue("@KullaniciNo", Step4.txtkulno.Text)
@@ -505,7 +505,7 @@ Partial Public Class Step5
             drv("FaturaKdv") = FaturaKdv
             drv("SiparisKdv") = SiparisKdv
             drv("PetrolSistemi") = PetrolSistemi
-            drv("AdminSifre") = "123456"
+            drv("AdminSifre") = My.Settings.TerminalAdminSifre
             drv("PocketIslemNo") = 100
             drv("RutKodu") = aktarilacakrutadi
             drv("RutAdi") = aktarilacakrutadi
@@ -571,7 +571,7 @@ Partial Public Class Step5
         Dim tablo As DataRow
         Dim recordcount As Integer
 
-        baglanti.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+        baglanti.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         Dim adtr As New SqlDataAdapter(sorgu, baglanti)
         adtr.SelectCommand.Parameters.AddWithValue("@KullaniciNo", Step4.txtkulno.Text)
@@ -622,7 +622,7 @@ Partial Public Class Step5
         Dim tablo As DataRow
         Dim recordcount As Integer
 
-        baglanti.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+        baglanti.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         Dim adtr As New SqlDataAdapter(sorgu, baglanti)
         Dim dshVeri As New DataSet
@@ -675,7 +675,7 @@ Partial Public Class Step5
         Dim tablo As DataRow
         Dim recordcount As Integer
 
-        baglanti.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+        baglanti.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         Dim adtr As New SqlDataAdapter(sorgu, baglanti)
         Dim dshVeri As New DataSet
@@ -707,7 +707,7 @@ Partial Public Class Step5
         lbladim.Text = "Kasalar Aktarılıyor..."
         Dim sorgu As String
 
-        Dim baglan5 As New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
+        Dim baglan5 As New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
         sorgu = "select * from KASAT"
         Dim komut1 As New SqlCommand(sorgu, baglan5)
         baglan5.Open()

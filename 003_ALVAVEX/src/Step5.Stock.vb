@@ -32,7 +32,7 @@ Partial Public Class Step5
         Dim sqlbaglantisi As New SqlConnection
         ' The database name is "Ent_" followed by the company code from Step1, so company ABC
         ' reads catalog Ent_ABC.
-        sqlbaglantisi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+        sqlbaglantisi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         Dim sqlad As New SqlDataAdapter(sorgu, sqlbaglantisi)
         ' All four parameters are added whatever is ticked. SqlClient still sends the ones the
@@ -208,7 +208,7 @@ Partial Public Class Step5
         Dim stok As String = drv.Item("StokKodu")
 
         Dim sqlbaglantisi As New SqlConnection
-        sqlbaglantisi = New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & Step1.txtsirket.Text & ";")
+        sqlbaglantisi = New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & Step1.txtsirket.Text & ";")
         Dim sqlkomut As New SqlCommand("select * from StokFiyat where Kodu=@StokKodu", sqlbaglantisi)
         Dim sqlokuyucu As SqlDataReader
         sqlkomut.Parameters.Add("@StokKodu", SqlDbType.NVarChar).Value = stok
@@ -283,7 +283,7 @@ Partial Public Class Step5
         Dim dt As New DataTable
 
         Dim sqlbaglantisi As New SqlConnection
-        sqlbaglantisi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+        sqlbaglantisi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         Dim sqlad As New SqlDataAdapter(sorgu, sqlbaglantisi)
         sqlad.SelectCommand.Parameters.AddWithValue("@GrupAdi", Step2.cmbgrup.Text)
@@ -384,7 +384,7 @@ Partial Public Class Step5
     Private Sub StokDurumlariDepoVirmandanOku()
         lbladim.Text = "Depo Durumları Aktarılıyor..."
         Dim sqlbaglantisi As New SqlConnection
-        sqlbaglantisi = New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & Step1.txtsirket.Text & ";")
+        sqlbaglantisi = New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & Step1.txtsirket.Text & ";")
         Dim sqlkomut As New SqlCommand("select * from dbo.Vstk_StokHareketleri where IslemTuru = 'Depo Vir.' and GC='G' and Depo = @Depo and FaturaTarihi >= @FaturaTarihi", sqlbaglantisi)
         Dim sqlokuyucu As SqlDataReader
         sqlkomut.Parameters.Add("@Depo", SqlDbType.NVarChar).Value = Step3.cmbdepo.Text
@@ -452,7 +452,7 @@ Partial Public Class Step5
     Private Sub FiyatGrupOku()
         lbladim.Text = "Fiyat Grupları Aktarılıyor..."
         Dim sqlbaglantisii As New SqlConnection
-        sqlbaglantisii = New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & Step1.txtsirket.Text & ";")
+        sqlbaglantisii = New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & Step1.txtsirket.Text & ";")
         Dim sqlkomut As New SqlCommand("select * from CariFiyatlari", sqlbaglantisii)
         Dim sqlokuyucu As SqlDataReader
         sqlbaglantisii.Open()

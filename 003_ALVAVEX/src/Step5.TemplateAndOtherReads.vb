@@ -6,7 +6,7 @@ Partial Public Class Step5
 
     Private Sub FaturaDetayAktar()
         Dim cn As New SqlConnection
-        cn = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & Step1.txtsirket.Text & ";")
+        cn = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & Step1.txtsirket.Text & ";")
         Dim cmd As New SqlClient.SqlCommand("select * from STOKHAR Where IslemNo=@IslemNo", cn)
         cmd.Parameters.Add("@IslemNo", SqlDbType.Int).Value = anaislemno
         cn.Open()
@@ -152,7 +152,7 @@ Partial Public Class Step5
 
         If RutCariKodlari <> "" Then
             Dim cn As New SqlClient.SqlConnection
-            cn = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & Step1.txtsirket.Text & ";")
+            cn = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & Step1.txtsirket.Text & ";")
             Dim cmd As New SqlClient.SqlCommand("select * from Vstk_CrSonStsFiyat where CariKodu in (" & RutCariKodlari & ")", cn)
             cn.Open()
             Dim dr As SqlDataReader = cmd.ExecuteReader
@@ -181,7 +181,7 @@ Partial Public Class Step5
         lbladim.Text = "Kampanya Bilgileri Aktarılıyor..."
 
         Dim cn As New SqlClient.SqlConnection
-        cn = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & Step1.txtsirket.Text & ";")
+        cn = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & Step1.txtsirket.Text & ";")
         Dim cmd As New SqlClient.SqlCommand("select * from Vstk_CariDonemselFiyatlar where CariKodu=@CariKodu", cn)
         cmd.Parameters.Add("@CariKodu", SqlDbType.NVarChar).Value = rutcarikodu
         cn.Open()
@@ -248,7 +248,7 @@ Partial Public Class Step5
         kullaniciTable = New DataTable
 
         Dim cn As New SqlClient.SqlConnection
-        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", _
+        cn.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", _
             Step1.txtsunucu.Text, "Ent_" + Step1.txtsirket.Text)
 
         dataAdapter = New SqlDataAdapter("SELECT ISNULL(AdsSifre,'')as AdsSifre FROM Kullanicilar Where No=@No", cn)
@@ -269,7 +269,7 @@ Partial Public Class Step5
             lbladim.Text = "İstasyon Bilgileri Aktarılıyor..."
 
             Dim cn As New SqlClient.SqlConnection
-            cn = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" & Step1.txtsirket.Text & ";")
+            cn = New SqlClient.SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & Step1.txtsirket.Text & ";")
             Dim cmd As New SqlClient.SqlCommand("select * from dbo.V_IstasyonTanimlari", cn)
             cn.Open()
             Dim dr As SqlDataReader = cmd.ExecuteReader

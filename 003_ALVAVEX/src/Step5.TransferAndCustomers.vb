@@ -212,7 +212,7 @@ Partial Public Class Step5
 
         Dim dtcari As New DataTable
         Dim calistir As New System.Data.SqlClient.SqlConnection
-        calistir.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+        calistir.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
         Dim MyDataAdapter As New System.Data.SqlClient.SqlDataAdapter(sorgu, calistir)
         For Each parametre As KeyValuePair(Of String, String) In parametreler
@@ -311,7 +311,7 @@ Partial Public Class Step5
     Private Sub CariIslemlerOku()
         lbladim.Text = "Cari İşlemler Aktarılıyor..."
 
-        Dim calistir As New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
+        Dim calistir As New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
 
         Dim komut As System.Data.SqlClient.SqlCommand
         komut = New SqlCommand("select * from ACARI Where TARIH>=@TARIH and MUSNO=@MUSNO", calistir)
@@ -363,7 +363,7 @@ Partial Public Class Step5
     Private Sub CariDevirOku()
         lbladim.Text = "Cari Devir İşlemleri Aktarılıyor..."
 
-        Dim calistir As New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
+        Dim calistir As New SqlConnection("Data Source=" & Step1.txtsunucu.Text & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=" & "Ent_" & Step1.txtsirket.Text & ";")
 
 
         ' Bu sorgunun sonucunda cari hesap özetinde göründüğü gibi devir rakamını verir...
@@ -434,7 +434,7 @@ Partial Public Class Step5
             sorgu = "select CariKodu,KartNo,ISNULL(Enlem,'') as Enlem,ISNULL(Boylam,'') as Boylam from PPlaka Where CariKodu in (" & RutCariKodlari & ")"
             Dim dtcariclub As New DataTable
             Dim calistir As New System.Data.SqlClient.SqlConnection
-            calistir.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_DB_PASSWORD;initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
+            calistir.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step1.txtsunucu.Text, "Ent_" & Step1.txtsirket.Text)
 
             Dim MyDataAdapter As New System.Data.SqlClient.SqlDataAdapter(sorgu, calistir)
             Dim MyDataSet As New DataSet

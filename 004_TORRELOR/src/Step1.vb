@@ -103,7 +103,7 @@ Public Class Step1
 
 
         Dim myConnection As New SqlConnection
-        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step2.txtsunucu.Text, "Ent_" + Step2.txtsirket.Text)
+        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step2.txtsunucu.Text, "Ent_" + Step2.txtsirket.Text)
         Dim da As New SqlDataAdapter(sorgu, myConnection)
         Dim ds As New DataSet
         Dim bs As BindingSource
@@ -148,7 +148,7 @@ Public Class Step1
         sorgu = "select * from ElTerminaliYukleme where Durumu='1'"
 
         Dim myConnection As New SqlConnection
-        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step2.txtsunucu.Text, "Ent_" + Step2.txtsirket.Text)
+        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step2.txtsunucu.Text, "Ent_" + Step2.txtsirket.Text)
         Dim da As New SqlDataAdapter(sorgu, myConnection)
         Dim ds As New DataSet
         Dim bs As BindingSource
@@ -221,7 +221,7 @@ Public Class Step1
 
         ' Builds the same connection as the other methods. The database name is "Ent_" followed by
         ' the company text from Step2.
-        myConnection.ConnectionString = String.Format("Data Source=" + Step2.txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog=Ent_" + Step2.txtsirket.Text + ";")
+        myConnection.ConnectionString = String.Format("Data Source=" + Step2.txtsunucu.Text + ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" + Step2.txtsirket.Text + ";")
         myAdapter = New SqlDataAdapter("select * from ElTerminaliYukleme", myConnection)
         ' Only the operations that DepoHarDetBagOku copied are marked; rows that reach the server
         ' after its select stay at '1' for the next send.
@@ -301,7 +301,7 @@ Public Class Step1
         End If
 
         Dim myConnection As New SqlConnection
-        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step2.txtsunucu.Text, "Ent_" + Step2.txtsirket.Text)
+        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step2.txtsunucu.Text, "Ent_" + Step2.txtsirket.Text)
         Dim da As New SqlDataAdapter(sorgu, myConnection)
         ' A parameter is added only for a checked box, matching the placeholders added above. The
         ' values are the typed text of the Step2 combo boxes.
@@ -398,7 +398,7 @@ Public Class Step1
         sorgu = "SELECT * FROM AMUSTERI"
 
         Dim myConnection As New SqlConnection
-        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step2.txtsunucu.Text, "Ent_" + Step2.txtsirket.Text)
+        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step2.txtsunucu.Text, "Ent_" + Step2.txtsirket.Text)
         Dim da As New SqlDataAdapter(sorgu, myConnection)
         Dim ds As New DataSet
         Dim bs As BindingSource
@@ -452,7 +452,7 @@ Public Class Step1
         ' something that can follow that condition in SQL.
         sorgu = "select * from GRUP WHERE Turu='D' " + Step2.DepolariGetir
         Dim myConnection As New SqlConnection
-        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step2.txtsunucu.Text, "Ent_" + Step2.txtsirket.Text)
+        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step2.txtsunucu.Text, "Ent_" + Step2.txtsirket.Text)
         Dim da As New SqlDataAdapter(sorgu, myConnection)
         Dim ds As New DataSet
         Dim bs As BindingSource
@@ -504,7 +504,7 @@ Public Class Step1
         drgenel.Value = 5
         sorgu = "select * from GRUP WHERE Turu='D' " + Step2.DepolariGetir
         Dim myConnection As New SqlConnection
-        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", Step2.txtsunucu.Text, "Ent_" + Step2.txtsirket.Text)
+        myConnection.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", Step2.txtsunucu.Text, "Ent_" + Step2.txtsirket.Text)
         Dim da As New SqlDataAdapter(sorgu, myConnection)
         Dim ds As New DataSet
         Dim bs As BindingSource

@@ -20,7 +20,7 @@ Public Class Step2
     Sub StokGrupGetir()
         Dim BaglantiAdresi As New SqlClient.SqlConnection
         ' The database name is "Ent_" plus the company text.
-        BaglantiAdresi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", txtsunucu.Text, "Ent_" & txtsirket.Text)
+        BaglantiAdresi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", txtsunucu.Text, "Ent_" & txtsirket.Text)
         Dim adapter As SqlDataAdapter = New SqlDataAdapter("SELECT * FROM GRUP WHERE Turu='G'", BaglantiAdresi)
         Dim dset As DataSet = New DataSet
         adapter.Fill(dset, "GRUP")
@@ -30,7 +30,7 @@ Public Class Step2
     End Sub
     Sub UreticiGetir()
         Dim BaglantiAdresi As New SqlClient.SqlConnection
-        BaglantiAdresi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", txtsunucu.Text, "Ent_" & txtsirket.Text)
+        BaglantiAdresi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", txtsunucu.Text, "Ent_" & txtsirket.Text)
         Dim adapter As SqlDataAdapter = New SqlDataAdapter("SELECT * FROM GRUP WHERE Turu='U'", BaglantiAdresi)
         Dim dset As DataSet = New DataSet
         adapter.Fill(dset, "GRUP")
@@ -40,7 +40,7 @@ Public Class Step2
     End Sub
     Sub OzelKod1Getir()
         Dim BaglantiAdresi As New SqlClient.SqlConnection
-        BaglantiAdresi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", txtsunucu.Text, "Ent_" & txtsirket.Text)
+        BaglantiAdresi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", txtsunucu.Text, "Ent_" & txtsirket.Text)
         ' GROUP BY yields one row per distinct code, and NULL counts as one row.
         Dim adapter As SqlDataAdapter = New SqlDataAdapter("select OzelKod1 from STOKKARTI Group by OzelKod1", BaglantiAdresi)
         Dim dset As DataSet = New DataSet
@@ -51,7 +51,7 @@ Public Class Step2
     End Sub
     Sub OzelKod2Getir()
         Dim BaglantiAdresi As New SqlClient.SqlConnection
-        BaglantiAdresi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", txtsunucu.Text, "Ent_" & txtsirket.Text)
+        BaglantiAdresi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", txtsunucu.Text, "Ent_" & txtsirket.Text)
         Dim adapter As SqlDataAdapter = New SqlDataAdapter("select OzelKod2 from STOKKARTI Group by OzelKod2", BaglantiAdresi)
         Dim dset As DataSet = New DataSet
         adapter.Fill(dset, "STOKKARTI")
@@ -63,7 +63,7 @@ Public Class Step2
         ' The list is cleared first so that calling this again does not duplicate the warehouses.
         chkdepolar.Items.Clear()
         Dim BaglantiAdresi As New SqlClient.SqlConnection
-        BaglantiAdresi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=YOUR_PASSWORD;initial catalog={1};", txtsunucu.Text, "Ent_" & txtsirket.Text)
+        BaglantiAdresi.ConnectionString = String.Format("Data Source={0};persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog={1};", txtsunucu.Text, "Ent_" & txtsirket.Text)
         Dim adapter As SqlDataAdapter = New SqlDataAdapter("SELECT * FROM GRUP WHERE Turu='D'", BaglantiAdresi)
         Dim dset As DataSet = New DataSet
         Dim X As Integer

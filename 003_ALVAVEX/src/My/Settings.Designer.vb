@@ -49,6 +49,24 @@ Namespace My
                 Return CType(Me("PocketDataConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_PASSWORD")>  _
+        Public ReadOnly Property SqlSifre() As String
+            Get
+                Return CType(Me("SqlSifre"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("123456")>  _
+        Public ReadOnly Property TerminalAdminSifre() As String
+            Get
+                Return CType(Me("TerminalAdminSifre"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -49,6 +49,15 @@ Namespace My
                 Return CType(Me("EntDepoConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_PASSWORD")>  _
+        Public ReadOnly Property SqlSifre() As String
+            Get
+                Return CType(Me("SqlSifre"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
