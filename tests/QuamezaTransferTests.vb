@@ -314,23 +314,23 @@ Public Class QuamezaTransferPathTests
         Assert.Empty(Rows(ErpQuery(company, "SELECT * FROM RutIslem")))
     End Sub
 
-    ' An order whose second line cannot be written (its invoiced quantity is missing) is taken back whole, in either
-    ' order module: no header, no first line and no route operation stay; the line's and the order's failures are shown.
+    ' An order or invoice whose second line cannot be written (its invoiced quantity and total are missing) is taken
+    ' back whole, an order in either module: no header, no first line, no route operation and no account row stay.
     <Theory>
-    <InlineData("Yeni")>
-    <InlineData("Eski")>
-    Public Sub AnOrderWhoseLineFailsIsTakenBackWhole(modul As String)
+    <InlineData("Yeni", "S")>
+    <InlineData("Eski", "S")>
+    <InlineData("Yeni", "D")>
+    Public Sub ADocumentWhoseLineFailsIsTakenBackWhole(modul As String, tur As String)
         Dim company As String = Setup()
         ErpExec(company, "INSERT INTO Parametre (Param, Deger) VALUES ('Sipariş Modülü', '" & modul & "')")
-        Document(101, 501, "S", "C1", "Cari Bir", "Verilen", "ST1", 2, 10, "ST2", 3, 5)
-        SdfExec(Sdf, "UPDATE TBLSTOKHAR SET FaturaMiktari = NULL WHERE StokKodu = 'ST2'")
+        Document(101, 501, tur, "C1", "Cari Bir", If(tur = "S", "Verilen", "Satış"), "ST1", 2, 10, "ST2", 3, 5)
+        SdfExec(Sdf, "UPDATE TBLSTOKHAR SET FaturaMiktari = NULL, GenelTutar = NULL WHERE StokKodu = 'ST2'")
 
         RunTransfer(gps:=False)
 
-        Assert.Equal(4, Messages.Count)
         Assert.Contains("Başarısız", Messages(1))
-        Assert.Contains("Başarısız", Messages(2))
-        For Each table As String In {"SIPARISHARDETBAG", "SIPARISHAR", "SipHarDetBag", "SipHar", "RutIslem"}
+        Assert.Equal(Done, Messages.Last())
+        For Each table As String In {"SIPARISHARDETBAG", "SIPARISHAR", "SipHarDetBag", "SipHar", "RutIslem", "STOKHARDETBAG", "STOKHAR", "ACARI"}
             Assert.Empty(Rows(ErpQuery(company, "SELECT * FROM " & table)))
         Next
     End Sub

@@ -414,13 +414,21 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             MsgBox("Fatura Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz. Oluşturulamayan Hareket PocketIslemNo = " & HataIslem)
+            ' The header and the lines written before the failure are taken back, so that no invoice
+            ' stays in STOKHARDETBAG with lines missing.
+            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
+                Dim geriAl As New SqlCommand("delete from STOKHAR where IslemNo=@IslemNo; delete from STOKHARDETBAG where IslemNo=@IslemNo", baglanti)
+                geriAl.Parameters.Add("@IslemNo", SqlDbType.Int).Value = ISLEMNO
+                baglanti.Open()
+                geriAl.ExecuteNonQuery()
+            End Using
         End Try
     End Sub
 
     ''' <summary>
     ''' Inserts one STOKHAR row for each line in TBLSTOKHARBindingSource, which the caller has
-    ''' filtered to the header being written. Errors reach the caller's catch; lines already
-    ''' written stay.
+    ''' filtered to the header being written. Errors reach the caller's catch, which takes back the
+    ''' lines already written.
     ''' </summary>
     Private Sub StokHareketleriYaz(ByVal IslemNumarasi As Integer, ByVal IslemTuru As Object, ByVal FisTuru As String, ByVal GC As String, ByVal CariNo As Integer, ByVal Depo As Object, ByVal Tarih As Object, ByVal FaturaNo As Object)
         Using SqlBaglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
