@@ -136,12 +136,7 @@ Partial Public Class Form1
             MsgBox("Yeni Sipariş Modülü Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz. Oluşturulamayan Hareket PocketIslemNo = " + HataIslem)
             ' The header and the lines written before the failure are taken back, so that no order
             ' stays in SIPARISHARDETBAG with lines missing.
-            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
-                Dim geriAl As New SqlCommand("delete from SIPARISHAR where IslemNo=@IslemNo; delete from SIPARISHARDETBAG where IslemNo=@IslemNo", baglanti)
-                geriAl.Parameters.Add("@IslemNo", SqlDbType.Int).Value = ISLEMNO
-                baglanti.Open()
-                geriAl.ExecuteNonQuery()
-            End Using
+            GeriAl("SIPARISHAR", "SIPARISHARDETBAG")
         End Try
     End Sub
 

@@ -250,6 +250,19 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Deletes the rows written under ISLEMNO from a document's lines table and its header table,
+    ''' for a document whose writing failed partway. Errors reach the caller.
+    ''' </summary>
+    Private Sub GeriAl(ByVal SatirTablosu As String, ByVal BaslikTablosu As String)
+        Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
+            Dim komut As New SqlCommand("delete from " & SatirTablosu & " where IslemNo=@IslemNo; delete from " & BaslikTablosu & " where IslemNo=@IslemNo", baglanti)
+            komut.Parameters.Add("@IslemNo", SqlDbType.Int).Value = ISLEMNO
+            baglanti.Open()
+            komut.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Inserts one ACARI row for the customer in MUSNO and MUSKOD. FaturaNo goes to TESSIRNO,
     ''' which is empty for a movement that is not an invoice. Errors reach the caller's catch.
     ''' </summary>
@@ -416,12 +429,7 @@ Partial Public Class Form1
             MsgBox("Fatura Yazma İşlemi Başarısız. SQL Server ile bağlantı kesilmediğinden emin olunuz. Oluşturulamayan Hareket PocketIslemNo = " & HataIslem)
             ' The header and the lines written before the failure are taken back, so that no invoice
             ' stays in STOKHARDETBAG with lines missing.
-            Using baglanti As New SqlConnection("Data Source=" & sunucu & ";persist security info=True;uid=ENTEGRE;password=" & My.Settings.SqlSifre & ";initial catalog=Ent_" & sirket & ";")
-                Dim geriAl As New SqlCommand("delete from STOKHAR where IslemNo=@IslemNo; delete from STOKHARDETBAG where IslemNo=@IslemNo", baglanti)
-                geriAl.Parameters.Add("@IslemNo", SqlDbType.Int).Value = ISLEMNO
-                baglanti.Open()
-                geriAl.ExecuteNonQuery()
-            End Using
+            GeriAl("STOKHAR", "STOKHARDETBAG")
         End Try
     End Sub
 
